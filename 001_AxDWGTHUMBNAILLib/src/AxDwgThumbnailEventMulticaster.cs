@@ -1,0 +1,33 @@
+namespace AxDWGTHUMBNAILLib
+{
+    using System;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Exposes only the event interface to COM.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None)]
+    public class AxDwgThumbnailEventMulticaster : DWGTHUMBNAILLib._DDwgThumbnailEvents
+    {
+        private AxDwgThumbnail parent;
+
+        public AxDwgThumbnailEventMulticaster(AxDwgThumbnail parent)
+        {
+            this.parent = parent;
+        }
+
+        public virtual void Click()
+        {
+            System.EventArgs e = new System.EventArgs();
+            // Passes the wrapper as sender, so form handlers see the hosting control rather than
+            // this sink.
+            parent.RaiseOnClickEvent(parent, e);
+        }
+
+        public virtual void DblClick()
+        {
+            System.EventArgs e = new System.EventArgs();
+            parent.RaiseOnDblClick(parent, e);
+        }
+    }
+}

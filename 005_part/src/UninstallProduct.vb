@@ -1,0 +1,90 @@
+Imports Microsoft.Win32
+
+Public Class UninstallProduct
+
+    Public Function RemoveProduct(ByVal productName As String) As Boolean
+        Dim p As New Process
+        Dim startInfo As ProcessStartInfo
+        Dim product As String
+
+        startInfo = New ProcessStartInfo
+
+        product = GetProductCode(productName)
+
+        ' With no matching entry there is nothing to remove, so this counts as success.
+        If String.IsNullOrEmpty(product) Then
+            Return True
+        End If
+
+        If MessageBox.Show("The product " & productName & " is already installed." & vbCrLf & "Do you want to remove it?", "Installation", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) <> Windows.Forms.DialogResult.Yes Then
+            ' Declining returns False, the same as a failed removal.
+            Return False
+        End If
+
+        startInfo.FileName = "msiexec.exe"
+        ' Skips the first 14 characters of the uninstall command, the length of "MsiExec.exe /I",
+        ' so the rest is passed after /x.
+        startInfo.Arguments = "/x" & product.Substring(14, product.Length - 14)
+
+        p.StartInfo = startInfo
+        p.Start()
+
+        ' Blocks until msiexec ends so its exit code can be read.
+        p.WaitForExit()
+
+        If p.ExitCode <> 0 Then
+            Return False
+        Else
+            Return True
+        End If
+
+    End Function
+
+    Private Function GetProductCode(ByVal productName As String) As String
+
+        Dim codes() As String
+        Dim code As String = ""
+        Dim uninstallKey = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
+
+        Dim regKey As RegistryKey
+        Dim regSubKey As RegistryKey
+        Dim key As String
+        Dim displayName As Object
+        Dim i As Integer
+
+        regKey = Registry.LocalMachine.OpenSubKey(uninstallKey)
+
+        productName = productName.Replace("-", "")
+
+        codes = regKey.GetSubKeyNames
+
+        For i = 0 To codes.Length - 1
+
+            key = codes(i)
+            regSubKey = Registry.LocalMachine.OpenSubKey(uninstallKey & "\" & key)
+
+            If regSubKey IsNot Nothing Then
+
+                displayName = regSubKey.GetValue("DisplayName")
+
+                If displayName IsNot Nothing Then
+                    ' Hyphens and case are ignored, and a later matching entry overwrites an
+                    ' earlier one.
+                    If displayName.ToString().Replace("-", "").ToUpper = productName.ToUpper Then
+                        code = regSubKey.GetValue("UninstallString").ToString()
+                    End If
+                End If
+
+                regSubKey.Close()
+            End If
+        Next i
+
+        If regKey IsNot Nothing Then
+            regKey.Close()
+        End If
+
+        Return code
+
+    End Function
+
+End Class
