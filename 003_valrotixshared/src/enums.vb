@@ -35,6 +35,9 @@ Public Enum ApplicationExitCode
     InvalidSerialNumber = 11
     ActivationDenied = 12
     EvalInstalled = 13
+    AlreadyActivated = 14
+    Activated = LicenseActivated
+    Cancelled = Cancel
 End Enum
 
 #Region "enumerations"
@@ -42,6 +45,8 @@ Public Enum EnumWantEvent
     acForceEvent = 1 'Events will be forced whether or not variable changes
     acEventifChange = 2 'Events will be forced to false is variable does not change
     acNoEvent = 3 'No events should be performed irrespective of variable change
+    No = acNoEvent
+    Yes = acForceEvent
 End Enum
 
 ''' <summary>
@@ -52,6 +57,21 @@ Public Enum EnumfrmMode
     acAddM = 2 'ADD Mode
     acFillM = 3 'FILL Mode
     acCopyM = 4 'COPY Mode or the Set-up
+    modefilter = 5
+    modemulti = 6
+    modeRemove = 7
+    Edit = acEditM
+    eEdit = acEditM
+    mEdit = acEditM
+    frmEdit = acEditM
+    mdModify = acEditM
+    Add = acAddM
+    eNew = acAddM
+    frmCreate = acAddM
+    mdAdd = acAddM
+    modeadd = acAddM
+    Copy = acCopyM
+    eClone = acCopyM
 End Enum
 
 ''' <summary>
@@ -62,12 +82,15 @@ Public Enum EnumViewMode
     acBrowseM = 4 'Show forms with APPLY or CLOSE buttons
     acNormalM = 5 'Show forms with all buttons
     acDefineM = 6
+    eTabular = 7
+    epChange = 8
 End Enum
 
 Public Enum EnumViewCallType
     acNormal = 1
     acRefresh = 2
     acFilter = 3
+    vcNormal = acNormal
 End Enum
 
 Public Enum EnumViewState
@@ -81,6 +104,8 @@ Public Enum EnumEditType
     acCommandAndEdit = 0
     acCommandOnly = 1
     acEditOnly = 2
+    eForm = 3
+    eGrid = 4
 End Enum
 
 ''' <summary>
@@ -121,6 +146,10 @@ Public Enum EnumVMSMode
     'VMS works for any particular object.
     acItem = 1 'Only Header information
     acSubCat = 2 'Information present in the TABs of OM/BM/MTO
+    Item = acItem
+    eItem = acItem
+    SubCat = acSubCat
+    eCategory = acSubCat
 End Enum
 
 Public Enum EnumGridID

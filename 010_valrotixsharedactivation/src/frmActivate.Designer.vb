@@ -143,7 +143,7 @@ Partial Class frmActivate
         Me.lblProductName.BackColor = System.Drawing.Color.White
         Me.lblProductName.Dock = System.Windows.Forms.DockStyle.Top
         Me.lblProductName.Font = New System.Drawing.Font(StringLookup.Strings2.cz(868), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblProductName.Image = GetLogoResource()
+        Me.lblProductName.Image = My.Resources.logo
         Me.lblProductName.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.lblProductName.Location = New System.Drawing.Point(0, 0)
         Me.lblProductName.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
