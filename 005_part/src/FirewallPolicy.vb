@@ -25,6 +25,17 @@ Public Class FirewallPolicy
         Return firewall
     End Function
     ''' <summary>
+    ''' Adds an enabled rule that lets the program at path through; an empty path adds none.
+    ''' </summary>
+    Public Sub AllowProgram(ByVal path As String)
+        If path.Length = 0 Then Return
+        Dim rule As NetFwTypeLib.INetFwRule = CType(Activator.CreateInstance(Type.GetTypeFromProgID("HNetCfg.FWRule")), NetFwTypeLib.INetFwRule)
+        rule.Name = path
+        rule.ApplicationName = path
+        rule.Enabled = True
+        m_fwPolicy2.Rules.Add(rule)
+    End Sub
+    ''' <summary>
     ''' Releases the Firewall Object.
     ''' </summary>
     Public Sub Uninitialize()

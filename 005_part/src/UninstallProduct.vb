@@ -53,6 +53,7 @@ Public Class UninstallProduct
         Dim i As Integer
 
         regKey = Registry.LocalMachine.OpenSubKey(uninstallKey)
+        If regKey Is Nothing Then Return code
 
         productName = productName.Replace("-", "")
 
@@ -68,10 +69,10 @@ Public Class UninstallProduct
                 displayName = regSubKey.GetValue("DisplayName")
 
                 If displayName IsNot Nothing Then
-                    ' Hyphens and case are ignored, and a later matching entry overwrites an
-                    ' earlier one.
+                    ' Hyphens and case are ignored, and a later matching entry with an uninstall string
+                    ' overwrites an earlier one.
                     If displayName.ToString().Replace("-", "").ToUpper = productName.ToUpper Then
-                        code = regSubKey.GetValue("UninstallString").ToString()
+                        code = regSubKey.GetValue("UninstallString", code).ToString()
                     End If
                 End If
 

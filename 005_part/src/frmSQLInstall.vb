@@ -122,7 +122,7 @@ Partial Public Class frmSQLInstall
 
     Private Sub InstallSQLServer()
         Try
-            Directory.CreateDirectory("")
+            Directory.CreateDirectory(Application.StartupPath)
 
             instance_proc_startInfo2 = New ProcessStartInfo()
             instance_proc_startInfo2.FileName = instance_asp_start_in
@@ -161,6 +161,17 @@ Partial Public Class frmSQLInstall
 
     Private Sub instance_OutputDataReceived(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
         Throw New Exception("Output: ")
+    End Sub
+
+    ''' <summary>
+    ''' Lets the instance and the SQL Browser through the Windows Firewall.
+    ''' </summary>
+    Private Sub ConfigureFirewall()
+        Dim policy As New FirewallPolicy
+        policy.Initialize()
+        policy.AllowProgram(GetInstancePath(Utils.ProductInfomation.SQLInstanceName))
+        policy.AllowProgram(GetSQLBrowserPath())
+        policy.Uninitialize()
     End Sub
 
     Private Sub tmInstall_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmInstall.Tick

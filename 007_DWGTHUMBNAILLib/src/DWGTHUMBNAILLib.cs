@@ -67,6 +67,14 @@ namespace DWGTHUMBNAILLib
         void DblClick();
     }
 
+	// Events interface for "_DDwgThumbnailEvents"
+	[ComVisible(false)]
+	public interface _DDwgThumbnailEvents_Event
+	{
+		event _DDwgThumbnailEvents_ClickEventHandler Click;
+		event _DDwgThumbnailEvents_DblClickEventHandler DblClick;
+	}
+
 	// Interface definition for "_DDwgThumbnail"
     [DefaultMember("DwgFileName")]
     [Guid("5CFA7BB7-1A93-45A6-93B0-F0A057272332")]
@@ -86,6 +94,17 @@ namespace DWGTHUMBNAILLib
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void AboutBox();
+
+        [DispId(0)]
+        string DwgFileName { get; set; }
+    }
+
+	// CoClass interface for "DwgThumbnail"
+    [Guid("5CFA7BB7-1A93-45A6-93B0-F0A057272332")]
+    [CoClass(typeof(DwgThumbnailClass))]
+    [ComImport]
+    public interface DwgThumbnail : _DDwgThumbnail, _DDwgThumbnailEvents_Event
+    {
     }
 
     [DefaultMember("DwgFileName")]
@@ -101,5 +120,12 @@ namespace DWGTHUMBNAILLib
       
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-552)]
         public virtual extern void AboutBox(); 
+
+        [DispId(0)]
+        public virtual extern string DwgFileName { get; set; }
+
+        public virtual extern event _DDwgThumbnailEvents_ClickEventHandler Click;
+
+        public virtual extern event _DDwgThumbnailEvents_DblClickEventHandler DblClick;
     }
 }

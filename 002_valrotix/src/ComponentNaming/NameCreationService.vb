@@ -10,7 +10,7 @@ Namespace ComponentNaming
 
             Dim components As System.ComponentModel.ComponentCollection = container.Components
             Dim minValue As Integer = Integer.MaxValue
-            Dim maxValue As Integer = Integer.MinValue
+            Dim maxValue As Integer = 0
             Dim count As Integer = 0
 
             For i As Integer = 0 To components.Count - 1
@@ -35,11 +35,11 @@ Namespace ComponentNaming
                 End If
             Next
 
-            ' The count includes components of the type whose names carry no numeric suffix. The
+            ' The count includes components of the type whose names carry no numeric suffix (numbered from 1). The
             ' Instance name is used only when no component has exactly this type.
             If count = 0 Then
                 Return dataType.Name & "Instance"
-            ElseIf minValue > 1 Then
+            ElseIf minValue > 1 AndAlso minValue <= maxValue Then
                 Dim j As Integer = minValue - 1
                 Return dataType.Name & j.ToString()
             Else

@@ -26,12 +26,6 @@ Partial Public Class ExplorerHelper
     Const SHGFI_LARGEICON As Integer = &H0 ' Large Icon
     Private Const MAX_PATH As Integer = 260
 
-    Private Declare Auto Function SHGetFileInfo Lib "shell32.dll" (ByVal pszPath As String, ByVal dwAttributes As Integer, ByRef psfi As ShellFileInfo, ByVal cbFileInfo As Integer, ByVal uFlags As Integer) As IntPtr
-
-    <DllImport("KERNEL32.DLL", EntryPoint:="GetDriveType")> _
-    Private Shared Function GetDriveType(ByVal nDrive As IntPtr) As Integer
-    End Function
-
     Friend Shared Function DarkenColor(ByVal baseColor As Color, ByVal amount As Integer) As Color
         ' Each channel is clamped at 0 and alpha is kept. For example, (200, 5, 100) darkened by
         ' 10 gives (190, 0, 90).
@@ -56,11 +50,11 @@ Partial Public Class ExplorerHelper
     End Function
 
     ''' <summary>
-    ''' Returns the text after the last backslash, or the whole string if there is none. A drive
-    ''' root such as "C:\" yields "".
+    ''' Returns the text after the last path separator, or the whole string if there is none. A
+    ''' root such as "C:\" or "/" yields "".
     ''' </summary>
     Public Shared Function RemovePath(ByVal fullyQualifedName As String) As String
-        Dim i As Integer = fullyQualifedName.LastIndexOf("\")
+        Dim i As Integer = fullyQualifedName.LastIndexOf(Path.DirectorySeparatorChar)
         If i = -1 Then
             Return fullyQualifedName
         End If
@@ -80,12 +74,8 @@ Partial Public Class ExplorerHelper
     End Function
 
     Friend Shared Function QueryDriveType(ByVal drive As Object) As Integer
-        ' The ANSI copy matches the ANSI GetDriveType that the default DllImport character set
-        ' binds to. The buffer is freed right after the call. Drive must be a String.
-        Dim drivePtr As IntPtr = Marshal.StringToCoTaskMemAnsi(DirectCast(drive, String))
-        Dim result As Integer = GetDriveType(drivePtr)
-        Marshal.FreeCoTaskMem(drivePtr)
-        Return result
+        ' DriveType has the values of GetDriveType. Drive must be a String.
+        Return CInt(New DriveInfo(DirectCast(drive, String)).DriveType)
     End Function
 
     ''' <summary>
@@ -128,7 +118,7 @@ Partial Public Class ExplorerHelper
 
     ''' <summary>
     ''' Returns False if any listing throws, for example on an unready drive or a denied folder. The
-    ''' parent's key is used as the path.
+    ''' parent's Tag is used as the path.
     ''' </summary>
     Public Shared Function LoadTreeNodes(ByVal parentNode As UltraTreeNode, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean) As Boolean
         Dim tree As UltraTree = CType(parentNode.Control, UltraTree)
@@ -160,7 +150,6 @@ Partial Public Class ExplorerHelper
                     End If
 
                 Next
-                tree.EndUpdate()
             Else
                 If loadDirectories Or loadFiles Then
                     tree.BeginUpdate()
@@ -173,14 +162,14 @@ Partial Public Class ExplorerHelper
 
                     Dim dr As String
                     If loadDirectories Then
-                        For Each dr In Directory.GetDirectories(parentNode.Key)
+                        For Each dr In Directory.GetDirectories(CStr(parentNode.Tag))
                             AddDirectory(parentNode.Nodes, dr)
                         Next dr
                     End If
 
                     Dim fl As String
                     If loadFiles Then
-                        For Each fl In Directory.GetFiles(parentNode.Key)
+                        For Each fl In Directory.GetFiles(CStr(parentNode.Tag))
                             AddFile(parentNode, fl)
                         Next fl
                     End If
@@ -189,7 +178,6 @@ Partial Public Class ExplorerHelper
                         If td.Text = "" Then
                             parentNode.Nodes.Remove(td)
                         End If
-                        tree.EndUpdate()
                     Next td
                 End If
             End If
@@ -219,10 +207,10 @@ Partial Public Class ExplorerHelper
             ' Example: "C:\Windows\System32" splits to {"C:", "Windows", "System32"}. It then
             ' looks up "c:\", loads its folders, finds "c:\windows", loads again and finds
             ' "c:\windows\system32". It returns False at the first missing level.
-            paths = path.Split(New Char() {System.[Char].Parse("\")}, 100)
+            paths = path.Split(New Char() {System.IO.Path.DirectorySeparatorChar}, 100)
 
-            ' Drive nodes are keyed with a trailing backslash, as GetLogicalDrives returns "C:\".
-            nd = f.ultraTree1.GetNodeByKey(paths(0).ToLower() & "\")
+            ' Drive nodes are keyed with a trailing separator, as GetLogicalDrives returns "C:\".
+            nd = f.ultraTree1.GetNodeByKey(paths(0).ToLower() & System.IO.Path.DirectorySeparatorChar)
             If nd Is Nothing Then
                 Return False
             End If
@@ -233,7 +221,7 @@ Partial Public Class ExplorerHelper
             i = ini
             Do While i <= fin
                 LoadTreeNodes(nd, True, False)
-                nextPath = nextPath & "\" & paths(i)
+                nextPath = nextPath & System.IO.Path.DirectorySeparatorChar & paths(i)
                 nd = f.ultraTree1.GetNodeByKey(nextPath.ToLower())
                 If nd Is Nothing Then
                     Return False
@@ -304,8 +292,6 @@ Partial Public Class ExplorerHelper
                         fi.SubItems.Add(d.LastWriteTime.ToString(""))
                     Next fl
                 End If
-
-                f.listView1.EndUpdate()
             End If
             Return True
         Catch
@@ -314,6 +300,20 @@ Partial Public Class ExplorerHelper
             f.listView1.EndUpdate()
         End Try
     End Function
+
+    ''' <summary>
+    ''' Registers the icon of a file's type in an image list under its extension: the icon associated
+    ''' with the file, or a blank placeholder when there is none.
+    ''' </summary>
+    Friend Shared Sub SetImage(ByVal file As String, ByVal list As ImageList, ByVal large As Boolean)
+        Dim key As String = Path.GetExtension(file)
+        If list.Images.ContainsKey(key) Then Exit Sub
+        Try
+            list.Images.Add(key, Icon.ExtractAssociatedIcon(file))
+        Catch
+            list.Images.Add(key, New Bitmap(list.ImageSize.Width, list.ImageSize.Height))
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Field order and sizes follow the shell's SHFILEINFO; 260 equals MAX_PATH.

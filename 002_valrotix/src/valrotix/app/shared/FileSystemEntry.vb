@@ -39,4 +39,9 @@ Public Class FileSystemEntry
 #End Region
 
 End Class
+
+Public Enum FileSystemEntryType
+    Directory
+    File
+End Enum
 End Namespace

@@ -2,6 +2,18 @@ Namespace valrotix.app.[shared]
 Partial Class frmExploreBase
     Inherits valrotix.[shared].win.frmMax
 
+    Friend WithEvents _MainForm_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _MainForm_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _MainForm_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents imageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents lblFolders As System.Windows.Forms.Label
+    Friend WithEvents listView1 As System.Windows.Forms.ListView
+    Friend WithEvents columnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents columnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents columnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents columnHeader4 As System.Windows.Forms.ColumnHeader
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Dim Appearance28 As Infragistics.Win.Appearance
@@ -191,18 +203,18 @@ Partial Class frmExploreBase
         UltraExplorerBarItem9 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem()
         Appearance5 = New Infragistics.Win.Appearance()
         UltraExplorerBarGroup19 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup()
-        Me.ExplorerBarContainer1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarContainerControl()
-        Me.Tree1 = New Infragistics.Win.UltraWinTree.UltraTree()
+        Me.ultraExplorerBarContainerControl1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarContainerControl()
+        Me.ultraTree1 = New Infragistics.Win.UltraWinTree.UltraTree()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me._components)
-        Me.ExplorerBarContainer2 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarContainerControl()
+        Me.ultraExplorerBarContainerControl2 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarContainerControl()
         Me.Details1 = New Details()
-        Me.ToolbarsDockAreaTop = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
-        Me.ToolbarsManager1 = New Infragistics.Win.UltraWinToolbars.UltraToolbarsManager(Me._components)
-        Me.ToolbarsDockAreaBottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
-        Me.ToolbarsDockAreaLeft = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
-        Me.ToolbarsDockAreaRight = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me._MainForm_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me.ultraToolbarsManager1 = New Infragistics.Win.UltraWinToolbars.UltraToolbarsManager(Me._components)
+        Me._MainForm_Toolbars_Dock_Area_Bottom = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me._MainForm_Toolbars_Dock_Area_Left = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
+        Me._MainForm_Toolbars_Dock_Area_Right = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.ImageList2 = New System.Windows.Forms.ImageList(Me._components)
-        Me.MainFormFillPanel = New System.Windows.Forms.Panel()
+        Me.MainForm_Fill_Panel = New System.Windows.Forms.Panel()
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
@@ -210,44 +222,44 @@ Partial Class frmExploreBase
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
         Me.Splitter1 = New System.Windows.Forms.Splitter()
-        Me.LeftHandPane = New System.Windows.Forms.Panel()
-        Me.ExplorerBar1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar()
-        Me.FoldersPanel = New System.Windows.Forms.Panel()
-        Me.FoldersLabel = New System.Windows.Forms.Label()
+        Me.pnlLeftHandPane = New System.Windows.Forms.Panel()
+        Me.ultraExplorerBar1 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar()
+        Me.pnlFolders = New System.Windows.Forms.Panel()
+        Me.lblFolders = New System.Windows.Forms.Label()
         CType(Me.dsForm, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dsCombo, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ExplorerBarContainer1.SuspendLayout()
-        CType(Me.Tree1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ExplorerBarContainer2.SuspendLayout()
-        CType(Me.ToolbarsManager1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.MainFormFillPanel.SuspendLayout()
+        Me.ultraExplorerBarContainerControl1.SuspendLayout()
+        CType(Me.ultraTree1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ultraExplorerBarContainerControl2.SuspendLayout()
+        CType(Me.ultraToolbarsManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MainForm_Fill_Panel.SuspendLayout()
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainer1.Panel1.SuspendLayout()
         Me.SplitContainer1.SuspendLayout()
-        Me.LeftHandPane.SuspendLayout()
-        CType(Me.ExplorerBar1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ExplorerBar1.SuspendLayout()
-        Me.FoldersPanel.SuspendLayout()
+        Me.pnlLeftHandPane.SuspendLayout()
+        CType(Me.ultraExplorerBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ultraExplorerBar1.SuspendLayout()
+        Me.pnlFolders.SuspendLayout()
         Me.SuspendLayout()
         '
         'ExplorerBarContainer1
         '
-        Me.ExplorerBarContainer1.Controls.Add(Me.Tree1)
-        Me.ExplorerBarContainer1.Location = New System.Drawing.Point(12, 447)
-        Me.ExplorerBarContainer1.Name = StringDecryptor.Strings2.KVhKw3jxK(12776)
-        Me.ExplorerBarContainer1.Size = New System.Drawing.Size(167, 250)
-        Me.ExplorerBarContainer1.TabIndex = 0
+        Me.ultraExplorerBarContainerControl1.Controls.Add(Me.ultraTree1)
+        Me.ultraExplorerBarContainerControl1.Location = New System.Drawing.Point(12, 447)
+        Me.ultraExplorerBarContainerControl1.Name = StringDecryptor.Strings2.KVhKw3jxK(12776)
+        Me.ultraExplorerBarContainerControl1.Size = New System.Drawing.Size(167, 250)
+        Me.ultraExplorerBarContainerControl1.TabIndex = 0
         '
         'Tree1
         '
-        Me.Tree1.BorderStyle = Infragistics.Win.UIElementBorderStyle.None
-        Me.Tree1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Tree1.HideSelection = False
-        Me.Tree1.ImageList = Me.ImageList1
-        Me.Tree1.Location = New System.Drawing.Point(0, 0)
-        Me.Tree1.Name = StringDecryptor.Strings2.KVhKw3jxK(12846)
-        Me.Tree1.Size = New System.Drawing.Size(167, 250)
-        Me.Tree1.TabIndex = 0
+        Me.ultraTree1.BorderStyle = Infragistics.Win.UIElementBorderStyle.None
+        Me.ultraTree1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ultraTree1.HideSelection = False
+        Me.ultraTree1.ImageList = Me.ImageList1
+        Me.ultraTree1.Location = New System.Drawing.Point(0, 0)
+        Me.ultraTree1.Name = StringDecryptor.Strings2.KVhKw3jxK(12846)
+        Me.ultraTree1.Size = New System.Drawing.Size(167, 250)
+        Me.ultraTree1.TabIndex = 0
         '
         'ImageList1
         '
@@ -262,12 +274,12 @@ Partial Class frmExploreBase
         '
         'ExplorerBarContainer2
         '
-        Me.ExplorerBarContainer2.Controls.Add(Me.Details1)
-        Me.ExplorerBarContainer2.Location = New System.Drawing.Point(-10000, -10000)
-        Me.ExplorerBarContainer2.Name = StringDecryptor.Strings2.KVhKw3jxK(12918)
-        Me.ExplorerBarContainer2.Size = New System.Drawing.Size(167, 104)
-        Me.ExplorerBarContainer2.TabIndex = 1
-        Me.ExplorerBarContainer2.Visible = False
+        Me.ultraExplorerBarContainerControl2.Controls.Add(Me.Details1)
+        Me.ultraExplorerBarContainerControl2.Location = New System.Drawing.Point(-10000, -10000)
+        Me.ultraExplorerBarContainerControl2.Name = StringDecryptor.Strings2.KVhKw3jxK(12918)
+        Me.ultraExplorerBarContainerControl2.Size = New System.Drawing.Size(167, 104)
+        Me.ultraExplorerBarContainerControl2.TabIndex = 1
+        Me.ultraExplorerBarContainerControl2.Visible = False
         '
         'Details1
         '
@@ -280,24 +292,24 @@ Partial Class frmExploreBase
         '
         'ToolbarsDockAreaTop
         '
-        Me.ToolbarsDockAreaTop.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
-        Me.ToolbarsDockAreaTop.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
-        Me.ToolbarsDockAreaTop.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Top
-        Me.ToolbarsDockAreaTop.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolbarsDockAreaTop.Location = New System.Drawing.Point(0, 0)
-        Me.ToolbarsDockAreaTop.Name = StringDecryptor.Strings2.KVhKw3jxK(13024)
-        Me.ToolbarsDockAreaTop.Size = New System.Drawing.Size(793, 54)
-        Me.ToolbarsDockAreaTop.ToolbarsManager = Me.ToolbarsManager1
+        Me._MainForm_Toolbars_Dock_Area_Top.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._MainForm_Toolbars_Dock_Area_Top.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
+        Me._MainForm_Toolbars_Dock_Area_Top.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Top
+        Me._MainForm_Toolbars_Dock_Area_Top.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._MainForm_Toolbars_Dock_Area_Top.Location = New System.Drawing.Point(0, 0)
+        Me._MainForm_Toolbars_Dock_Area_Top.Name = StringDecryptor.Strings2.KVhKw3jxK(13024)
+        Me._MainForm_Toolbars_Dock_Area_Top.Size = New System.Drawing.Size(793, 54)
+        Me._MainForm_Toolbars_Dock_Area_Top.ToolbarsManager = Me.ultraToolbarsManager1
         '
         'ToolbarsManager1
         '
-        Me.ToolbarsManager1.DesignerFlags = 1
-        Me.ToolbarsManager1.DockWithinContainer = Me
-        Me.ToolbarsManager1.DockWithinContainerBaseType = GetType(System.Windows.Forms.Form)
-        Me.ToolbarsManager1.ImageSizeSmall = New System.Drawing.Size(20, 20)
-        Me.ToolbarsManager1.OptionSets.Add(OptionSet1)
-        Me.ToolbarsManager1.ShowFullMenusDelay = 500
-        Me.ToolbarsManager1.Style = Infragistics.Win.UltraWinToolbars.ToolbarStyle.Office2003
+        Me.ultraToolbarsManager1.DesignerFlags = 1
+        Me.ultraToolbarsManager1.DockWithinContainer = Me
+        Me.ultraToolbarsManager1.DockWithinContainerBaseType = GetType(System.Windows.Forms.Form)
+        Me.ultraToolbarsManager1.ImageSizeSmall = New System.Drawing.Size(20, 20)
+        Me.ultraToolbarsManager1.OptionSets.Add(OptionSet1)
+        Me.ultraToolbarsManager1.ShowFullMenusDelay = 500
+        Me.ultraToolbarsManager1.Style = Infragistics.Win.UltraWinToolbars.ToolbarStyle.Office2003
         UltraToolbar1.DockedColumn = 0
         UltraToolbar1.DockedRow = 0
         UltraToolbar1.IsMainMenuBar = True
@@ -319,7 +331,7 @@ Partial Class frmExploreBase
         PopupMenuTool27.InstanceProps.IsFirstInGroup = True
         UltraToolbar3.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool25, PopupMenuTool26, ButtonTool13, ButtonTool6, StateButtonTool4, PopupMenuTool27})
         UltraToolbar3.Text = StringDecryptor.Strings2.KVhKw3jxK(13182)
-        Me.ToolbarsManager1.Toolbars.AddRange(New Infragistics.Win.UltraWinToolbars.UltraToolbar() {UltraToolbar1, UltraToolbar2, UltraToolbar3})
+        Me.ultraToolbarsManager1.Toolbars.AddRange(New Infragistics.Win.UltraWinToolbars.UltraToolbar() {UltraToolbar1, UltraToolbar2, UltraToolbar3})
         PopupMenuTool13.SharedPropsInternal.Caption = StringDecryptor.Strings2.KVhKw3jxK(13212)
         PopupMenuTool13.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool7})
         PopupMenuTool14.SharedPropsInternal.Caption = StringDecryptor.Strings2.KVhKw3jxK(13226)
@@ -387,40 +399,40 @@ Partial Class frmExploreBase
         StateButtonTool5.SharedPropsInternal.AppearancesSmall.Appearance = Appearance11
         StateButtonTool5.SharedPropsInternal.Caption = StringDecryptor.Strings2.KVhKw3jxK(13918)
         StateButtonTool5.SharedPropsInternal.DisplayStyle = Infragistics.Win.UltraWinToolbars.ToolDisplayStyle.ImageAndText
-        Me.ToolbarsManager1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool13, PopupMenuTool14, PopupMenuTool15, PopupMenuTool6, PopupMenuTool7, PopupMenuTool16, LabelTool3, ComboBoxTool3, PopupMenuTool17, PopupMenuTool18, ButtonTool8, ButtonTool9, PopupMenuTool19, ButtonTool10, ListTool7, ListTool8, ListTool9, ButtonTool11, StateButtonTool5})
+        Me.ultraToolbarsManager1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {PopupMenuTool13, PopupMenuTool14, PopupMenuTool15, PopupMenuTool6, PopupMenuTool7, PopupMenuTool16, LabelTool3, ComboBoxTool3, PopupMenuTool17, PopupMenuTool18, ButtonTool8, ButtonTool9, PopupMenuTool19, ButtonTool10, ListTool7, ListTool8, ListTool9, ButtonTool11, StateButtonTool5})
         '
         'ToolbarsDockAreaBottom
         '
-        Me.ToolbarsDockAreaBottom.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
-        Me.ToolbarsDockAreaBottom.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
-        Me.ToolbarsDockAreaBottom.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Bottom
-        Me.ToolbarsDockAreaBottom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolbarsDockAreaBottom.Location = New System.Drawing.Point(0, 518)
-        Me.ToolbarsDockAreaBottom.Name = StringDecryptor.Strings2.KVhKw3jxK(13936)
-        Me.ToolbarsDockAreaBottom.Size = New System.Drawing.Size(793, 0)
-        Me.ToolbarsDockAreaBottom.ToolbarsManager = Me.ToolbarsManager1
+        Me._MainForm_Toolbars_Dock_Area_Bottom.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._MainForm_Toolbars_Dock_Area_Bottom.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
+        Me._MainForm_Toolbars_Dock_Area_Bottom.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Bottom
+        Me._MainForm_Toolbars_Dock_Area_Bottom.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._MainForm_Toolbars_Dock_Area_Bottom.Location = New System.Drawing.Point(0, 518)
+        Me._MainForm_Toolbars_Dock_Area_Bottom.Name = StringDecryptor.Strings2.KVhKw3jxK(13936)
+        Me._MainForm_Toolbars_Dock_Area_Bottom.Size = New System.Drawing.Size(793, 0)
+        Me._MainForm_Toolbars_Dock_Area_Bottom.ToolbarsManager = Me.ultraToolbarsManager1
         '
         'ToolbarsDockAreaLeft
         '
-        Me.ToolbarsDockAreaLeft.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
-        Me.ToolbarsDockAreaLeft.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
-        Me.ToolbarsDockAreaLeft.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Left
-        Me.ToolbarsDockAreaLeft.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolbarsDockAreaLeft.Location = New System.Drawing.Point(0, 54)
-        Me.ToolbarsDockAreaLeft.Name = StringDecryptor.Strings2.KVhKw3jxK(14010)
-        Me.ToolbarsDockAreaLeft.Size = New System.Drawing.Size(0, 464)
-        Me.ToolbarsDockAreaLeft.ToolbarsManager = Me.ToolbarsManager1
+        Me._MainForm_Toolbars_Dock_Area_Left.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._MainForm_Toolbars_Dock_Area_Left.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
+        Me._MainForm_Toolbars_Dock_Area_Left.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Left
+        Me._MainForm_Toolbars_Dock_Area_Left.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._MainForm_Toolbars_Dock_Area_Left.Location = New System.Drawing.Point(0, 54)
+        Me._MainForm_Toolbars_Dock_Area_Left.Name = StringDecryptor.Strings2.KVhKw3jxK(14010)
+        Me._MainForm_Toolbars_Dock_Area_Left.Size = New System.Drawing.Size(0, 464)
+        Me._MainForm_Toolbars_Dock_Area_Left.ToolbarsManager = Me.ultraToolbarsManager1
         '
         'ToolbarsDockAreaRight
         '
-        Me.ToolbarsDockAreaRight.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
-        Me.ToolbarsDockAreaRight.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
-        Me.ToolbarsDockAreaRight.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Right
-        Me.ToolbarsDockAreaRight.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ToolbarsDockAreaRight.Location = New System.Drawing.Point(793, 54)
-        Me.ToolbarsDockAreaRight.Name = StringDecryptor.Strings2.KVhKw3jxK(14080)
-        Me.ToolbarsDockAreaRight.Size = New System.Drawing.Size(0, 464)
-        Me.ToolbarsDockAreaRight.ToolbarsManager = Me.ToolbarsManager1
+        Me._MainForm_Toolbars_Dock_Area_Right.AccessibleRole = System.Windows.Forms.AccessibleRole.Grouping
+        Me._MainForm_Toolbars_Dock_Area_Right.BackColor = System.Drawing.Color.FromArgb(158, 190, 245)
+        Me._MainForm_Toolbars_Dock_Area_Right.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Right
+        Me._MainForm_Toolbars_Dock_Area_Right.ForeColor = System.Drawing.SystemColors.ControlText
+        Me._MainForm_Toolbars_Dock_Area_Right.Location = New System.Drawing.Point(793, 54)
+        Me._MainForm_Toolbars_Dock_Area_Right.Name = StringDecryptor.Strings2.KVhKw3jxK(14080)
+        Me._MainForm_Toolbars_Dock_Area_Right.Size = New System.Drawing.Size(0, 464)
+        Me._MainForm_Toolbars_Dock_Area_Right.ToolbarsManager = Me.ultraToolbarsManager1
         '
         'ImageList2
         '
@@ -431,15 +443,15 @@ Partial Class frmExploreBase
         '
         'MainFormFillPanel
         '
-        Me.MainFormFillPanel.Controls.Add(Me.SplitContainer1)
-        Me.MainFormFillPanel.Controls.Add(Me.Splitter1)
-        Me.MainFormFillPanel.Controls.Add(Me.LeftHandPane)
-        Me.MainFormFillPanel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MainFormFillPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MainFormFillPanel.Location = New System.Drawing.Point(0, 54)
-        Me.MainFormFillPanel.Name = StringDecryptor.Strings2.KVhKw3jxK(14200)
-        Me.MainFormFillPanel.Size = New System.Drawing.Size(793, 464)
-        Me.MainFormFillPanel.TabIndex = 5
+        Me.MainForm_Fill_Panel.Controls.Add(Me.SplitContainer1)
+        Me.MainForm_Fill_Panel.Controls.Add(Me.Splitter1)
+        Me.MainForm_Fill_Panel.Controls.Add(Me.pnlLeftHandPane)
+        Me.MainForm_Fill_Panel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MainForm_Fill_Panel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainForm_Fill_Panel.Location = New System.Drawing.Point(0, 54)
+        Me.MainForm_Fill_Panel.Name = StringDecryptor.Strings2.KVhKw3jxK(14200)
+        Me.MainForm_Fill_Panel.Size = New System.Drawing.Size(793, 464)
+        Me.MainForm_Fill_Panel.TabIndex = 5
         '
         'SplitContainer1
         '
@@ -502,19 +514,19 @@ Partial Class frmExploreBase
         '
         'LeftHandPane
         '
-        Me.LeftHandPane.Controls.Add(Me.ExplorerBar1)
-        Me.LeftHandPane.Controls.Add(Me.FoldersPanel)
-        Me.LeftHandPane.Dock = System.Windows.Forms.DockStyle.Left
-        Me.LeftHandPane.Location = New System.Drawing.Point(0, 0)
-        Me.LeftHandPane.Name = StringDecryptor.Strings2.KVhKw3jxK(14386)
-        Me.LeftHandPane.Size = New System.Drawing.Size(208, 464)
-        Me.LeftHandPane.TabIndex = 4
+        Me.pnlLeftHandPane.Controls.Add(Me.ultraExplorerBar1)
+        Me.pnlLeftHandPane.Controls.Add(Me.pnlFolders)
+        Me.pnlLeftHandPane.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlLeftHandPane.Location = New System.Drawing.Point(0, 0)
+        Me.pnlLeftHandPane.Name = StringDecryptor.Strings2.KVhKw3jxK(14386)
+        Me.pnlLeftHandPane.Size = New System.Drawing.Size(208, 464)
+        Me.pnlLeftHandPane.TabIndex = 4
         '
         'ExplorerBar1
         '
-        Me.ExplorerBar1.Controls.Add(Me.ExplorerBarContainer1)
-        Me.ExplorerBar1.Controls.Add(Me.ExplorerBarContainer2)
-        Me.ExplorerBar1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ultraExplorerBar1.Controls.Add(Me.ultraExplorerBarContainerControl1)
+        Me.ultraExplorerBar1.Controls.Add(Me.ultraExplorerBarContainerControl2)
+        Me.ultraExplorerBar1.Dock = System.Windows.Forms.DockStyle.Fill
         Appearance30.Image = resources.GetObject(StringDecryptor.Strings2.KVhKw3jxK(14420))
         UltraExplorerBarItem1.Settings.AppearancesSmall.Appearance = Appearance30
         UltraExplorerBarItem1.Text = StringDecryptor.Strings2.KVhKw3jxK(14458)
@@ -565,7 +577,7 @@ Partial Class frmExploreBase
         UltraExplorerBarGroup16.Key = StringDecryptor.Strings2.KVhKw3jxK(15614)
         UltraExplorerBarGroup16.Text = StringDecryptor.Strings2.KVhKw3jxK(15626)
         UltraExplorerBarGroup16.Visible = False
-        UltraExplorerBarGroup17.Container = Me.ExplorerBarContainer1
+        UltraExplorerBarGroup17.Container = Me.ultraExplorerBarContainerControl1
         UltraExplorerBarGroup17.Key = StringDecryptor.Strings2.KVhKw3jxK(15672)
         UltraExplorerBarGroup17.Settings.ContainerHeight = 250
         UltraExplorerBarGroup17.Settings.ItemAreaInnerMargins.Bottom = 0
@@ -590,7 +602,7 @@ Partial Class frmExploreBase
         UltraExplorerBarGroup18.Items.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem() {UltraExplorerBarItem7, UltraExplorerBarItem8, UltraExplorerBarItem9})
         UltraExplorerBarGroup18.Text = StringDecryptor.Strings2.KVhKw3jxK(15920)
         UltraExplorerBarGroup18.Visible = False
-        UltraExplorerBarGroup19.Container = Me.ExplorerBarContainer2
+        UltraExplorerBarGroup19.Container = Me.ultraExplorerBarContainerControl2
         UltraExplorerBarGroup19.Settings.ContainerHeight = 104
         UltraExplorerBarGroup19.Settings.ItemAreaInnerMargins.Bottom = 0
         UltraExplorerBarGroup19.Settings.ItemAreaInnerMargins.Left = 0
@@ -602,67 +614,67 @@ Partial Class frmExploreBase
         UltraExplorerBarGroup19.Settings.ItemAreaOuterMargins.Top = 0
         UltraExplorerBarGroup19.Settings.Style = Infragistics.Win.UltraWinExplorerBar.GroupStyle.ControlContainer
         UltraExplorerBarGroup19.Text = StringDecryptor.Strings2.KVhKw3jxK(15948)
-        Me.ExplorerBar1.Groups.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup() {UltraExplorerBarGroup15, UltraExplorerBarGroup16, UltraExplorerBarGroup17, UltraExplorerBarGroup18, UltraExplorerBarGroup19})
-        Me.ExplorerBar1.GroupSettings.ShowToolTips = Infragistics.Win.DefaultableBoolean.[True]
-        Me.ExplorerBar1.ItemSettings.Height = 18
-        Me.ExplorerBar1.ItemSettings.Indent = 0
-        Me.ExplorerBar1.ItemSettings.MaxLines = 2
-        Me.ExplorerBar1.Location = New System.Drawing.Point(0, 23)
-        Me.ExplorerBar1.Margins.Bottom = 12
-        Me.ExplorerBar1.Margins.Left = 12
-        Me.ExplorerBar1.Margins.Right = 12
-        Me.ExplorerBar1.Margins.Top = 12
-        Me.ExplorerBar1.Name = StringDecryptor.Strings2.KVhKw3jxK(15966)
-        Me.ExplorerBar1.Size = New System.Drawing.Size(208, 441)
-        Me.ExplorerBar1.TabIndex = 0
+        Me.ultraExplorerBar1.Groups.AddRange(New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup() {UltraExplorerBarGroup15, UltraExplorerBarGroup16, UltraExplorerBarGroup17, UltraExplorerBarGroup18, UltraExplorerBarGroup19})
+        Me.ultraExplorerBar1.GroupSettings.ShowToolTips = Infragistics.Win.DefaultableBoolean.[True]
+        Me.ultraExplorerBar1.ItemSettings.Height = 18
+        Me.ultraExplorerBar1.ItemSettings.Indent = 0
+        Me.ultraExplorerBar1.ItemSettings.MaxLines = 2
+        Me.ultraExplorerBar1.Location = New System.Drawing.Point(0, 23)
+        Me.ultraExplorerBar1.Margins.Bottom = 12
+        Me.ultraExplorerBar1.Margins.Left = 12
+        Me.ultraExplorerBar1.Margins.Right = 12
+        Me.ultraExplorerBar1.Margins.Top = 12
+        Me.ultraExplorerBar1.Name = StringDecryptor.Strings2.KVhKw3jxK(15966)
+        Me.ultraExplorerBar1.Size = New System.Drawing.Size(208, 441)
+        Me.ultraExplorerBar1.TabIndex = 0
         '
         'FoldersPanel
         '
-        Me.FoldersPanel.Controls.Add(Me.FoldersLabel)
-        Me.FoldersPanel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.FoldersPanel.Location = New System.Drawing.Point(0, 0)
-        Me.FoldersPanel.Name = StringDecryptor.Strings2.KVhKw3jxK(16004)
-        Me.FoldersPanel.Size = New System.Drawing.Size(208, 23)
-        Me.FoldersPanel.TabIndex = 1
-        Me.FoldersPanel.Visible = False
+        Me.pnlFolders.Controls.Add(Me.lblFolders)
+        Me.pnlFolders.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlFolders.Location = New System.Drawing.Point(0, 0)
+        Me.pnlFolders.Name = StringDecryptor.Strings2.KVhKw3jxK(16004)
+        Me.pnlFolders.Size = New System.Drawing.Size(208, 23)
+        Me.pnlFolders.TabIndex = 1
+        Me.pnlFolders.Visible = False
         '
         'FoldersLabel
         '
-        Me.FoldersLabel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.FoldersLabel.Location = New System.Drawing.Point(0, 0)
-        Me.FoldersLabel.Name = StringDecryptor.Strings2.KVhKw3jxK(16028)
-        Me.FoldersLabel.Size = New System.Drawing.Size(208, 23)
-        Me.FoldersLabel.TabIndex = 0
-        Me.FoldersLabel.Text = StringDecryptor.Strings2.KVhKw3jxK(16052)
-        Me.FoldersLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblFolders.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblFolders.Location = New System.Drawing.Point(0, 0)
+        Me.lblFolders.Name = StringDecryptor.Strings2.KVhKw3jxK(16028)
+        Me.lblFolders.Size = New System.Drawing.Size(208, 23)
+        Me.lblFolders.TabIndex = 0
+        Me.lblFolders.Text = StringDecryptor.Strings2.KVhKw3jxK(16052)
+        Me.lblFolders.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'frmExploreBase
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 14)
         Me.Caption = StringDecryptor.Strings2.KVhKw3jxK(16072)
         Me.ClientSize = New System.Drawing.Size(793, 518)
-        Me.Controls.Add(Me.MainFormFillPanel)
-        Me.Controls.Add(Me.ToolbarsDockAreaLeft)
-        Me.Controls.Add(Me.ToolbarsDockAreaRight)
-        Me.Controls.Add(Me.ToolbarsDockAreaBottom)
-        Me.Controls.Add(Me.ToolbarsDockAreaTop)
+        Me.Controls.Add(Me.MainForm_Fill_Panel)
+        Me.Controls.Add(Me._MainForm_Toolbars_Dock_Area_Left)
+        Me.Controls.Add(Me._MainForm_Toolbars_Dock_Area_Right)
+        Me.Controls.Add(Me._MainForm_Toolbars_Dock_Area_Bottom)
+        Me.Controls.Add(Me._MainForm_Toolbars_Dock_Area_Top)
         Me.Font = New System.Drawing.Font(StringDecryptor.Strings2.KVhKw3jxK(16092), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = StringDecryptor.Strings2.KVhKw3jxK(16108)
         Me.Text = StringDecryptor.Strings2.KVhKw3jxK(16140)
         CType(Me.dsForm, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dsCombo, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ExplorerBarContainer1.ResumeLayout(False)
-        CType(Me.Tree1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ExplorerBarContainer2.ResumeLayout(False)
-        CType(Me.ToolbarsManager1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.MainFormFillPanel.ResumeLayout(False)
+        Me.ultraExplorerBarContainerControl1.ResumeLayout(False)
+        CType(Me.ultraTree1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ultraExplorerBarContainerControl2.ResumeLayout(False)
+        CType(Me.ultraToolbarsManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.MainForm_Fill_Panel.ResumeLayout(False)
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.ResumeLayout(False)
-        Me.LeftHandPane.ResumeLayout(False)
-        CType(Me.ExplorerBar1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ExplorerBar1.ResumeLayout(False)
-        Me.FoldersPanel.ResumeLayout(False)
+        Me.pnlLeftHandPane.ResumeLayout(False)
+        CType(Me.ultraExplorerBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ultraExplorerBar1.ResumeLayout(False)
+        Me.pnlFolders.ResumeLayout(False)
         Me.ResumeLayout(False)
     End Sub
 

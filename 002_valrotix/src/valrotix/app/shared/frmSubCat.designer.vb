@@ -2,6 +2,11 @@ Namespace valrotix.app.[shared]
 Partial Class frmSubCat
     Inherits valrotix.[shared].win.frmMax
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -684,5 +689,53 @@ Partial Class frmSubCat
 
     End Sub
 
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents chkIsMacMaint As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cmbClassABC As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents txtCostSummParamIndex As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents cmbClassSDE As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtInitialCode As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmbInvCatID As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtOldSubCatName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnAddSize As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnCancel As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents chkIsStock As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cmbCostingType As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents chkIsWOSpecific As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cmbRMCONMNTCAP As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents chkKeepTrack As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraCheckEditor1 As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents UltraComboEditor1 As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmbItemFK As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents btnDeleteSize As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnOK As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnSave As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents txtShortName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtSubCatName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents LabelFK As System.Windows.Forms.Label
+    Friend WithEvents cmbItemUnitID As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraTabControl1 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage6 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents lblRemark As System.Windows.Forms.Label
+    Friend WithEvents UltraTextEditor1 As Infragistics.Win.UltraWinEditors.UltraTextEditor
 End Class
 End Namespace

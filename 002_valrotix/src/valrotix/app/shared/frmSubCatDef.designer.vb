@@ -39,5 +39,57 @@ Partial Class frmSubCatDef
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents UltraTabControl5 As Infragistics.Win.UltraWinTabControl.UltraTabControl
     Friend WithEvents UltraTabSharedControlsPage5 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid2 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid3 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid4 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid5 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl8 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid6 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl9 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraGrid7 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents UltraTabPageControl10 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents txtGrp7FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp6FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp5FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtGrp4FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp3FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp2FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp1FixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraTabPageControl25 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents UltraTabControl2 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage2 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents btnPaste As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnCopy As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnDel As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton3 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelDesParam As System.Windows.Forms.Panel
+    Friend WithEvents chkAutoChkItemCode As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents txtGrp7MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp6MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp5MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents txtGrp4MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp3MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp2MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtGrp1MultFactor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents cmbGrp7DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbGrp6DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbGrp5DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbGrp4DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbGrp3DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbGrp2DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbGrp1DesParamId As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents Label30 As System.Windows.Forms.Label
 End Class
 End Namespace

@@ -2,6 +2,11 @@ Namespace valrotix.app.[shared]
     Partial Public Class frmSubCatDef
         Inherits Global.valrotix.[shared].win.frmMax
 
+        Public Sub New()
+            MyBase.New()
+            InitializeComponent()
+        End Sub
+
         <System.Diagnostics.DebuggerStepThrough()> _
         Private Sub InitializeComponent()
             Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
@@ -101,37 +106,37 @@ Namespace valrotix.app.[shared]
             Me.UltraButton1 = New Infragistics.Win.Misc.UltraButton()
             Me.lblDigits = New System.Windows.Forms.Label()
             Me.Label16 = New System.Windows.Forms.Label()
-            Me.txtGrp7Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-            Me.txtGrp6Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-            Me.txtGrp5Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-            Me.txtGrp7CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp7Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp6Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp5Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp7CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label13 = New System.Windows.Forms.Label()
-            Me.txtGrp6CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp6CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label14 = New System.Windows.Forms.Label()
-            Me.txtGrp5CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp5CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label15 = New System.Windows.Forms.Label()
             Me.Label12 = New System.Windows.Forms.Label()
-            Me.txtGrp4Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-            Me.txtGrp3Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-            Me.txtGrp2Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-            Me.txtGrp1Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp4Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp3Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp2Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp1Name = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label11 = New System.Windows.Forms.Label()
-            Me.txtGrp4CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp4CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label6 = New System.Windows.Forms.Label()
-            Me.txtGrp3CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp3CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label7 = New System.Windows.Forms.Label()
-            Me.txtGrp2CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp2CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label8 = New System.Windows.Forms.Label()
-            Me.txtGrp1CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Grp1CharNum = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label9 = New System.Windows.Forms.Label()
-            Me.txtNumGroups = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_numGroups = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label10 = New System.Windows.Forms.Label()
             Me.Panel3 = New System.Windows.Forms.Panel()
-            Me.txtExample = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Example = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.Label18 = New System.Windows.Forms.Label()
             Me.UltraTabPageControl28 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
             Me.UltraLabel4 = New Infragistics.Win.Misc.UltraLabel()
-            Me.txtRemark = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+            Me.txt_Remark = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
             Me.PictureBox1 = New System.Windows.Forms.PictureBox()
             Me.UltraTabControl5 = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
             Me.UltraTabSharedControlsPage5 = New Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage()
@@ -181,25 +186,25 @@ Namespace valrotix.app.[shared]
             CType(Me.cmbGrp3DesParamId, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.cmbGrp2DesParamId, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.cmbGrp1DesParamId, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp7Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp6Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp5Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp7CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp6CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp5CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp4Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp3Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp2Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp1Name, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp4CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp3CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp2CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtGrp1CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.txtNumGroups, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp7Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp6Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp5Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp7CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp6CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp5CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp4Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp3Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp2Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp1Name, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp4CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp3CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp2CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Grp1CharNum, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_numGroups, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.Panel3.SuspendLayout()
-            CType(Me.txtExample, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Example, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.UltraTabPageControl28.SuspendLayout()
-            CType(Me.txtRemark, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.txt_Remark, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.UltraTabControl5, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.UltraTabControl5.SuspendLayout()
@@ -528,30 +533,30 @@ Namespace valrotix.app.[shared]
             Me.Panel1.Controls.Add(Me.UltraButton1)
             Me.Panel1.Controls.Add(Me.lblDigits)
             Me.Panel1.Controls.Add(Me.Label16)
-            Me.Panel1.Controls.Add(Me.txtGrp7Name)
-            Me.Panel1.Controls.Add(Me.txtGrp6Name)
-            Me.Panel1.Controls.Add(Me.txtGrp5Name)
-            Me.Panel1.Controls.Add(Me.txtGrp7CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp7Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp6Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp5Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp7CharNum)
             Me.Panel1.Controls.Add(Me.Label13)
-            Me.Panel1.Controls.Add(Me.txtGrp6CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp6CharNum)
             Me.Panel1.Controls.Add(Me.Label14)
-            Me.Panel1.Controls.Add(Me.txtGrp5CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp5CharNum)
             Me.Panel1.Controls.Add(Me.Label15)
             Me.Panel1.Controls.Add(Me.Label12)
-            Me.Panel1.Controls.Add(Me.txtGrp4Name)
-            Me.Panel1.Controls.Add(Me.txtGrp3Name)
-            Me.Panel1.Controls.Add(Me.txtGrp2Name)
-            Me.Panel1.Controls.Add(Me.txtGrp1Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp4Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp3Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp2Name)
+            Me.Panel1.Controls.Add(Me.txt_Grp1Name)
             Me.Panel1.Controls.Add(Me.Label11)
-            Me.Panel1.Controls.Add(Me.txtGrp4CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp4CharNum)
             Me.Panel1.Controls.Add(Me.Label6)
-            Me.Panel1.Controls.Add(Me.txtGrp3CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp3CharNum)
             Me.Panel1.Controls.Add(Me.Label7)
-            Me.Panel1.Controls.Add(Me.txtGrp2CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp2CharNum)
             Me.Panel1.Controls.Add(Me.Label8)
-            Me.Panel1.Controls.Add(Me.txtGrp1CharNum)
+            Me.Panel1.Controls.Add(Me.txt_Grp1CharNum)
             Me.Panel1.Controls.Add(Me.Label9)
-            Me.Panel1.Controls.Add(Me.txtNumGroups)
+            Me.Panel1.Controls.Add(Me.txt_numGroups)
             Me.Panel1.Controls.Add(Me.Label10)
             Me.Panel1.Dock = System.Windows.Forms.DockStyle.Left
             Me.Panel1.Location = New System.Drawing.Point(0, 0)
@@ -806,46 +811,46 @@ Namespace valrotix.app.[shared]
             '
             'txtGrp7Name
             '
-            Me.txtGrp7Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp7Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance15.TextHAlignAsString = ""
-            Me.txtGrp7Name.Appearance = Appearance15
-            Me.txtGrp7Name.Location = New System.Drawing.Point(75, 283)
-            Me.txtGrp7Name.Name = ""
-            Me.txtGrp7Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp7Name.TabIndex = 89
-            Me.txtGrp7Name.Text = ""
+            Me.txt_Grp7Name.Appearance = Appearance15
+            Me.txt_Grp7Name.Location = New System.Drawing.Point(75, 283)
+            Me.txt_Grp7Name.Name = ""
+            Me.txt_Grp7Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp7Name.TabIndex = 89
+            Me.txt_Grp7Name.Text = ""
             '
             'txtGrp6Name
             '
-            Me.txtGrp6Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp6Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance16.TextHAlignAsString = ""
-            Me.txtGrp6Name.Appearance = Appearance16
-            Me.txtGrp6Name.Location = New System.Drawing.Point(75, 251)
-            Me.txtGrp6Name.Name = ""
-            Me.txtGrp6Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp6Name.TabIndex = 88
-            Me.txtGrp6Name.Text = ""
+            Me.txt_Grp6Name.Appearance = Appearance16
+            Me.txt_Grp6Name.Location = New System.Drawing.Point(75, 251)
+            Me.txt_Grp6Name.Name = ""
+            Me.txt_Grp6Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp6Name.TabIndex = 88
+            Me.txt_Grp6Name.Text = ""
             '
             'txtGrp5Name
             '
-            Me.txtGrp5Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp5Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance17.TextHAlignAsString = ""
-            Me.txtGrp5Name.Appearance = Appearance17
-            Me.txtGrp5Name.Location = New System.Drawing.Point(75, 219)
-            Me.txtGrp5Name.Name = ""
-            Me.txtGrp5Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp5Name.TabIndex = 87
-            Me.txtGrp5Name.Text = ""
+            Me.txt_Grp5Name.Appearance = Appearance17
+            Me.txt_Grp5Name.Location = New System.Drawing.Point(75, 219)
+            Me.txt_Grp5Name.Name = ""
+            Me.txt_Grp5Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp5Name.TabIndex = 87
+            Me.txt_Grp5Name.Text = ""
             '
             'txtGrp7CharNum
             '
             Appearance18.TextHAlignAsString = ""
-            Me.txtGrp7CharNum.Appearance = Appearance18
-            Me.txtGrp7CharNum.Location = New System.Drawing.Point(27, 283)
-            Me.txtGrp7CharNum.Name = ""
-            Me.txtGrp7CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp7CharNum.TabIndex = 86
-            Me.txtGrp7CharNum.Text = ""
+            Me.txt_Grp7CharNum.Appearance = Appearance18
+            Me.txt_Grp7CharNum.Location = New System.Drawing.Point(27, 283)
+            Me.txt_Grp7CharNum.Name = ""
+            Me.txt_Grp7CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp7CharNum.TabIndex = 86
+            Me.txt_Grp7CharNum.Text = ""
             '
             'Label13
             '
@@ -860,12 +865,12 @@ Namespace valrotix.app.[shared]
             'txtGrp6CharNum
             '
             Appearance19.TextHAlignAsString = ""
-            Me.txtGrp6CharNum.Appearance = Appearance19
-            Me.txtGrp6CharNum.Location = New System.Drawing.Point(27, 251)
-            Me.txtGrp6CharNum.Name = ""
-            Me.txtGrp6CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp6CharNum.TabIndex = 84
-            Me.txtGrp6CharNum.Text = ""
+            Me.txt_Grp6CharNum.Appearance = Appearance19
+            Me.txt_Grp6CharNum.Location = New System.Drawing.Point(27, 251)
+            Me.txt_Grp6CharNum.Name = ""
+            Me.txt_Grp6CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp6CharNum.TabIndex = 84
+            Me.txt_Grp6CharNum.Text = ""
             '
             'Label14
             '
@@ -880,12 +885,12 @@ Namespace valrotix.app.[shared]
             'txtGrp5CharNum
             '
             Appearance20.TextHAlignAsString = ""
-            Me.txtGrp5CharNum.Appearance = Appearance20
-            Me.txtGrp5CharNum.Location = New System.Drawing.Point(27, 219)
-            Me.txtGrp5CharNum.Name = ""
-            Me.txtGrp5CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp5CharNum.TabIndex = 82
-            Me.txtGrp5CharNum.Text = ""
+            Me.txt_Grp5CharNum.Appearance = Appearance20
+            Me.txt_Grp5CharNum.Location = New System.Drawing.Point(27, 219)
+            Me.txt_Grp5CharNum.Name = ""
+            Me.txt_Grp5CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp5CharNum.TabIndex = 82
+            Me.txt_Grp5CharNum.Text = ""
             '
             'Label15
             '
@@ -909,47 +914,47 @@ Namespace valrotix.app.[shared]
             '
             'txtGrp4Name
             '
-            Me.txtGrp4Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp4Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance21.TextHAlignAsString = ""
-            Me.txtGrp4Name.Appearance = Appearance21
-            Me.txtGrp4Name.Location = New System.Drawing.Point(75, 187)
-            Me.txtGrp4Name.Name = ""
-            Me.txtGrp4Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp4Name.TabIndex = 79
-            Me.txtGrp4Name.Text = ""
+            Me.txt_Grp4Name.Appearance = Appearance21
+            Me.txt_Grp4Name.Location = New System.Drawing.Point(75, 187)
+            Me.txt_Grp4Name.Name = ""
+            Me.txt_Grp4Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp4Name.TabIndex = 79
+            Me.txt_Grp4Name.Text = ""
             '
             'txtGrp3Name
             '
-            Me.txtGrp3Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp3Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance22.TextHAlignAsString = ""
-            Me.txtGrp3Name.Appearance = Appearance22
-            Me.txtGrp3Name.Location = New System.Drawing.Point(75, 155)
-            Me.txtGrp3Name.Name = ""
-            Me.txtGrp3Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp3Name.TabIndex = 78
-            Me.txtGrp3Name.Text = ""
+            Me.txt_Grp3Name.Appearance = Appearance22
+            Me.txt_Grp3Name.Location = New System.Drawing.Point(75, 155)
+            Me.txt_Grp3Name.Name = ""
+            Me.txt_Grp3Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp3Name.TabIndex = 78
+            Me.txt_Grp3Name.Text = ""
             '
             'txtGrp2Name
             '
-            Me.txtGrp2Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp2Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance23.TextHAlignAsString = ""
-            Me.txtGrp2Name.Appearance = Appearance23
-            Me.txtGrp2Name.Location = New System.Drawing.Point(75, 123)
-            Me.txtGrp2Name.Name = ""
-            Me.txtGrp2Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp2Name.TabIndex = 77
-            Me.txtGrp2Name.Text = ""
+            Me.txt_Grp2Name.Appearance = Appearance23
+            Me.txt_Grp2Name.Location = New System.Drawing.Point(75, 123)
+            Me.txt_Grp2Name.Name = ""
+            Me.txt_Grp2Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp2Name.TabIndex = 77
+            Me.txt_Grp2Name.Text = ""
             '
             'txtGrp1Name
             '
-            Me.txtGrp1Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Grp1Name.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance24.TextHAlignAsString = ""
-            Me.txtGrp1Name.Appearance = Appearance24
-            Me.txtGrp1Name.Location = New System.Drawing.Point(75, 91)
-            Me.txtGrp1Name.Name = ""
-            Me.txtGrp1Name.Size = New System.Drawing.Size(224, 21)
-            Me.txtGrp1Name.TabIndex = 76
-            Me.txtGrp1Name.Text = ""
+            Me.txt_Grp1Name.Appearance = Appearance24
+            Me.txt_Grp1Name.Location = New System.Drawing.Point(75, 91)
+            Me.txt_Grp1Name.Name = ""
+            Me.txt_Grp1Name.Size = New System.Drawing.Size(224, 21)
+            Me.txt_Grp1Name.TabIndex = 76
+            Me.txt_Grp1Name.Text = ""
             '
             'Label11
             '
@@ -964,12 +969,12 @@ Namespace valrotix.app.[shared]
             'txtGrp4CharNum
             '
             Appearance25.TextHAlignAsString = ""
-            Me.txtGrp4CharNum.Appearance = Appearance25
-            Me.txtGrp4CharNum.Location = New System.Drawing.Point(27, 187)
-            Me.txtGrp4CharNum.Name = ""
-            Me.txtGrp4CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp4CharNum.TabIndex = 74
-            Me.txtGrp4CharNum.Text = ""
+            Me.txt_Grp4CharNum.Appearance = Appearance25
+            Me.txt_Grp4CharNum.Location = New System.Drawing.Point(27, 187)
+            Me.txt_Grp4CharNum.Name = ""
+            Me.txt_Grp4CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp4CharNum.TabIndex = 74
+            Me.txt_Grp4CharNum.Text = ""
             '
             'Label6
             '
@@ -984,12 +989,12 @@ Namespace valrotix.app.[shared]
             'txtGrp3CharNum
             '
             Appearance26.TextHAlignAsString = ""
-            Me.txtGrp3CharNum.Appearance = Appearance26
-            Me.txtGrp3CharNum.Location = New System.Drawing.Point(27, 155)
-            Me.txtGrp3CharNum.Name = ""
-            Me.txtGrp3CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp3CharNum.TabIndex = 72
-            Me.txtGrp3CharNum.Text = ""
+            Me.txt_Grp3CharNum.Appearance = Appearance26
+            Me.txt_Grp3CharNum.Location = New System.Drawing.Point(27, 155)
+            Me.txt_Grp3CharNum.Name = ""
+            Me.txt_Grp3CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp3CharNum.TabIndex = 72
+            Me.txt_Grp3CharNum.Text = ""
             '
             'Label7
             '
@@ -1004,12 +1009,12 @@ Namespace valrotix.app.[shared]
             'txtGrp2CharNum
             '
             Appearance27.TextHAlignAsString = ""
-            Me.txtGrp2CharNum.Appearance = Appearance27
-            Me.txtGrp2CharNum.Location = New System.Drawing.Point(27, 123)
-            Me.txtGrp2CharNum.Name = ""
-            Me.txtGrp2CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp2CharNum.TabIndex = 70
-            Me.txtGrp2CharNum.Text = ""
+            Me.txt_Grp2CharNum.Appearance = Appearance27
+            Me.txt_Grp2CharNum.Location = New System.Drawing.Point(27, 123)
+            Me.txt_Grp2CharNum.Name = ""
+            Me.txt_Grp2CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp2CharNum.TabIndex = 70
+            Me.txt_Grp2CharNum.Text = ""
             '
             'Label8
             '
@@ -1024,12 +1029,12 @@ Namespace valrotix.app.[shared]
             'txtGrp1CharNum
             '
             Appearance28.TextHAlignAsString = ""
-            Me.txtGrp1CharNum.Appearance = Appearance28
-            Me.txtGrp1CharNum.Location = New System.Drawing.Point(27, 91)
-            Me.txtGrp1CharNum.Name = ""
-            Me.txtGrp1CharNum.Size = New System.Drawing.Size(40, 21)
-            Me.txtGrp1CharNum.TabIndex = 68
-            Me.txtGrp1CharNum.Text = ""
+            Me.txt_Grp1CharNum.Appearance = Appearance28
+            Me.txt_Grp1CharNum.Location = New System.Drawing.Point(27, 91)
+            Me.txt_Grp1CharNum.Name = ""
+            Me.txt_Grp1CharNum.Size = New System.Drawing.Size(40, 21)
+            Me.txt_Grp1CharNum.TabIndex = 68
+            Me.txt_Grp1CharNum.Text = ""
             '
             'Label9
             '
@@ -1043,11 +1048,11 @@ Namespace valrotix.app.[shared]
             '
             'txtNumGroups
             '
-            Me.txtNumGroups.Location = New System.Drawing.Point(139, 14)
-            Me.txtNumGroups.Name = ""
-            Me.txtNumGroups.Size = New System.Drawing.Size(128, 21)
-            Me.txtNumGroups.TabIndex = 66
-            Me.txtNumGroups.Text = ""
+            Me.txt_numGroups.Location = New System.Drawing.Point(139, 14)
+            Me.txt_numGroups.Name = ""
+            Me.txt_numGroups.Size = New System.Drawing.Size(128, 21)
+            Me.txt_numGroups.TabIndex = 66
+            Me.txt_numGroups.Text = ""
             '
             'Label10
             '
@@ -1061,7 +1066,7 @@ Namespace valrotix.app.[shared]
             '
             'Panel3
             '
-            Me.Panel3.Controls.Add(Me.txtExample)
+            Me.Panel3.Controls.Add(Me.txt_Example)
             Me.Panel3.Controls.Add(Me.Label18)
             Me.Panel3.Dock = System.Windows.Forms.DockStyle.Bottom
             Me.Panel3.Location = New System.Drawing.Point(0, 406)
@@ -1071,12 +1076,12 @@ Namespace valrotix.app.[shared]
             '
             'txtExample
             '
-            Me.txtExample.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-            Me.txtExample.Location = New System.Drawing.Point(104, 6)
-            Me.txtExample.Name = ""
-            Me.txtExample.Size = New System.Drawing.Size(777, 21)
-            Me.txtExample.TabIndex = 68
-            Me.txtExample.Text = ""
+            Me.txt_Example.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Example.Location = New System.Drawing.Point(104, 6)
+            Me.txt_Example.Name = ""
+            Me.txt_Example.Size = New System.Drawing.Size(777, 21)
+            Me.txt_Example.TabIndex = 68
+            Me.txt_Example.Text = ""
             '
             'Label18
             '
@@ -1091,7 +1096,7 @@ Namespace valrotix.app.[shared]
             'UltraTabPageControl28
             '
             Me.UltraTabPageControl28.Controls.Add(Me.UltraLabel4)
-            Me.UltraTabPageControl28.Controls.Add(Me.txtRemark)
+            Me.UltraTabPageControl28.Controls.Add(Me.txt_Remark)
             Me.UltraTabPageControl28.Controls.Add(Me.PictureBox1)
             Me.UltraTabPageControl28.Location = New System.Drawing.Point(-10000, -10000)
             Me.UltraTabPageControl28.Name = ""
@@ -1109,18 +1114,18 @@ Namespace valrotix.app.[shared]
             '
             'txtRemark
             '
-            Me.txtRemark.AcceptsReturn = True
-            Me.txtRemark.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Me.txt_Remark.AcceptsReturn = True
+            Me.txt_Remark.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Appearance30.BackColor = System.Drawing.Color.White
             Appearance30.TextHAlignAsString = ""
-            Me.txtRemark.Appearance = Appearance30
-            Me.txtRemark.BackColor = System.Drawing.Color.White
-            Me.txtRemark.Location = New System.Drawing.Point(16, 280)
-            Me.txtRemark.Multiline = True
-            Me.txtRemark.Name = ""
-            Me.txtRemark.Size = New System.Drawing.Size(722, 144)
-            Me.txtRemark.TabIndex = 16
-            Me.txtRemark.Text = ""
+            Me.txt_Remark.Appearance = Appearance30
+            Me.txt_Remark.BackColor = System.Drawing.Color.White
+            Me.txt_Remark.Location = New System.Drawing.Point(16, 280)
+            Me.txt_Remark.Multiline = True
+            Me.txt_Remark.Name = ""
+            Me.txt_Remark.Size = New System.Drawing.Size(722, 144)
+            Me.txt_Remark.TabIndex = 16
+            Me.txt_Remark.Text = ""
             '
             'PictureBox1
             '
@@ -1221,27 +1226,27 @@ Namespace valrotix.app.[shared]
             CType(Me.cmbGrp3DesParamId, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.cmbGrp2DesParamId, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.cmbGrp1DesParamId, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp7Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp6Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp5Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp7CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp6CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp5CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp4Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp3Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp2Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp1Name, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp4CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp3CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp2CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtGrp1CharNum, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.txtNumGroups, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp7Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp6Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp5Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp7CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp6CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp5CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp4Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp3Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp2Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp1Name, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp4CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp3CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp2CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Grp1CharNum, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_numGroups, System.ComponentModel.ISupportInitialize).EndInit()
             Me.Panel3.ResumeLayout(False)
             Me.Panel3.PerformLayout()
-            CType(Me.txtExample, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Example, System.ComponentModel.ISupportInitialize).EndInit()
             Me.UltraTabPageControl28.ResumeLayout(False)
             Me.UltraTabPageControl28.PerformLayout()
-            CType(Me.txtRemark, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.txt_Remark, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.UltraTabControl5, System.ComponentModel.ISupportInitialize).EndInit()
             Me.UltraTabControl5.ResumeLayout(False)

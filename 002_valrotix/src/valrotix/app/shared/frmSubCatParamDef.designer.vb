@@ -68,5 +68,10 @@ Partial Class frmSubCatParamDef
     Friend WithEvents txt_vyFixedValue As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_vxfixedvalue As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents cmb_vyDesTableColID As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_vxDesTableColID As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_vyDesParamID As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_vxDesParamID As Infragistics.Win.UltraWinGrid.UltraCombo
 End Class
 End Namespace

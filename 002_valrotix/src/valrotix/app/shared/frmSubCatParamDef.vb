@@ -6,6 +6,11 @@ Namespace valrotix.app.[shared]
 Partial Public Class frmSubCatParamDef
     Inherits Global.valrotix.[shared].win.frmMax
 
+    Public Sub New()
+        MyBase.New()
+        InitializeControls()
+    End Sub
+
     ''' <summary>
     ''' Builds the whole control tree for this form in one pass. The debugger steps over this method
     ''' rather than into it. Every control is created first, then wired into its parent, then sized,
@@ -987,6 +992,529 @@ Partial Public Class frmSubCatParamDef
         ' The form's layout hold is released last and without an immediate pass, so the first full
         ' layout runs with every child already placed and initialised.
         ResumeControlLayout(Me, False)
+    End Sub
+
+    ' Each control of the form is created into its field and read back from it by these helpers.
+    Private Shared Sub SetTabPageControlA(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl17 = c
+    End Sub
+    Private Shared Sub SetXmlListA(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+        f.CtlXMLVList1 = c
+    End Sub
+    Private Shared Sub SetTabPageControlB(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl18 = c
+    End Sub
+    Private Shared Sub SetXmlListB(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+        f.CtlXMLVList2 = c
+    End Sub
+    Private Shared Sub SetTabPageControlC(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl19 = c
+    End Sub
+    Private Shared Sub SetXmlListC(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+        f.CtlXMLVList3 = c
+    End Sub
+    Private Shared Sub SetTabPageControlD(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl20 = c
+    End Sub
+    Private Shared Sub SetXmlListD(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+        f.CtlXMLVList4 = c
+    End Sub
+    Private Shared Sub SetTabPageControlE(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl21 = c
+    End Sub
+    Private Shared Sub SetXmlListE(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+        f.CtlXMLVList5 = c
+    End Sub
+    Private Shared Sub SetTabPageControlF(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl25 = c
+    End Sub
+    Private Shared Sub SetTabControlA(ByVal f As frmSubCatParamDef, ByVal c As UltraTabControl)
+        f.UltraTabControl3 = c
+    End Sub
+    Private Shared Sub SetSharedControlsPageA(ByVal f As frmSubCatParamDef, ByVal c As UltraTabSharedControlsPage)
+        f.UltraTabSharedControlsPage3 = c
+    End Sub
+    Private Shared Sub SetPanelA(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
+        f.PanelPrm = c
+    End Sub
+    Private Shared Sub SetPanelB(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
+        f.PanelDesParam1 = c
+    End Sub
+    Private Shared Sub SetComboA(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_pDesTableColID = c
+    End Sub
+    Private Shared Sub SetComboB(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_zDesTableColID = c
+    End Sub
+    Private Shared Sub SetLabelA(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label46 = c
+    End Sub
+    Private Shared Sub SetComboC(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_yDesTableColID = c
+    End Sub
+    Private Shared Sub SetComboD(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_xDesTableColID = c
+    End Sub
+    Private Shared Sub SetLabelB(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label28 = c
+    End Sub
+    Private Shared Sub SetLabelC(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label27 = c
+    End Sub
+    Private Shared Sub SetEditorA(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_sFixedValue = c
+    End Sub
+    Private Shared Sub SetComboE(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_sDesParamID = c
+    End Sub
+    Private Shared Sub SetEditorB(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_pFixedValue = c
+    End Sub
+    Private Shared Sub SetEditorC(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_zFixedValue = c
+    End Sub
+    Private Shared Sub SetEditorD(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_yFixedValue = c
+    End Sub
+    Private Shared Sub SetEditorE(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_xFixedValue = c
+    End Sub
+    Private Shared Sub SetComboF(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_pDesParamID = c
+    End Sub
+    Private Shared Sub SetComboG(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_zDesParamID = c
+    End Sub
+    Private Shared Sub SetComboH(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_yDesParamID = c
+    End Sub
+    Private Shared Sub SetComboI(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_xDesParamID = c
+    End Sub
+    Private Shared Sub SetLabelD(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label17 = c
+    End Sub
+    Private Shared Sub SetEditorF(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_sName = c
+    End Sub
+    Private Shared Sub SetLabelE(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.lblS = c
+    End Sub
+    Private Shared Sub SetEditorG(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_pname = c
+    End Sub
+    Private Shared Sub SetLabelF(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label5 = c
+    End Sub
+    Private Shared Sub SetEditorH(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_zName = c
+    End Sub
+    Private Shared Sub SetZLabel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.lblZ = c
+    End Sub
+    Private Shared Sub SetYNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_yName = c
+    End Sub
+    Private Shared Sub SetYLabel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.lblY = c
+    End Sub
+    Private Shared Sub SetXNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_xName = c
+    End Sub
+    Private Shared Sub SetXLabel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.lblX = c
+    End Sub
+    Private Shared Sub SetTabPageControl1(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl1 = c
+    End Sub
+    Private Shared Sub SetDesParam2Panel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
+        f.PanelDesParam2 = c
+    End Sub
+    Private Shared Sub SetLabel48(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label48 = c
+    End Sub
+    Private Shared Sub SetVyFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_vyFixedValue = c
+    End Sub
+    Private Shared Sub SetVxFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_vxfixedvalue = c
+    End Sub
+    Private Shared Sub SetLabel41(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label41 = c
+    End Sub
+    Private Shared Sub SetVyDesTableColIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_vyDesTableColID = c
+    End Sub
+    Private Shared Sub SetVxDesTableColIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_vxDesTableColID = c
+    End Sub
+    Private Shared Sub SetLabel42(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label42 = c
+    End Sub
+    Private Shared Sub SetVYDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_vyDesParamID = c
+    End Sub
+    Private Shared Sub SetVxDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+        f.cmb_vxDesParamID = c
+    End Sub
+    Private Shared Sub SetLabel43(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label43 = c
+    End Sub
+    Private Shared Sub SetVyNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_vyname = c
+    End Sub
+    Private Shared Sub SetLabel44(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label44 = c
+    End Sub
+    Private Shared Sub SetVxNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+        f.txt_vxName = c
+    End Sub
+    Private Shared Sub SetLabel45(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+        f.Label45 = c
+    End Sub
+    Private Shared Sub SetTabPageControl4(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+        f.UltraTabPageControl4 = c
+    End Sub
+    Private Shared Sub SetParamGrid(ByVal f As frmSubCatParamDef, ByVal c As UltraGrid)
+        f.UGridParam = c
+    End Sub
+    Private Shared Sub SetPanel7(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
+        f.Panel7 = c
+    End Sub
+    Private Shared Sub SetDeleteParamButton(ByVal f As frmSubCatParamDef, ByVal c As Infragistics.Win.Misc.UltraButton)
+        f.btnDelParam = c
+    End Sub
+    Private Shared Sub SetAddParamButton(ByVal f As frmSubCatParamDef, ByVal c As Infragistics.Win.Misc.UltraButton)
+        f.btnAddParam = c
+    End Sub
+    Private Shared Sub SetTabControl5(ByVal f As frmSubCatParamDef, ByVal c As UltraTabControl)
+        f.UltraTabControl5 = c
+    End Sub
+    Private Shared Sub SetSharedControlsPage5(ByVal f As frmSubCatParamDef, ByVal c As UltraTabSharedControlsPage)
+        f.UltraTabSharedControlsPage5 = c
+    End Sub
+    Private Shared Function GetTabPageControl17(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl17
+    End Function
+    Private Shared Function GetTabPageControl18(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl18
+    End Function
+    Private Shared Function GetTabPageControl19(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl19
+    End Function
+    Private Shared Function GetTabPageControl20(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl20
+    End Function
+    Private Shared Function GetTabPageControl21(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl21
+    End Function
+    Private Shared Function GetTabPageControl25(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl25
+    End Function
+    Private Shared Function GetTabPageControl1(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl1
+    End Function
+    Private Shared Function GetTabPageControl4(ByVal f As frmSubCatParamDef) As UltraTabPageControl
+        Return f.UltraTabPageControl4
+    End Function
+    Private Shared Function GetTabControl3(ByVal f As frmSubCatParamDef) As UltraTabControl
+        Return f.UltraTabControl3
+    End Function
+    Private Shared Function GetSharedControlsPage3(ByVal f As frmSubCatParamDef) As UltraTabSharedControlsPage
+        Return f.UltraTabSharedControlsPage3
+    End Function
+    Private Shared Function GetParamPanel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Panel
+        Return f.PanelPrm
+    End Function
+    Private Shared Function GetDesParam1Panel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Panel
+        Return f.PanelDesParam1
+    End Function
+    Private Shared Function GetXmlList1(ByVal f As frmSubCatParamDef) As Global.valrotix.[shared].win.ctlXMLVList
+        Return f.CtlXMLVList1
+    End Function
+    Private Shared Function GetXmlList2(ByVal f As frmSubCatParamDef) As Global.valrotix.[shared].win.ctlXMLVList
+        Return f.CtlXMLVList2
+    End Function
+    Private Shared Function GetXmlList3(ByVal f As frmSubCatParamDef) As Global.valrotix.[shared].win.ctlXMLVList
+        Return f.CtlXMLVList3
+    End Function
+    Private Shared Function GetXmlList4(ByVal f As frmSubCatParamDef) As Global.valrotix.[shared].win.ctlXMLVList
+        Return f.CtlXMLVList4
+    End Function
+    Private Shared Function GetXmlList5(ByVal f As frmSubCatParamDef) As Global.valrotix.[shared].win.ctlXMLVList
+        Return f.CtlXMLVList5
+    End Function
+    Private Shared Function GetPDesTableColIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_pDesTableColID
+    End Function
+    Private Shared Function GetZDesTableColIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_zDesTableColID
+    End Function
+    Private Shared Function GetYDesTableColIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_yDesTableColID
+    End Function
+    Private Shared Function GetXDesTableColIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_xDesTableColID
+    End Function
+    Private Shared Function GetLabel46(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label46
+    End Function
+    Private Shared Function GetLabel28(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label28
+    End Function
+    Private Shared Function GetLabel27(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label27
+    End Function
+    Private Shared Function GetLabel17(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label17
+    End Function
+    Private Shared Function GetLabel5(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label5
+    End Function
+    Private Shared Function GetSFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_sFixedValue
+    End Function
+    Private Shared Function GetPFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_pFixedValue
+    End Function
+    Private Shared Function GetZFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_zFixedValue
+    End Function
+    Private Shared Function GetYFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_yFixedValue
+    End Function
+    Private Shared Function GetXFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_xFixedValue
+    End Function
+    Private Shared Function GetSDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_sDesParamID
+    End Function
+    Private Shared Function GetPDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_pDesParamID
+    End Function
+    Private Shared Function GetZDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_zDesParamID
+    End Function
+    Private Shared Function GetYDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_yDesParamID
+    End Function
+    Private Shared Function GetXDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_xDesParamID
+    End Function
+    Private Shared Function GetSNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_sName
+    End Function
+    Private Shared Function GetPNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_pname
+    End Function
+    Private Shared Function GetZNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_zName
+    End Function
+    Private Shared Function GetYNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_yName
+    End Function
+    Private Shared Function GetXNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_xName
+    End Function
+    Private Shared Function GetSLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.lblS
+    End Function
+    Private Shared Function GetZLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.lblZ
+    End Function
+    Private Shared Function GetYLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.lblY
+    End Function
+    Private Shared Function GetXLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.lblX
+    End Function
+    Private Shared Function GetDesParam2Panel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Panel
+        Return f.PanelDesParam2
+    End Function
+    Private Shared Function GetParamDefaultLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label48
+    End Function
+    Private Shared Function GetParamHeaderLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label41
+    End Function
+    Private Shared Function GetParamDescriptionLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label42
+    End Function
+    Private Shared Function GetParamNameLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label43
+    End Function
+    Private Shared Function GetParamTypeLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label44
+    End Function
+    Private Shared Function GetParamValueLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+        Return f.Label45
+    End Function
+    Private Shared Function GetVyFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_vyFixedValue
+    End Function
+    Private Shared Function GetVxFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_vxfixedvalue
+    End Function
+    Private Shared Function GetVyDesTableColIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_vyDesTableColID
+    End Function
+    Private Shared Function GetVxDesTableColIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_vxDesTableColID
+    End Function
+    Private Shared Function GetVYDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_vyDesParamID
+    End Function
+    Private Shared Function GetVxDesParamIdCombo(ByVal f As frmSubCatParamDef) As UltraCombo
+        Return f.cmb_vxDesParamID
+    End Function
+    Private Shared Function GetVyNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_vyname
+    End Function
+    Private Shared Function GetVxNameEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
+        Return f.txt_vxName
+    End Function
+    Private Shared Function GetParamGrid(ByVal f As frmSubCatParamDef) As UltraGrid
+        Return f.UGridParam
+    End Function
+    Private Shared Function GetPanel7(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Panel
+        Return f.Panel7
+    End Function
+    Private Shared Function GetDeleteParamButton(ByVal f As frmSubCatParamDef) As Infragistics.Win.Misc.UltraButton
+        Return f.btnDelParam
+    End Function
+    Private Shared Function GetAddParamButton(ByVal f As frmSubCatParamDef) As Infragistics.Win.Misc.UltraButton
+        Return f.btnAddParam
+    End Function
+    Private Shared Function GetTabControl5(ByVal f As frmSubCatParamDef) As UltraTabControl
+        Return f.UltraTabControl5
+    End Function
+    Private Shared Function GetSharedControlsTabPage(ByVal f As frmSubCatParamDef) As UltraTabSharedControlsPage
+        Return f.UltraTabSharedControlsPage5
+    End Function
+
+    ' The designer's property and layout calls.
+    Private Shared Sub StartInit(ByVal o As Object)
+        CType(o, System.ComponentModel.ISupportInitialize).BeginInit()
+    End Sub
+    Private Shared Sub EndInitialize(ByVal o As Object)
+        CType(o, System.ComponentModel.ISupportInitialize).EndInit()
+    End Sub
+    Private Shared Sub SuspendControlLayout(ByVal c As System.Windows.Forms.Control)
+        c.SuspendLayout()
+    End Sub
+    Private Shared Sub ResumeControlLayout(ByVal c As System.Windows.Forms.Control, ByVal performLayout As Boolean)
+        c.ResumeLayout(performLayout)
+    End Sub
+    Private Shared Sub ApplyControlLayout(ByVal c As System.Windows.Forms.Control)
+        c.PerformLayout()
+    End Sub
+    Private Shared Function GetChildControls(ByVal c As System.Windows.Forms.Control) As System.Windows.Forms.Control.ControlCollection
+        Return c.Controls
+    End Function
+    Private Shared Sub AddControl(ByVal controls As System.Windows.Forms.Control.ControlCollection, ByVal c As System.Windows.Forms.Control)
+        controls.Add(c)
+    End Sub
+    Private Shared Sub SetLocation(ByVal c As System.Windows.Forms.Control, ByVal value As System.Drawing.Point)
+        c.Location = value
+    End Sub
+    Private Shared Sub SetName(ByVal c As System.Windows.Forms.Control, ByVal value As String)
+        c.Name = value
+    End Sub
+    Private Shared Sub SetSize(ByVal c As System.Windows.Forms.Control, ByVal value As System.Drawing.Size)
+        c.Size = value
+    End Sub
+    Private Shared Sub SetDock(ByVal c As System.Windows.Forms.Control, ByVal value As System.Windows.Forms.DockStyle)
+        c.Dock = value
+    End Sub
+    Private Shared Sub SetAnchor(ByVal c As System.Windows.Forms.Control, ByVal value As System.Windows.Forms.AnchorStyles)
+        c.Anchor = value
+    End Sub
+    Private Shared Sub SetFont(ByVal c As System.Windows.Forms.Control, ByVal value As System.Drawing.Font)
+        c.Font = value
+    End Sub
+    Private Shared Sub SetTabIndex(ByVal c As System.Windows.Forms.Control, ByVal value As Integer)
+        c.TabIndex = value
+    End Sub
+    Private Shared Sub SetControlText(ByVal c As System.Windows.Forms.Control, ByVal value As String)
+        c.Text = value
+    End Sub
+    Private Shared Sub SetControlBaseText(ByVal c As System.Windows.Forms.ButtonBase, ByVal value As String)
+        c.Text = value
+    End Sub
+    Private Shared Sub SetLabelText(ByVal c As System.Windows.Forms.Label, ByVal value As String)
+        c.Text = value
+    End Sub
+    Private Shared Sub SetLabelTextAlign(ByVal c As System.Windows.Forms.Label, ByVal value As System.Drawing.ContentAlignment)
+        c.TextAlign = value
+    End Sub
+    Private Shared Sub SetEditorText(ByVal c As UltraTextEditor, ByVal value As String)
+        c.Text = value
+    End Sub
+    Private Shared Sub SetComboText(ByVal c As UltraCombo, ByVal value As String)
+        c.Text = value
+    End Sub
+    Private Shared Sub SetDataMember(ByVal c As UltraCombo, ByVal value As String)
+        c.DataMember = value
+    End Sub
+    Private Shared Sub SetDisplayMember(ByVal c As UltraCombo, ByVal value As String)
+        c.DisplayMember = value
+    End Sub
+    Private Shared Sub SetValueMember(ByVal c As UltraCombo, ByVal value As String)
+        c.ValueMember = value
+    End Sub
+    Private Shared Sub SetMaxDropDownItems(ByVal c As UltraCombo, ByVal value As Integer)
+        c.MaxDropDownItems = value
+    End Sub
+    Private Shared Function GetTabs(ByVal c As UltraTabControl) As UltraTabsCollection
+        Return c.Tabs
+    End Function
+    Private Shared Sub AddTabRange(ByVal tabs As UltraTabsCollection, ByVal range As UltraTab())
+        tabs.AddRange(range)
+    End Sub
+    Private Shared Sub SetTabPage(ByVal tab As UltraTab, ByVal page As UltraTabPageControl)
+        tab.TabPage = page
+    End Sub
+    Private Shared Sub SetTabText(ByVal tab As UltraTab, ByVal value As String)
+        tab.Text = value
+    End Sub
+    Private Shared Sub SetTabKey(ByVal tab As UltraTab, ByVal value As String)
+        tab.Key = value
+    End Sub
+    Private Shared Sub SetSharedControlsPage(ByVal c As UltraTabControl, ByVal page As UltraTabSharedControlsPage)
+        c.SharedControlsPage = page
+    End Sub
+    Private Shared Sub SetSelectedTabAppearance(ByVal c As UltraTabControl, ByVal value As Infragistics.Win.Appearance)
+        c.SelectedTabAppearance = value
+    End Sub
+    Private Shared Sub SetTabOrientation(ByVal c As UltraTabControl, ByVal value As Infragistics.Win.UltraWinTabs.TabOrientation)
+        c.TabOrientation = value
+    End Sub
+    Private Shared Sub SetTabTextOrientation(ByVal c As UltraTabControl, ByVal value As Infragistics.Win.UltraWinTabs.TextOrientation)
+        c.TextOrientation = value
+    End Sub
+    Private Shared Function GetAppearanceFontData(ByVal a As Infragistics.Win.Appearance) As Infragistics.Win.FontData
+        Return a.FontData
+    End Function
+    Private Shared Sub SetFontBoldAsString(ByVal fd As Infragistics.Win.FontData, ByVal value As String)
+        fd.BoldAsString = value
+    End Sub
+    Private Shared Sub SetAutoScaleDimensions(ByVal f As System.Windows.Forms.Form, ByVal value As System.Drawing.SizeF)
+        f.AutoScaleDimensions = value
+    End Sub
+    Private Shared Sub SetAutoScaleMode(ByVal f As System.Windows.Forms.Form, ByVal value As System.Windows.Forms.AutoScaleMode)
+        f.AutoScaleMode = value
+    End Sub
+    Private Shared Sub SetClientSize(ByVal f As System.Windows.Forms.Form, ByVal value As System.Drawing.Size)
+        f.ClientSize = value
+    End Sub
+    Private Shared Sub SetFormBorderStyle(ByVal f As System.Windows.Forms.Form, ByVal value As System.Windows.Forms.FormBorderStyle)
+        f.FormBorderStyle = value
+    End Sub
+    Private Shared Sub SetFormText(ByVal f As System.Windows.Forms.Form, ByVal value As String)
+        f.Text = value
+    End Sub
+    Private Shared Sub SetFormCaption(ByVal f As frmSubCatParamDef, ByVal value As String)
+        f.Caption = value
     End Sub
 End Class
 End Namespace
