@@ -5,6 +5,9 @@ create table systables (
     systableid integer primary key, descripid varchar(100), idfield varchar(100),
     allowgroups boolean not null default false, selectviewkey varchar(100), selectviewfilt text);
 
+-- The views of the program: the select of each, by key (systables.selectviewkey names one).
+create table sysviews (viewkey varchar(100) primary key, descrip varchar(200), sqlgrid text not null);
+
 create table mygroups (
     mygroupid serial primary key, mygroupname varchar(200), remark text, systableid integer,
     appcode varchar(50), isglobal boolean not null default false);
@@ -80,3 +83,10 @@ create function deslistitemvmsbom() returns table (
     itemname varchar, specwrite varchar, qty double precision, qtyformula text) language sql stable as
 $$ select b.itemvmsbomid, b.itemvmsid, b.childitemvmsid, c.itemid, i.itemcode, i.itemname, c.specwrite, b.qty, b.qtyformula
    from itemvmsbom b join itemvms c on c.itemvmsid = b.childitemvmsid left join items i on i.itemid = c.itemid $$;
+
+insert into sysviews (viewkey, descrip, sqlgrid) values
+    ('items', 'Items', 'select itemid, itemcode, itemname, subcatid from items'),
+    ('pidunits', 'Work order units', 'select pidunitid, pidinfo from plnlistpidu()');
+insert into systables (systableid, descripid, idfield, allowgroups, selectviewkey, selectviewfilt) values
+    (1, 'Item', 'itemid', true, 'items', ''),
+    (2, 'Work order unit', 'pidunitid', false, 'pidunits', '');

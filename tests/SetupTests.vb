@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' The App's setup command (SetupFlow.Run) with a product details file, a registry and the
 ''' stand-ins of stubs/setup made for the run; the dialogs it opens are answered as a user would.

@@ -27,12 +27,14 @@ Public Module SetupFlow
 
         ' 2 is a client, which connects to a server that is already running.
         If Utils.ProductInfomation.SQLRequired AndAlso selection <> 2 Then
-            Using s As New frmSelect, f As New frmSQLInstall
+            Using s As New frmSelect
                 If s.ShowDialog() <> DialogResult.OK Then Return False
-                ' Setup starts once the form is up, so that its exit can close the form.
-                AddHandler f.Shown, Sub() f.InitForm(s)
-                f.ShowDialog()
-                Return f.Installed
+                Using f As New frmSQLInstall
+                    ' Setup starts once the form is up, so that its exit can close the form.
+                    AddHandler f.Shown, Sub() f.InitForm(s)
+                    f.ShowDialog()
+                    Return f.Installed
+                End Using
             End Using
         End If
         Return True

@@ -12,4 +12,14 @@ Public Module VMSUtils
         If blnAmendment Then s &= " (Amendment)"
         Return s
     End Function
+
+    ''' <summary>
+    ''' Where a specification version is used: "" when nowhere, else how many bills of materials
+    ''' hold it, e.g. "This version is used in 2 bills of materials."
+    ''' </summary>
+    Public Function GiveVMSUsage(ByVal itemvmsid As String) As String
+        Dim n As Integer = CInt(SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, "select count(*) from itemvmsbom where childitemvmsid = @id", New Npgsql.NpgsqlParameter("id", CInt(myUtils.cValTN(itemvmsid)))).Tables(0).Rows(0)(0))
+        If n = 0 Then Return ""
+        Return "This version is used in " & n & IIf(n = 1, " bill of materials.", " bills of materials.")
+    End Function
 End Module

@@ -30,4 +30,9 @@ Public Class clsWinConf
         oGrid.ApplyConf()
         If blnFitWidth Then oGrid.myGrid.AutoResizeColumns()
     End Sub
+
+    ''' <summary>Takes the settings of an override (the attributes of its tag) over those the grid has.</summary>
+    Public Sub ProcessOverRide(ByVal strXML As String)
+        ReadXML(strXML)
+    End Sub
 End Class

@@ -31,6 +31,7 @@ namespace Infragistics.Win.UltraWinGrid
         readonly Dictionary<object, UltraGridRow> rowCache = new Dictionary<object, UltraGridRow>();
         object activeKey;
         int syncing, userInput;
+        bool selectionDirty;
 
         public event AfterSelectChangeEventHandler AfterSelectChange;
 
@@ -196,21 +197,39 @@ namespace Infragistics.Win.UltraWinGrid
             activeKey = l != null && i >= 0 && i < l.Count ? KeyOf(l[i]) : null;
         }
 
-        // Selection changes made by the user (mouse or keys) raise AfterSelectChange; those made by
-        // the view itself while binding or filtering do not.
-        protected override void OnMouseDown(MouseEventArgs e) { userInput++; try { base.OnMouseDown(e); } finally { userInput--; } }
-        protected override void OnKeyDown(KeyEventArgs e) { userInput++; try { base.OnKeyDown(e); } finally { userInput--; } }
-        protected override bool ProcessDialogKey(Keys keyData) { userInput++; try { return base.ProcessDialogKey(keyData); } finally { userInput--; } }
+        // Selection changes made by the user (mouse or keys) raise AfterSelectChange once, when the
+        // input has been handled; those made by the view itself while binding or filtering do not.
+        protected override void OnMouseDown(MouseEventArgs e) => UserInput(() => base.OnMouseDown(e));
+        protected override void OnKeyDown(KeyEventArgs e) => UserInput(() => base.OnKeyDown(e));
+        protected override bool ProcessDialogKey(Keys keyData) { bool r = false; UserInput(() => r = base.ProcessDialogKey(keyData)); return r; }
+
+        void UserInput(Action action)
+        {
+            userInput++;
+            try { action(); }
+            finally
+            {
+                if (--userInput == 0 && selectionDirty)
+                {
+                    selectionDirty = false;
+                    IList l = BoundList;
+                    var keys = new List<object>();
+                    foreach (DataGridViewRow r in SelectedRows)
+                        if (l != null && r.Index >= 0 && r.Index < l.Count) keys.Add(KeyOf(l[r.Index]));
+                    if (keys.Count != selectedKeys.Count || keys.Exists(k => !selectedKeys.Contains(k)))
+                    {
+                        selectedKeys.Clear();
+                        selectedKeys.AddRange(keys);
+                        AfterSelectChange?.Invoke(this, new AfterSelectChangeEventArgs());
+                    }
+                }
+            }
+        }
 
         protected override void OnSelectionChanged(EventArgs e)
         {
             base.OnSelectionChanged(e);
-            if (syncing > 0 || userInput == 0) return;
-            IList l = BoundList;
-            selectedKeys.Clear();
-            foreach (DataGridViewRow r in SelectedRows)
-                if (l != null && r.Index >= 0 && r.Index < l.Count) selectedKeys.Add(KeyOf(l[r.Index]));
-            AfterSelectChange?.Invoke(this, new AfterSelectChangeEventArgs());
+            if (syncing == 0 && userInput > 0) selectionDirty = true;
         }
     }
 

@@ -1,0 +1,77 @@
+// Stand-in for the Syncfusion PdfViewerControl (Syncfusion.Windows.Forms.PdfViewer, paid licence):
+// shows one page of a loaded document as a bitmap, rendered by Docnet.Core (pdfium).
+using System;
+using System.Drawing;
+using System.Drawing.Imaging;
+using System.Runtime.InteropServices;
+using System.Windows.Forms;
+using Docnet.Core;
+using Docnet.Core.Models;
+using Syncfusion.Pdf.Parsing;
+
+namespace Syncfusion.Windows.Forms.PdfViewer
+{
+    public class PdfViewerControl : UserControl
+    {
+        /// <summary>Pixels per point of a rendered page (96 dpi).</summary>
+        private const double Scale = 96.0 / 72.0;
+        private readonly PictureBox picture = new PictureBox { SizeMode = PictureBoxSizeMode.AutoSize };
+        private PdfLoadedDocument doc;
+
+        public PdfViewerControl()
+        {
+            AutoScroll = true;
+            Controls.Add(picture);
+        }
+
+        public bool ShowToolBar { get; set; }
+
+        /// <summary>The page shown, from 1; 0 when none is.</summary>
+        public int CurrentPage { get; private set; }
+
+        public void Load(PdfLoadedDocument document)
+        {
+            Unload();
+            doc = document;
+        }
+
+        /// <summary>Shows the page (from 1) of the loaded document.</summary>
+        public void GoToPageAtIndex(int page)
+        {
+            picture.Image = ExportAsImage(page);
+            CurrentPage = page;
+        }
+
+        /// <summary>The page (from 1) of the loaded document as a bitmap on white; Nothing when it has no such page.</summary>
+        public Bitmap ExportAsImage(int page)
+        {
+            if (doc == null || page < 1 || page > doc.Pages.Count) return null;
+            using (var reader = DocLib.Instance.GetDocReader(doc.Bytes, doc.Password, new PageDimensions(Scale)))
+            using (var pr = reader.GetPageReader(page - 1))
+            {
+                int w = pr.GetPageWidth(), h = pr.GetPageHeight();
+                byte[] bgra = pr.GetImage();
+                using (var raw = new Bitmap(w, h, PixelFormat.Format32bppArgb))
+                {
+                    BitmapData data = raw.LockBits(new Rectangle(0, 0, w, h), ImageLockMode.WriteOnly, PixelFormat.Format32bppArgb);
+                    Marshal.Copy(bgra, 0, data.Scan0, Math.Min(bgra.Length, data.Stride * h));
+                    raw.UnlockBits(data);
+                    var page1 = new Bitmap(w, h, PixelFormat.Format32bppArgb);
+                    using (var g = Graphics.FromImage(page1))
+                    {
+                        g.Clear(Color.White);
+                        g.DrawImage(raw, 0, 0, w, h);
+                    }
+                    return page1;
+                }
+            }
+        }
+
+        public void Unload()
+        {
+            picture.Image = null;
+            CurrentPage = 0;
+            doc = null;
+        }
+    }
+}
