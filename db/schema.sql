@@ -16,7 +16,8 @@ create table mygroupitems (
     mygroupitemid serial primary key, mygroupid integer not null references mygroups on delete cascade, entityid integer);
 
 create table clientfilters (
-    clientfilterid serial primary key, dispname varchar(200), lookupsql text, viewoverride text, strenum text);
+    clientfilterid serial primary key, dispname varchar(200), lookupsql text, viewoverride text, strenum text,
+    displaymember varchar(100));
 
 create table itemsubcats (
     subcatid serial primary key, remark text, example varchar(200), numgroups integer,
@@ -70,11 +71,12 @@ create table itemvmsbom (
 create function plnlistpidu() returns table (pidunitid integer, pidinfo varchar) language sql stable as
 $$ select pidunitid, pidinfo from pidunits $$;
 
--- Every specification version with its standard specifications (itemspecid is null for a version with none).
+-- Every specification version with its standard specifications (itemspecid is null for a version with none);
+-- the fields of stanspecs keep their names, since the screens copy rows of stanspecs into these rows.
 create function invlistitemspecs() returns table (
     itemspecid integer, itemvmsid integer, stanspecid integer, itemid integer, subcatid integer,
-    specnum integer, revnum integer, writeas varchar, title text) language sql stable as
-$$ select s.itemspecid, v.itemvmsid, s.stanspecid, v.itemid, v.subcatid, v.specnum, v.revnum, t.writeas, t.title
+    specnum varchar, amendment boolean, part varchar, writeas varchar, title text) language sql stable as
+$$ select s.itemspecid, v.itemvmsid, s.stanspecid, v.itemid, v.subcatid, t.specnum, t.amendment, t.part, t.writeas, t.title
    from itemvms v left join itemspecs s on s.itemvmsid = v.itemvmsid left join stanspecs t on t.stanspecid = s.stanspecid $$;
 
 -- The bill of materials of each specification version: its child versions with their items.

@@ -15,13 +15,14 @@ Module Program
     Public Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
         myApp = New clsApp(ConnectionString())
+        ExampleDocuments.InitStores()
         Dim f As Form = Open(args)
         If f Is Nothing Then
-            Console.Error.WriteLine("usage: valrotix.example stspec new | stspec edit ID")
+            Console.Error.WriteLine("usage: valrotix.example stspec new | stspec edit ID | group new [IDS] | group edit ID | filterenum ID | filterenumcode ID | filterdate ID | databrowser [TABLE...] | divider CAPTION | pdfview SOURCE DOCUMENT [PASSWORD] | upload ftp|file NAME.EXT [SOURCE] | mail")
             Environment.ExitCode = 2
             Return
         End If
-        Application.Run(f)
+        f.ShowDialog()
     End Sub
 
     ''' <summary>The dialog the command line names, prepared; Nothing for an unknown command.</summary>
@@ -29,6 +30,13 @@ Module Program
         Dim arg As Func(Of Integer, String) = Function(i) If(args.Length > i, args(i), "")
         Select Case LCase(arg(0))
             Case "stspec" : Return StSpec(arg(1), arg(2))
+            Case "group" : Return Group(arg(1), arg(2))
+            Case "filterenum", "filterenumcode", "filterdate" : Return Filter(LCase(arg(0)), CInt(Val(arg(1))))
+            Case "databrowser" : Return DataBrowser(args.Skip(1).ToArray)
+            Case "divider" : Return Divider(arg(1))
+            Case "pdfview" : Return ExampleDocuments.PDFView(arg(1), arg(2), arg(3))
+            Case "upload" : Return ExampleDocuments.UpLoad(arg(1), arg(2), arg(3))
+            Case "mail" : Return ExampleDocuments.Mail()
         End Select
         Return Nothing
     End Function
@@ -48,5 +56,56 @@ Module Program
         Dim f As New frmStSpec
         If f.PrepForm(ViewOver("select * from stanspecs order by stanspecid", "stanspecid", id), mode, id) Then Return f
         Return Nothing
+    End Function
+
+    ''' <summary>The group dialog: "new" over a view of the items with the ids listed (comma separated; all when none), "edit" with the mygroupid over the view of the groups.</summary>
+    Public Function Group(ByVal strMode As String, ByVal id As String) As Form
+        Dim f As New frmGroup
+        If LCase(strMode) = "edit" Then
+            If f.PrepForm(ViewOver("select g.*, t.idfield, t.selectviewkey from mygroups g join systables t on t.systableid = g.systableid order by mygroupid", "mygroupid", id), EnumfrmMode.mdModify, id) Then Return f
+        ElseIf f.PrepForm(ViewOver("select * from items" & If(id <> "", " where itemid in (" & id & ")", "") & " order by itemid", "itemid", ""), EnumfrmMode.mdAdd, "") Then
+            Return f
+        End If
+        Return Nothing
+    End Function
+
+    ''' <summary>A filter dialog that adds a value of the filter clientfilterid to a new filter set of the program's filters (clientfilters).</summary>
+    Public Function Filter(ByVal strKind As String, ByVal id As Integer) As Form
+        Dim filt As New clsFilters
+        Select Case strKind
+            Case "filterenum"
+                Dim f As New frmFilterEnum
+                f.PrepForm(filt, EnumfrmMode.Add, id)
+                Return f
+            Case "filterenumcode"
+                Dim f As New frmFilterEnumCode
+                f.PrepForm(filt, EnumfrmMode.modefilter, id)
+                Return f
+        End Select
+        Dim fd As New frmFilterDate
+        fd.PrepForm(filt, EnumfrmMode.modeadd, id)
+        Return fd
+    End Function
+
+    ''' <summary>The data browser over a DataSet of the tables named, or with none over the database's tables, each read when chosen.</summary>
+    Public Function DataBrowser(ByVal tables() As String) As Form
+        Dim f As New frmDataBrowser, src As New clsDbSource(myApp.dbConn)
+        If tables.Length = 0 Then
+            f.LoadTableList(src, src.TableList)
+        Else
+            Dim ds As New DataSet
+            For Each t As String In tables
+                src.GetDbDataAdapterTV(t).Fill(ds, t)
+            Next
+            f.LoadDataSet(ds)
+        End If
+        Return f
+    End Function
+
+    ''' <summary>A form with a divider of that caption.</summary>
+    Public Function Divider(ByVal caption As String) As Form
+        Dim f As New Form
+        f.Controls.Add(New DividerControl With {.Text = caption, .Dock = DockStyle.Top, .Height = 20})
+        Return f
     End Function
 End Module

@@ -18,6 +18,9 @@ Public Module Program
                 Application.Run(New valrotix.app.powerbom.frmDrgPart())
             Case "explorer"
                 Application.Run(OpenExplorer(args.ElementAtOrDefault(1), args.ElementAtOrDefault(2)))
+            Case "item"
+                valrotix.[shared].win.Globals.myApp = New valrotix.[shared].clsApp(My.Settings.ConnectionString)
+                Application.Run(OpenItem(args.ElementAtOrDefault(1)))
         End Select
     End Sub
 
@@ -28,6 +31,16 @@ Public Module Program
         valrotix.shared.rsKnownFolders.Relations = home
         Dim f As New valrotix.app.shared.frmExploreBase()
         f.LoadHome(home, pattern)
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' The item screen for an item id: the item heads it and its spec versions fill its VMS tab.
+    ''' </summary>
+    Public Function OpenItem(ByVal itemid As String) As valrotix.app.shared.frmItem
+        Dim f As New valrotix.app.shared.frmItem()
+        f.PrepForm(Nothing, valrotix.shared.EnumfrmMode.acEditM, itemid)
+        f.CtlItemVMS21.InitVMS(CInt(Val(itemid)))
         Return f
     End Function
 End Module

@@ -16,6 +16,7 @@ Public Class clsApp
         dbConn = New NpgsqlConnection(connectionString)
         dbConn.Open()
         Vars("appname") = "valrotix"
+        Vars("appcode") = Vars("appname")
     End Sub
 
     ''' <summary>The entities of the program, one row each (systableid, idfield, allowgroups, selectviewkey, ...), read once.</summary>

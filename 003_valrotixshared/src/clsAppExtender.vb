@@ -8,7 +8,8 @@ Public Class clsAppExtender
     Public UseFTPServer As Boolean = False
     ''' <summary>The form that views drawings (an IViewer), when the program has one.</summary>
     Public fView As Object
-    Private mDicMat As New clsCollecString(Of Boolean)
+    ''' <summary>The design module ("des") is off until the program switches it on.</summary>
+    Private mDicMat As New clsCollecString(Of Boolean) From {{"des", False}}
 
     ''' <summary>The root folder of the shared file server; stored file paths are relative to it.</summary>
     Public Property FileServerPath() As String

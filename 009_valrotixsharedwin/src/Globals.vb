@@ -4,5 +4,7 @@
 ''' </summary>
 Public Module Globals
     Public myApp As clsApp
+    ''' <summary>The FTP store, which the program creates with the server address of its settings.</summary>
+    Public myFTP As clsFTP
     Public myData As New clsData
 End Module

@@ -12,6 +12,9 @@ Public Class clsWinGrid
     Private bandTable As New Dictionary(Of Integer, String), bandID As New Dictionary(Of Integer, String), noEdit As New List(Of String)
     Private WithEvents btnDel As Control, btnAddEnt As Control
     Private strEntXML As String = ""
+    ''' <summary>The column that ticks the rows to keep (ReverseTick), the one column of an eForm grid the user edits.</summary>
+    Private Const TickField As String = "sysincl"
+    Private blnFormEdit As Boolean
 
     Public Sub New()
         myCMain = New clsWinConf(Me)
@@ -88,8 +91,8 @@ Public Class clsWinGrid
     ''' <summary>
     ''' Prepares the grid for editing: each BAND of strXML names the TABLE its rows are saved to and
     ''' its IDFIELD; a COL with NOEDIT="1" lists columns (KEY, comma separated) not to be edited.
-    ''' eGrid edits in the grid, eForm through a form (the grid is read-only); btnDelete deletes
-    ''' the selected rows.
+    ''' eGrid edits in the grid, eForm through a form (the grid is read-only but for its tick
+    ''' column, sysincl); btnDelete deletes the selected rows.
     ''' </summary>
     Public Sub PrepEdit(ByVal strXML As String, ByVal btnAdd As Control, ByVal btnDelete As Control, ByVal btnEdit As Control, ByVal editType As EnumEditType)
         Dim doc As New Xml.XmlDocument
@@ -103,7 +106,7 @@ Public Class clsWinGrid
             Next
         Next
         btnDel = btnDelete
-        mGrid.ReadOnly = editType <> EnumEditType.eGrid
+        blnFormEdit = editType <> EnumEditType.eGrid
         ApplyConf()
     End Sub
 
@@ -113,10 +116,25 @@ Public Class clsWinGrid
 
     ''' <summary>
     ''' Saves the changed rows of the band to its table (PrepEdit), over the rows strWhere selects
-    ''' (e.g. "itemvmsid=5"); new rows first take the field = value pairs of strWhere.
+    ''' (e.g. "itemvmsid=5"); new rows first take the field = value pairs of strWhere. With a tick
+    ''' column, a ticked row without an id is added, and an unticked one with an id is deleted from
+    ''' the table and stays listed without its id.
     ''' </summary>
     Public Sub SaveChanges(ByVal band As Integer, ByVal strWhere As String, ByVal oTrans As Common.DbTransaction)
         Dim dt As DataTable = myDS.Tables(band)
+        If dt.Columns.Contains(TickField) Then
+            For Each r As DataRow In dt.Select()
+                Dim blnTick As Boolean = myUtils.cBoolTN(r(TickField)), id As Object = r(bandID(band))
+                If blnTick AndAlso IsDBNull(id) Then
+                    r.AcceptChanges()
+                    r.SetAdded()
+                ElseIf Not blnTick Then
+                    If Not IsDBNull(id) Then SqlHelper.ExecuteNonQuery(myApp.dbConn, CommandType.Text, "delete from " & bandTable(band) & " where " & bandID(band) & " = @id", New Npgsql.NpgsqlParameter("id", id))
+                    r(bandID(band)) = DBNull.Value
+                    r.AcceptChanges()
+                End If
+            Next
+        End If
         For Each cond As String In Split(LCase(strWhere), " and ")
             Dim kv() As String = cond.Split("="c)
             If kv.Length = 2 AndAlso dt.Columns.Contains(kv(0).Trim) Then
@@ -176,7 +194,7 @@ Public Class clsWinGrid
     Friend Sub ApplyConf()
         For Each c As DataGridViewColumn In mGrid.Columns
             c.Visible = Not myUtils.IsInList(c.DataPropertyName, myUtils.cStrTN(myCMain("HIDECOLS")).Split(","c))
-            c.ReadOnly = noEdit.Contains(c.DataPropertyName, StringComparer.OrdinalIgnoreCase)
+            c.ReadOnly = noEdit.Contains(c.DataPropertyName, StringComparer.OrdinalIgnoreCase) OrElse (blnFormEdit AndAlso Not String.Equals(c.DataPropertyName, TickField, StringComparison.OrdinalIgnoreCase))
         Next
         mGrid.AutoSizeRowsMode = If(myUtils.cBoolTN(myCMain("AutoRowHt")), DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
     End Sub

@@ -15,6 +15,8 @@ Public Class clsWinView
     Public MultiSelect As Boolean
     Public myMode As EnumViewMode
     Public History As clsViewHistory
+    ''' <summary>The filters of the view and the values chosen for them.</summary>
+    Public ListFilts As clsFilters
 
     Public Sub New()
         History = New clsViewHistory(Me)

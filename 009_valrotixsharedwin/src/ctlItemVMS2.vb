@@ -152,8 +152,8 @@ Public Class ctlItemVMS2
         myVueBOM.mainGrid.DataSource = dvBOM
         myVueBOM.mainGrid.myCMain.Item("AutoRowHt") = True
         myVueBOM.mainGrid.myCMain.Item("HIDECOLS") = "QtyFormula"
-        myVueBOM.mainGrid.myCMain.QuickConf("", True, "1-2-5-1", True, "", True)
         If myMode = EnumVMSMode.SubCat AndAlso dic.Item("des") Then myVueBOM.mainGrid.myCMain.Item("HIDECOLS") = ""
+        myVueBOM.mainGrid.myCMain.QuickConf("", True, "1-2-5-1", True, "", True)
 
         ' 0 selects the first spec, -1 leaves the selection alone, and any other value selects
         ' that revision.
@@ -175,13 +175,14 @@ Public Class ctlItemVMS2
         ' The summary panel and the Parameters tab are shown only when dicMat reports "des".
         Me.PanelItemSpecSumm.Visible = dic.Item("des")
         UltraTabControl1.Tabs.Item("params").Visible = dic.Item("des")
+        DoButtons(myItemID > 0 OrElse mySubCatID > 0)
     End Sub
 
     Public Function SpecWrite() As String
         ' Returns "" when no revision is active.
         If myVueRevNum.mainGrid.myGrid.ActiveRow Is Nothing Then Return ""
 
-        Return myVueRevNum.mainGrid.myGrid.ActiveRow.Cells("specwrite").Value
+        Return myUtils.cStrTN(myVueRevNum.mainGrid.myGrid.ActiveRow.Cells("specwrite").Value)
     End Function
 
 #Region "Private Code"
@@ -189,12 +190,14 @@ Public Class ctlItemVMS2
         If Me.UGridSpecNum.ActiveRow Is Nothing Then
             ClearVMS()
         Else
+            dvRev.RowFilter = "specnum=" & myUtils.cValTN(Me.UGridSpecNum.ActiveRow.Cells("specnum").Value)
             If Me.UGridRevNum.Rows.Count > 0 Then
-                dvRev.RowFilter = "specnum=" & myUtils.cValTN(Me.UGridSpecNum.ActiveRow.Cells("specnum").Value)
                 ' Activates the highest revision of the chosen spec number, relying on the query
                 ' order.
                 Me.myVueRevNum.mainGrid.myGrid.ActiveRow = Me.myVueRevNum.mainGrid.myGrid.GetRow(ChildRow.Last)
                 Me.myVueRevNum.mainGrid.myGrid.ActiveRow.Selected = True
+            Else
+                ClearVMS()
             End If
         End If
     End Sub

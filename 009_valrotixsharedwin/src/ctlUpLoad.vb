@@ -122,8 +122,8 @@ Public Class ctlUpLoad
         ' can click Upload again.
         If newFTPFile Then
             Call SetVars()
-            Select Case FileExt.Trim.ToString
-                Case "pdF"
+            Select Case FileExt.Trim.ToLower
+                Case "pdf"
                     fname = myPDF.SecurePDF(TextDocFTP.Text, docName, docPass)
                 Case Else
                     fname = TextDocFTP.Text
@@ -216,7 +216,7 @@ Public Class ctlUpLoad
 
 
         If TextDocFile.Text.Trim.Length > 0 Then
-            filename = IO.Path.Combine(myApp.objAppExtender.FileServerPath, TextDocFile.Text)
+            filename = TextDocFile.Text
         End If
 
         btnView_Click(filename)
@@ -259,12 +259,12 @@ Public Class ctlUpLoad
                 If oK Then
                     Dim p As New ProcessStartInfo
                     If FileExt = "" OrElse FileExt = "*" Then
-                        FileExt = IO.Path.GetExtension(filename)
+                        FileExt = IO.Path.GetExtension(filename).TrimStart("."c)
                     End If
 
                     ' One fixed temp name is used for each extension, so each download reuses the
                     ' same path.
-                    dwgFile = IO.Path.GetTempPath + "\temp" & "." & FileExt
+                    dwgFile = IO.Path.Combine(IO.Path.GetTempPath, "temp" & "." & FileExt)
                     p.UseShellExecute = True
 
                     ' The source comes from the selected tab, not from the filename argument.
@@ -273,7 +273,7 @@ Public Class ctlUpLoad
                     ElseIf UltraTabControl1.Tabs("file").Selected Then
                         p.FileName = IO.Path.Combine(myApp.objAppExtender.FileServerPath, TextDocFile.Text)
                     End If
-                    Process.Start(p)
+                    myDesktop.Open(p.FileName)
 
                 End If
 

@@ -103,11 +103,11 @@ Friend Class frmFilterDate
             Case "ultrabutton4"
                 UltraComboEditor1.SelectedIndex = 0
                 UltraTree1.Nodes("btw").Selected = True
-                DateTimePicker2.Value = DateAdd(DateInterval.Day, 6, CDate(DateTimePicker1.Value))
+                DateTimePicker2.Value = DateAdd(DateInterval.Day, 7, CDate(DateTimePicker1.Value))
             Case "ultrabutton5"
                 UltraComboEditor1.SelectedIndex = 0
                 UltraTree1.Nodes("btw").Selected = True
-                DateTimePicker2.Value = DateAdd(DateInterval.Day, 15, CDate(DateTimePicker1.Value))
+                DateTimePicker2.Value = DateAdd(DateInterval.Day, 14, CDate(DateTimePicker1.Value))
             Case "ultrabutton6"
                 UltraComboEditor1.SelectedIndex = 0
                 UltraTree1.Nodes("btw").Selected = True

@@ -55,7 +55,8 @@ Friend Class frmFilterEnumCode
             ds = New DataSet
             dtEnum = New DataTable
             dtEnum.Columns.Add("Value", System.Type.GetType("System.Object"))
-            dtEnum.Columns.Add("Display", System.Type.GetType("System.Object"))
+            dtEnum.Columns.Add("Code", System.Type.GetType("System.Object"))
+            dtEnum.Columns.Add("Name", System.Type.GetType("System.Object"))
             ds.Tables.Add(dtEnum)
             ' A fixed list is "|"-separated entries, each split on ";" into columns by position.
             ' An entry with fewer fields leaves the remaining columns null.

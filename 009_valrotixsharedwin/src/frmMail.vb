@@ -1,6 +1,7 @@
 Friend Class frmMail
 
     Inherits valrotix.shared.win.frmMax
+    Private CLR As C1.C1Report.C1Report
 
     Public Sub New()
         InitializeComponent()
@@ -76,10 +77,10 @@ Friend Class frmMail
         ' With cc "a@b" and subject "R" this gives "cc=a@b&subject=R&body=...". Body always comes
         ' last, so no trailing "&" remains.
         strParams = strParams & "body=" & txtbody.Text
-        CLR.RenderToFile(System.Environment.GetFolderPath _
+        CLR.RenderToFile(IO.Path.Combine(System.Environment.GetFolderPath _
             (System.Environment.SpecialFolder.Desktop) _
-            & "\" & strFile.ToString, ffFormat)
-        System.Diagnostics.Process.Start("mailto:" & txtto.Text _
+            , strFile.ToString), ffFormat)
+        myDesktop.Open("mailto:" & txtto.Text _
             & "?" & strParams)
 
         VSave = True

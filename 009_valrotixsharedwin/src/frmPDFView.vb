@@ -46,7 +46,7 @@ Public Class frmPDFView
     ''' <summary>
     ''' On any failure shows the message and stack trace and returns Nothing.
     ''' </summary>
-    Public Function getImage(ByVal strPDFFile As String, ByVal deletefile As String, ByVal pagenumber As Integer) As Drawing.Bitmap
+    Public Function getImage(ByVal strPDFFile As String, ByVal deletefile As Boolean, ByVal pagenumber As Integer) As Drawing.Bitmap
 
         Try
             Dim ms As IO.MemoryStream = CType(myFTP, clsFTP).StreamFromFile(strPDFFile, deletefile)

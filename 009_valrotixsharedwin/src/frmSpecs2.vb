@@ -2,7 +2,7 @@ Imports valrotix.app.mdata
 Friend Class frmSpecs2
     Inherits frmMax
 
-    Dim myVMSBOM As clsVMSBOM
+    Dim myVMSBOM As New clsVMSBOM
     Dim myVueBOM As clsWinView = New clsWinView
     Dim sqlwhere As String, btnType As String, strParam As String, strMatSpec As String
     Dim dic As Dictionary(Of String, Boolean)
@@ -23,10 +23,12 @@ Friend Class frmSpecs2
             Dim strVMSUsage As String = VMSUtils.GiveVMSUsage(prepIDX)
             If strVMSUsage <> "" Then
                 ' Editing a version reported in use offers to start a new version instead, which
-                ' switches the whole form to new mode.
+                ' switches the whole form to new mode with a copy of this version.
                 result = MsgBox(strVMSUsage & vbCrLf & "Would you like to add a new version?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, myApp.Vars("appname"))
                 If result = MsgBoxResult.Yes Then
                     prepMode = EnumfrmMode.eNew
+                    prepIDXOrg = prepIDX
+                    blnRepeat = True
                 End If
             End If
         ElseIf prepMode = EnumfrmMode.eClone Then
@@ -45,11 +47,11 @@ Friend Class frmSpecs2
             dtDetails = SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, strSQL).Tables(0)
             If dtDetails.Rows.Count > 0 Then
                 ' The merge copies every field of the source version, so the id is cleared to save
-                ' as a new row, and revnum and specnum are put back from vBag.
-                myUtils.MergeDataRow(myRow.Row, dtDetails.Rows(0), "", True, "")
+                ' as a new row, and revnum and specnum are put back from vBag where it holds them.
+                myUtils.MergeDataRow(myRow.Row, dtDetails.Rows(0), "", False, "")
                 myRow("itemvmsid") = System.DBNull.Value
-                myRow("revnum") = vBag("revnum")
-                myRow("specnum") = vBag("specnum")
+                myRow("revnum") = If(vBag("revnum"), myRow("revnum"))
+                myRow("specnum") = If(vBag("specnum"), myRow("specnum"))
             End If
         End If
         ' A positive subcatid makes this a category version; otherwise it is an item version, and
@@ -123,7 +125,6 @@ Friend Class frmSpecs2
             VMSUtils.HandleParams(dtDetails.Rows(0), myRow.Row, UltraTabControl1, True)
         End If
         CtlFormulaChk1.InitFCheck(Nothing, txt_SelectFormula, Nothing, Nothing, Nothing)
-        ' dic must contain the key des, or this lookup throws.
         UltraTabControl1.Tabs("formula").Visible = dic("des")
         PrepForm = True
     End Function

@@ -29,7 +29,7 @@ Public Class myPDF
         loadedDocument.Security.Permissions = PdfPermissionsFlags.EditAnnotations
         docpass = docpassword
         'Save the PDF document
-        Dim NewFileName As String = Path.GetTempPath() & "\" & docname
+        Dim NewFileName As String = Path.Combine(Path.GetTempPath(), docname)
         loadedDocument.Save(NewFileName)
         Return NewFileName
     End Function

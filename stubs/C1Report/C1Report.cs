@@ -61,7 +61,7 @@ namespace C1.C1Report
             return sb.Append("}\n").ToString();
         }
 
-        /// <summary>An Excel 2.1 worksheet (BIFF2): the name in A1, the field names in row 2, then the rows; numbers as numbers.</summary>
+        /// <summary>An Excel 2.1 worksheet (BIFF2: code page, one font, one cell format, the cells): the name in A1, the field names in row 2, then the rows; numbers as numbers.</summary>
         private void RenderSheet(string path)
         {
             var cols = Data.Columns.Cast<DataColumn>().ToArray();
@@ -76,6 +76,8 @@ namespace C1.C1Report
                 };
                 rec(0x0009, new byte[] { 2, 0, 0x10, 0 });
                 rec(0x0042, BitConverter.GetBytes((ushort)1252));
+                rec(0x0031, new byte[] { 200, 0, 0, 0, 5 }.Concat(Encoding.ASCII.GetBytes("Arial")).ToArray());
+                rec(0x0043, new byte[4]);
                 label(0, 0, ReportName);
                 for (int c = 0; c < cols.Length; c++) label(1, c, cols[c].ColumnName);
                 for (int r = 0; r < Data.Rows.Count; r++)

@@ -26,9 +26,6 @@ namespace Syncfusion.Windows.Forms.PdfViewer
 
         public bool ShowToolBar { get; set; }
 
-        /// <summary>The page shown, from 1; 0 when none is.</summary>
-        public int CurrentPage { get; private set; }
-
         public void Load(PdfLoadedDocument document)
         {
             Unload();
@@ -39,7 +36,6 @@ namespace Syncfusion.Windows.Forms.PdfViewer
         public void GoToPageAtIndex(int page)
         {
             picture.Image = ExportAsImage(page);
-            CurrentPage = page;
         }
 
         /// <summary>The page (from 1) of the loaded document as a bitmap on white; Nothing when it has no such page.</summary>
@@ -70,7 +66,6 @@ namespace Syncfusion.Windows.Forms.PdfViewer
         public void Unload()
         {
             picture.Image = null;
-            CurrentPage = 0;
             doc = null;
         }
     }

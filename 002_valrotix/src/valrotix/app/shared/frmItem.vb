@@ -7,6 +7,22 @@ Namespace valrotix.app.[shared]
 Partial Public Class frmItem
     Inherits valrotix.[shared].win.frmMax
 
+    Public Sub New()
+        MyBase.New()
+        BuildLayout()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the item prepIDX: its row heads the form. The header's boxes are bound here by hand,
+    ''' since their Names are hidden strings that name no column.
+    ''' </summary>
+    Public Overrides Function PrepForm(ByRef oView As valrotix.[shared].win.clsWinView, ByVal prepMode As valrotix.[shared].EnumfrmMode, ByVal prepIDX As String, Optional ByVal strXML As String = "") As Boolean
+        InitData("select * from items where itemid = " & CInt(Val(prepIDX)), "", oView, prepMode, prepIDX, strXML)
+        txt_ItemCode.DataBindings.Add("Text", dsForm, strT & ".itemcode")
+        txt_ItemName.DataBindings.Add("Text", dsForm, strT & ".itemname")
+        Return True
+    End Function
+
     ''' <summary>
     ''' When stepping in the debugger, Step Into passes over this method.
     ''' </summary>
@@ -33,24 +49,24 @@ Partial Public Class frmItem
         ' down do that.
         Me.UltraTabPageControl1 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.PanelInv = New System.Windows.Forms.Panel()
-        Me.txtShelfLife = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_ShelfLife = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.cmbItemSizeID = New Infragistics.Win.UltraWinGrid.UltraCombo()
-        Me.txtOldCode = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-        Me.txtOldName = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.cmb_ItemSizeID = New Infragistics.Win.UltraWinGrid.UltraCombo()
+        Me.txt_OldCode = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_OldName = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.cmbSubcatID = New Infragistics.Win.UltraWinGrid.UltraCombo()
+        Me.cmb_subcatID = New Infragistics.Win.UltraWinGrid.UltraCombo()
         Me.UltraTabPageControl2 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.CtlItemVMS21 = New valrotix.[shared].win.ctlItemVMS2()
         Me.UltraTabPageControl3 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
-        Me.cmbSValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
-        Me.cmbPValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
-        Me.cmbZValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
-        Me.cmbYValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
-        Me.cmbXValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.cmb_sValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.cmb_pValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.cmb_zValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.cmb_yValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.cmb_xValue = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
         Me.lblS = New System.Windows.Forms.Label()
         Me.lblP = New System.Windows.Forms.Label()
         Me.lblZ = New System.Windows.Forms.Label()
@@ -58,43 +74,43 @@ Partial Public Class frmItem
         Me.lblX = New System.Windows.Forms.Label()
         Me.UltraTabPageControl4 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
         Me.PanelSection = New System.Windows.Forms.Panel()
-        Me.txtSectionDim3 = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_SectionDim3 = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.lblDim3 = New System.Windows.Forms.Label()
-        Me.txtSectionDim2 = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_SectionDim2 = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.lblDim2 = New System.Windows.Forms.Label()
-        Me.txtSectionDim1 = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_SectionDim1 = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.lblDim1 = New System.Windows.Forms.Label()
-        Me.txtBOMMatSection = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_BOMMatSection = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.PanelWtNo = New System.Windows.Forms.Panel()
         Me.Label13 = New System.Windows.Forms.Label()
-        Me.txtWtPerNo = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_wtperno = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.PanelPerMtr = New System.Windows.Forms.Panel()
-        Me.txtAreaPerMtr = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_AreaPerMtr = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.txtWtPerMtr = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_WtPerMtr = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.PanelThk = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.txtBOMThk = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_BOMThk = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.UltraTabPageControl5 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl()
-        Me.cmbSelectVMSType = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
+        Me.cmb_SelectVMSType = New Infragistics.Win.UltraWinEditors.UltraComboEditor()
         Me.UltraLabel11 = New Infragistics.Win.Misc.UltraLabel()
         Me.Label11 = New System.Windows.Forms.Label()
-        Me.txtApplication = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_Application = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.btnCopySpec = New Infragistics.Win.Misc.UltraButton()
-        Me.chkMatListOK = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
-        Me.chkQtyAsReq = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
-        Me.txtQtyDef = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.chk_MatListOK = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
+        Me.chk_QtyAsReq = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
+        Me.txt_QtyDef = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.txtMatSpec = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-        Me.txtShortName = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_MatSpec = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_ShortName = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.cmbCostingItemID = New Infragistics.Win.UltraWinGrid.UltraCombo()
+        Me.cmb_CostingItemID = New Infragistics.Win.UltraWinGrid.UltraCombo()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.btnSave = New Infragistics.Win.Misc.UltraButton()
         Me.btnCancel = New Infragistics.Win.Misc.UltraButton()
@@ -102,13 +118,13 @@ Partial Public Class frmItem
         Me.UltraTabControl1 = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.UltraTabSharedControlsPage1 = New Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.txtItemCode = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-        Me.txtItemName = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_ItemCode = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
+        Me.txt_ItemName = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
-        Me.cmbUnit = New Infragistics.Win.UltraWinGrid.UltraCombo()
-        Me.chkBOMNonStd = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
+        Me.ComboUnit = New Infragistics.Win.UltraWinGrid.UltraCombo()
+        Me.chk_BOMNonStd = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
         ' dsForm and dsCombo are not created in this method, so they must already exist when it
         ' runs. If either is Nothing, the BeginInit call throws NullReferenceException. Every
         ' BeginInit and SuspendLayout from here down is paired with an EndInit or ResumeLayout at
@@ -117,48 +133,48 @@ Partial Public Class frmItem
         CType(Me.dsCombo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabPageControl1.SuspendLayout()
         Me.PanelInv.SuspendLayout()
-        CType(Me.txtShelfLife, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbItemSizeID, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtOldCode, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtOldName, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbSubcatID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_ShelfLife, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_ItemSizeID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_OldCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_OldName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_subcatID, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabPageControl2.SuspendLayout()
         Me.UltraTabPageControl3.SuspendLayout()
-        CType(Me.cmbSValue, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbPValue, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbZValue, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbYValue, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbXValue, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_sValue, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_pValue, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_zValue, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_yValue, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_xValue, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabPageControl4.SuspendLayout()
         Me.PanelSection.SuspendLayout()
-        CType(Me.txtSectionDim3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtSectionDim2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtSectionDim1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtBOMMatSection, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_SectionDim3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_SectionDim2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_SectionDim1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_BOMMatSection, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelWtNo.SuspendLayout()
-        CType(Me.txtWtPerNo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_wtperno, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelPerMtr.SuspendLayout()
-        CType(Me.txtAreaPerMtr, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtWtPerMtr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_AreaPerMtr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_WtPerMtr, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelThk.SuspendLayout()
-        CType(Me.txtBOMThk, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_BOMThk, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabPageControl5.SuspendLayout()
-        CType(Me.cmbSelectVMSType, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtApplication, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.chkMatListOK, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.chkQtyAsReq, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtQtyDef, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtMatSpec, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtShortName, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbCostingItemID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_SelectVMSType, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_Application, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chk_MatListOK, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chk_QtyAsReq, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_QtyDef, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_MatSpec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_ShortName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb_CostingItemID, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel4.SuspendLayout()
         CType(Me.UltraTabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabControl1.SuspendLayout()
         Me.Panel1.SuspendLayout()
-        CType(Me.txtItemCode, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtItemName, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cmbUnit, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.chkBOMNonStd, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_ItemCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_ItemName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ComboUnit, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chk_BOMNonStd, System.ComponentModel.ISupportInitialize).BeginInit()
         ' The form's own layout is suspended last and resumed last, so its children settle before
         ' the form lays itself out.
         Me.SuspendLayout()
@@ -166,12 +182,12 @@ Partial Public Class frmItem
         'UltraTabPageControl1
         '
         Me.UltraTabPageControl1.Controls.Add(Me.PanelInv)
-        Me.UltraTabPageControl1.Controls.Add(Me.txtOldCode)
-        Me.UltraTabPageControl1.Controls.Add(Me.txtOldName)
+        Me.UltraTabPageControl1.Controls.Add(Me.txt_OldCode)
+        Me.UltraTabPageControl1.Controls.Add(Me.txt_OldName)
         Me.UltraTabPageControl1.Controls.Add(Me.Label7)
         Me.UltraTabPageControl1.Controls.Add(Me.Label8)
         Me.UltraTabPageControl1.Controls.Add(Me.Label1)
-        Me.UltraTabPageControl1.Controls.Add(Me.cmbSubcatID)
+        Me.UltraTabPageControl1.Controls.Add(Me.cmb_subcatID)
         ' The far-off location keeps this page out of view. Its Size of 724 by 389 is the same for
         ' every page, so controls placed on it must fit within that area.
         Me.UltraTabPageControl1.Location = New System.Drawing.Point(-10000, -10000)
@@ -180,10 +196,10 @@ Partial Public Class frmItem
         '
         'PanelInv
         '
-        Me.PanelInv.Controls.Add(Me.txtShelfLife)
+        Me.PanelInv.Controls.Add(Me.txt_ShelfLife)
         Me.PanelInv.Controls.Add(Me.Label10)
         Me.PanelInv.Controls.Add(Me.Label4)
-        Me.PanelInv.Controls.Add(Me.cmbItemSizeID)
+        Me.PanelInv.Controls.Add(Me.cmb_ItemSizeID)
         ' Docked to the bottom of the page, since 219 + 170 = 389, the page height. Child
         ' coordinates in this panel are relative to the panel, not the page. For example,
         ' cmbItemSizeID at panel y 39 sits at page y 258, and txtShelfLife at panel y 67 sits at
@@ -196,11 +212,11 @@ Partial Public Class frmItem
         '
         'txtShelfLife
         '
-        Me.txtShelfLife.Location = New System.Drawing.Point(167, 67)
-        Me.txtShelfLife.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19080)
-        Me.txtShelfLife.Size = New System.Drawing.Size(142, 21)
-        Me.txtShelfLife.TabIndex = 70
-        Me.txtShelfLife.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19110)
+        Me.txt_ShelfLife.Location = New System.Drawing.Point(167, 67)
+        Me.txt_ShelfLife.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19080)
+        Me.txt_ShelfLife.Size = New System.Drawing.Size(142, 21)
+        Me.txt_ShelfLife.TabIndex = 70
+        Me.txt_ShelfLife.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19110)
         '
         'Label10
         '
@@ -224,32 +240,32 @@ Partial Public Class frmItem
         '
         'cmbItemSizeID
         '
-        Me.cmbItemSizeID.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19280)
-        Me.cmbItemSizeID.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19294)
-        Me.cmbItemSizeID.Location = New System.Drawing.Point(167, 39)
+        Me.cmb_ItemSizeID.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19280)
+        Me.cmb_ItemSizeID.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19294)
+        Me.cmb_ItemSizeID.Location = New System.Drawing.Point(167, 39)
         ' At most 15 rows show in the drop-down before it scrolls.
-        Me.cmbItemSizeID.MaxDropDownItems = 15
-        Me.cmbItemSizeID.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19318)
-        Me.cmbItemSizeID.Size = New System.Drawing.Size(376, 22)
-        Me.cmbItemSizeID.TabIndex = 64
-        Me.cmbItemSizeID.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19350)
-        Me.cmbItemSizeID.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19376)
+        Me.cmb_ItemSizeID.MaxDropDownItems = 15
+        Me.cmb_ItemSizeID.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19318)
+        Me.cmb_ItemSizeID.Size = New System.Drawing.Size(376, 22)
+        Me.cmb_ItemSizeID.TabIndex = 64
+        Me.cmb_ItemSizeID.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19350)
+        Me.cmb_ItemSizeID.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19376)
         '
         'txtOldCode
         '
-        Me.txtOldCode.Location = New System.Drawing.Point(167, 45)
-        Me.txtOldCode.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19396)
-        Me.txtOldCode.Size = New System.Drawing.Size(240, 21)
-        Me.txtOldCode.TabIndex = 53
-        Me.txtOldCode.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19422)
+        Me.txt_OldCode.Location = New System.Drawing.Point(167, 45)
+        Me.txt_OldCode.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19396)
+        Me.txt_OldCode.Size = New System.Drawing.Size(240, 21)
+        Me.txt_OldCode.TabIndex = 53
+        Me.txt_OldCode.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19422)
         '
         'txtOldName
         '
-        Me.txtOldName.Location = New System.Drawing.Point(167, 81)
-        Me.txtOldName.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19458)
-        Me.txtOldName.Size = New System.Drawing.Size(376, 21)
-        Me.txtOldName.TabIndex = 52
-        Me.txtOldName.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19484)
+        Me.txt_OldName.Location = New System.Drawing.Point(167, 81)
+        Me.txt_OldName.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19458)
+        Me.txt_OldName.Size = New System.Drawing.Size(376, 21)
+        Me.txt_OldName.TabIndex = 52
+        Me.txt_OldName.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19484)
         '
         'Label7
         '
@@ -283,15 +299,15 @@ Partial Public Class frmItem
         '
         'cmbSubcatID
         '
-        Me.cmbSubcatID.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19688)
-        Me.cmbSubcatID.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19702)
-        Me.cmbSubcatID.Location = New System.Drawing.Point(167, 12)
-        Me.cmbSubcatID.MaxDropDownItems = 15
-        Me.cmbSubcatID.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19726)
-        Me.cmbSubcatID.Size = New System.Drawing.Size(376, 22)
-        Me.cmbSubcatID.TabIndex = 18
-        Me.cmbSubcatID.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19754)
-        Me.cmbSubcatID.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19780)
+        Me.cmb_subcatID.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19688)
+        Me.cmb_subcatID.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19702)
+        Me.cmb_subcatID.Location = New System.Drawing.Point(167, 12)
+        Me.cmb_subcatID.MaxDropDownItems = 15
+        Me.cmb_subcatID.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19726)
+        Me.cmb_subcatID.Size = New System.Drawing.Size(376, 22)
+        Me.cmb_subcatID.TabIndex = 18
+        Me.cmb_subcatID.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19754)
+        Me.cmb_subcatID.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(19780)
         '
         'UltraTabPageControl2
         '
@@ -308,18 +324,18 @@ Partial Public Class frmItem
         Me.CtlItemVMS21.Font = New System.Drawing.Font(Global.StringDecryptor.Strings2.KVhKw3jxK(19844), 8.25!)
         Me.CtlItemVMS21.ItemVMSID = 0
         Me.CtlItemVMS21.Location = New System.Drawing.Point(0, 0)
-        Me.CtlItemVMS21.VMSMode = valrotix.[shared].EnumVMSMode.Edit
+        Me.CtlItemVMS21.Mode = valrotix.[shared].EnumVMSMode.Item
         Me.CtlItemVMS21.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19858)
         Me.CtlItemVMS21.Size = New System.Drawing.Size(724, 389)
         Me.CtlItemVMS21.TabIndex = 0
         '
         'UltraTabPageControl3
         '
-        Me.UltraTabPageControl3.Controls.Add(Me.cmbSValue)
-        Me.UltraTabPageControl3.Controls.Add(Me.cmbPValue)
-        Me.UltraTabPageControl3.Controls.Add(Me.cmbZValue)
-        Me.UltraTabPageControl3.Controls.Add(Me.cmbYValue)
-        Me.UltraTabPageControl3.Controls.Add(Me.cmbXValue)
+        Me.UltraTabPageControl3.Controls.Add(Me.cmb_sValue)
+        Me.UltraTabPageControl3.Controls.Add(Me.cmb_pValue)
+        Me.UltraTabPageControl3.Controls.Add(Me.cmb_zValue)
+        Me.UltraTabPageControl3.Controls.Add(Me.cmb_yValue)
+        Me.UltraTabPageControl3.Controls.Add(Me.cmb_xValue)
         Me.UltraTabPageControl3.Controls.Add(Me.lblS)
         Me.UltraTabPageControl3.Controls.Add(Me.lblP)
         Me.UltraTabPageControl3.Controls.Add(Me.lblZ)
@@ -331,45 +347,45 @@ Partial Public Class frmItem
         '
         'cmbSValue
         '
-        Me.cmbSValue.Location = New System.Drawing.Point(319, 172)
-        Me.cmbSValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19930)
-        Me.cmbSValue.Size = New System.Drawing.Size(272, 21)
+        Me.cmb_sValue.Location = New System.Drawing.Point(319, 172)
+        Me.cmb_sValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19930)
+        Me.cmb_sValue.Size = New System.Drawing.Size(272, 21)
         ' Combo TabIndex values run 173 for X through 177 for S, so Tab moves through them top to
         ' bottom. The labels, at 168 to 172, do not take focus.
-        Me.cmbSValue.TabIndex = 177
-        Me.cmbSValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19954)
+        Me.cmb_sValue.TabIndex = 177
+        Me.cmb_sValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(19954)
         '
         'cmbPValue
         '
-        Me.cmbPValue.Location = New System.Drawing.Point(319, 140)
-        Me.cmbPValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19992)
-        Me.cmbPValue.Size = New System.Drawing.Size(272, 21)
-        Me.cmbPValue.TabIndex = 176
-        Me.cmbPValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20016)
+        Me.cmb_pValue.Location = New System.Drawing.Point(319, 140)
+        Me.cmb_pValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19992)
+        Me.cmb_pValue.Size = New System.Drawing.Size(272, 21)
+        Me.cmb_pValue.TabIndex = 176
+        Me.cmb_pValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20016)
         '
         'cmbZValue
         '
-        Me.cmbZValue.Location = New System.Drawing.Point(319, 108)
-        Me.cmbZValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20054)
-        Me.cmbZValue.Size = New System.Drawing.Size(272, 21)
-        Me.cmbZValue.TabIndex = 175
-        Me.cmbZValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20078)
+        Me.cmb_zValue.Location = New System.Drawing.Point(319, 108)
+        Me.cmb_zValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20054)
+        Me.cmb_zValue.Size = New System.Drawing.Size(272, 21)
+        Me.cmb_zValue.TabIndex = 175
+        Me.cmb_zValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20078)
         '
         'cmbYValue
         '
-        Me.cmbYValue.Location = New System.Drawing.Point(319, 76)
-        Me.cmbYValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20116)
-        Me.cmbYValue.Size = New System.Drawing.Size(272, 21)
-        Me.cmbYValue.TabIndex = 174
-        Me.cmbYValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20140)
+        Me.cmb_yValue.Location = New System.Drawing.Point(319, 76)
+        Me.cmb_yValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20116)
+        Me.cmb_yValue.Size = New System.Drawing.Size(272, 21)
+        Me.cmb_yValue.TabIndex = 174
+        Me.cmb_yValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20140)
         '
         'cmbXValue
         '
-        Me.cmbXValue.Location = New System.Drawing.Point(319, 44)
-        Me.cmbXValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20178)
-        Me.cmbXValue.Size = New System.Drawing.Size(272, 21)
-        Me.cmbXValue.TabIndex = 173
-        Me.cmbXValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20202)
+        Me.cmb_xValue.Location = New System.Drawing.Point(319, 44)
+        Me.cmb_xValue.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20178)
+        Me.cmb_xValue.Size = New System.Drawing.Size(272, 21)
+        Me.cmb_xValue.TabIndex = 173
+        Me.cmb_xValue.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20202)
         '
         'lblS
         '
@@ -423,7 +439,7 @@ Partial Public Class frmItem
         '
         'UltraTabPageControl4
         '
-        Me.UltraTabPageControl4.Controls.Add(Me.chkBOMNonStd)
+        Me.UltraTabPageControl4.Controls.Add(Me.chk_BOMNonStd)
         ' The page's panels are stacked with 8-pixel gaps: PanelThk spans 60 to 100, PanelPerMtr
         ' 108 to 180, PanelSection 188 to 300 and PanelWtNo 308 to 348, all inside the 389-pixel
         ' page. chkBOMNonStd sits above them at 30 to 54. Setting a panel's Visible or Enabled
@@ -441,13 +457,13 @@ Partial Public Class frmItem
         '
         'PanelSection
         '
-        Me.PanelSection.Controls.Add(Me.txtSectionDim3)
+        Me.PanelSection.Controls.Add(Me.txt_SectionDim3)
         Me.PanelSection.Controls.Add(Me.lblDim3)
-        Me.PanelSection.Controls.Add(Me.txtSectionDim2)
+        Me.PanelSection.Controls.Add(Me.txt_SectionDim2)
         Me.PanelSection.Controls.Add(Me.lblDim2)
-        Me.PanelSection.Controls.Add(Me.txtSectionDim1)
+        Me.PanelSection.Controls.Add(Me.txt_SectionDim1)
         Me.PanelSection.Controls.Add(Me.lblDim1)
-        Me.PanelSection.Controls.Add(Me.txtBOMMatSection)
+        Me.PanelSection.Controls.Add(Me.txt_BOMMatSection)
         Me.PanelSection.Controls.Add(Me.Label16)
         Me.PanelSection.Location = New System.Drawing.Point(34, 188)
         Me.PanelSection.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20524)
@@ -456,11 +472,11 @@ Partial Public Class frmItem
         '
         'txtSectionDim3
         '
-        Me.txtSectionDim3.Location = New System.Drawing.Point(136, 80)
-        Me.txtSectionDim3.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20552)
-        Me.txtSectionDim3.Size = New System.Drawing.Size(142, 21)
-        Me.txtSectionDim3.TabIndex = 67
-        Me.txtSectionDim3.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20586)
+        Me.txt_SectionDim3.Location = New System.Drawing.Point(136, 80)
+        Me.txt_SectionDim3.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20552)
+        Me.txt_SectionDim3.Size = New System.Drawing.Size(142, 21)
+        Me.txt_SectionDim3.TabIndex = 67
+        Me.txt_SectionDim3.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20586)
         '
         'lblDim3
         '
@@ -474,11 +490,11 @@ Partial Public Class frmItem
         '
         'txtSectionDim2
         '
-        Me.txtSectionDim2.Location = New System.Drawing.Point(136, 56)
-        Me.txtSectionDim2.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20690)
-        Me.txtSectionDim2.Size = New System.Drawing.Size(142, 21)
-        Me.txtSectionDim2.TabIndex = 65
-        Me.txtSectionDim2.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20724)
+        Me.txt_SectionDim2.Location = New System.Drawing.Point(136, 56)
+        Me.txt_SectionDim2.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20690)
+        Me.txt_SectionDim2.Size = New System.Drawing.Size(142, 21)
+        Me.txt_SectionDim2.TabIndex = 65
+        Me.txt_SectionDim2.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20724)
         '
         'lblDim2
         '
@@ -492,11 +508,11 @@ Partial Public Class frmItem
         '
         'txtSectionDim1
         '
-        Me.txtSectionDim1.Location = New System.Drawing.Point(136, 32)
-        Me.txtSectionDim1.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20828)
-        Me.txtSectionDim1.Size = New System.Drawing.Size(142, 21)
-        Me.txtSectionDim1.TabIndex = 63
-        Me.txtSectionDim1.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20862)
+        Me.txt_SectionDim1.Location = New System.Drawing.Point(136, 32)
+        Me.txt_SectionDim1.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20828)
+        Me.txt_SectionDim1.Size = New System.Drawing.Size(142, 21)
+        Me.txt_SectionDim1.TabIndex = 63
+        Me.txt_SectionDim1.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(20862)
         '
         'lblDim1
         '
@@ -510,11 +526,11 @@ Partial Public Class frmItem
         '
         'txtBOMMatSection
         '
-        Me.txtBOMMatSection.Location = New System.Drawing.Point(136, 8)
-        Me.txtBOMMatSection.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20966)
-        Me.txtBOMMatSection.Size = New System.Drawing.Size(142, 21)
-        Me.txtBOMMatSection.TabIndex = 61
-        Me.txtBOMMatSection.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21004)
+        Me.txt_BOMMatSection.Location = New System.Drawing.Point(136, 8)
+        Me.txt_BOMMatSection.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(20966)
+        Me.txt_BOMMatSection.Size = New System.Drawing.Size(142, 21)
+        Me.txt_BOMMatSection.TabIndex = 61
+        Me.txt_BOMMatSection.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21004)
         '
         'Label16
         '
@@ -529,7 +545,7 @@ Partial Public Class frmItem
         'PanelWtNo
         '
         Me.PanelWtNo.Controls.Add(Me.Label13)
-        Me.PanelWtNo.Controls.Add(Me.txtWtPerNo)
+        Me.PanelWtNo.Controls.Add(Me.txt_wtperno)
         Me.PanelWtNo.Controls.Add(Me.Label18)
         Me.PanelWtNo.Location = New System.Drawing.Point(34, 308)
         Me.PanelWtNo.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21108)
@@ -548,11 +564,11 @@ Partial Public Class frmItem
         '
         'txtWtPerNo
         '
-        Me.txtWtPerNo.Location = New System.Drawing.Point(136, 10)
-        Me.txtWtPerNo.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21170)
-        Me.txtWtPerNo.Size = New System.Drawing.Size(142, 21)
-        Me.txtWtPerNo.TabIndex = 60
-        Me.txtWtPerNo.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21196)
+        Me.txt_wtperno.Location = New System.Drawing.Point(136, 10)
+        Me.txt_wtperno.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21170)
+        Me.txt_wtperno.Size = New System.Drawing.Size(142, 21)
+        Me.txt_wtperno.TabIndex = 60
+        Me.txt_wtperno.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21196)
         '
         'Label18
         '
@@ -566,9 +582,9 @@ Partial Public Class frmItem
         '
         'PanelPerMtr
         '
-        Me.PanelPerMtr.Controls.Add(Me.txtAreaPerMtr)
+        Me.PanelPerMtr.Controls.Add(Me.txt_AreaPerMtr)
         Me.PanelPerMtr.Controls.Add(Me.Label12)
-        Me.PanelPerMtr.Controls.Add(Me.txtWtPerMtr)
+        Me.PanelPerMtr.Controls.Add(Me.txt_WtPerMtr)
         Me.PanelPerMtr.Controls.Add(Me.Label15)
         Me.PanelPerMtr.Location = New System.Drawing.Point(50, 108)
         Me.PanelPerMtr.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21302)
@@ -577,11 +593,11 @@ Partial Public Class frmItem
         '
         'txtAreaPerMtr
         '
-        Me.txtAreaPerMtr.Location = New System.Drawing.Point(120, 40)
-        Me.txtAreaPerMtr.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21328)
-        Me.txtAreaPerMtr.Size = New System.Drawing.Size(142, 21)
-        Me.txtAreaPerMtr.TabIndex = 63
-        Me.txtAreaPerMtr.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21360)
+        Me.txt_AreaPerMtr.Location = New System.Drawing.Point(120, 40)
+        Me.txt_AreaPerMtr.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21328)
+        Me.txt_AreaPerMtr.Size = New System.Drawing.Size(142, 21)
+        Me.txt_AreaPerMtr.TabIndex = 63
+        Me.txt_AreaPerMtr.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21360)
         '
         'Label12
         '
@@ -595,11 +611,11 @@ Partial Public Class frmItem
         '
         'txtWtPerMtr
         '
-        Me.txtWtPerMtr.Location = New System.Drawing.Point(120, 8)
-        Me.txtWtPerMtr.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21466)
-        Me.txtWtPerMtr.Size = New System.Drawing.Size(142, 21)
-        Me.txtWtPerMtr.TabIndex = 61
-        Me.txtWtPerMtr.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21494)
+        Me.txt_WtPerMtr.Location = New System.Drawing.Point(120, 8)
+        Me.txt_WtPerMtr.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21466)
+        Me.txt_WtPerMtr.Size = New System.Drawing.Size(142, 21)
+        Me.txt_WtPerMtr.TabIndex = 61
+        Me.txt_WtPerMtr.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21494)
         '
         'Label15
         '
@@ -614,7 +630,7 @@ Partial Public Class frmItem
         'PanelThk
         '
         Me.PanelThk.Controls.Add(Me.Label17)
-        Me.PanelThk.Controls.Add(Me.txtBOMThk)
+        Me.PanelThk.Controls.Add(Me.txt_BOMThk)
         Me.PanelThk.Controls.Add(Me.Label14)
         Me.PanelThk.Location = New System.Drawing.Point(66, 60)
         Me.PanelThk.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21590)
@@ -633,11 +649,11 @@ Partial Public Class frmItem
         '
         'txtBOMThk
         '
-        Me.txtBOMThk.Location = New System.Drawing.Point(104, 10)
-        Me.txtBOMThk.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21650)
-        Me.txtBOMThk.Size = New System.Drawing.Size(142, 21)
-        Me.txtBOMThk.TabIndex = 60
-        Me.txtBOMThk.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21674)
+        Me.txt_BOMThk.Location = New System.Drawing.Point(104, 10)
+        Me.txt_BOMThk.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21650)
+        Me.txt_BOMThk.Size = New System.Drawing.Size(142, 21)
+        Me.txt_BOMThk.TabIndex = 60
+        Me.txt_BOMThk.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21674)
         '
         'Label14
         '
@@ -651,32 +667,32 @@ Partial Public Class frmItem
         '
         'UltraTabPageControl5
         '
-        Me.UltraTabPageControl5.Controls.Add(Me.cmbSelectVMSType)
+        Me.UltraTabPageControl5.Controls.Add(Me.cmb_SelectVMSType)
         Me.UltraTabPageControl5.Controls.Add(Me.UltraLabel11)
         Me.UltraTabPageControl5.Controls.Add(Me.Label11)
-        Me.UltraTabPageControl5.Controls.Add(Me.txtApplication)
+        Me.UltraTabPageControl5.Controls.Add(Me.txt_Application)
         Me.UltraTabPageControl5.Controls.Add(Me.btnCopySpec)
-        Me.UltraTabPageControl5.Controls.Add(Me.chkMatListOK)
-        Me.UltraTabPageControl5.Controls.Add(Me.chkQtyAsReq)
-        Me.UltraTabPageControl5.Controls.Add(Me.txtQtyDef)
+        Me.UltraTabPageControl5.Controls.Add(Me.chk_MatListOK)
+        Me.UltraTabPageControl5.Controls.Add(Me.chk_QtyAsReq)
+        Me.UltraTabPageControl5.Controls.Add(Me.txt_QtyDef)
         Me.UltraTabPageControl5.Controls.Add(Me.Label6)
         Me.UltraTabPageControl5.Controls.Add(Me.Label5)
-        Me.UltraTabPageControl5.Controls.Add(Me.txtMatSpec)
-        Me.UltraTabPageControl5.Controls.Add(Me.txtShortName)
+        Me.UltraTabPageControl5.Controls.Add(Me.txt_MatSpec)
+        Me.UltraTabPageControl5.Controls.Add(Me.txt_ShortName)
         Me.UltraTabPageControl5.Controls.Add(Me.Label19)
         Me.UltraTabPageControl5.Controls.Add(Me.Label9)
-        Me.UltraTabPageControl5.Controls.Add(Me.cmbCostingItemID)
+        Me.UltraTabPageControl5.Controls.Add(Me.cmb_CostingItemID)
         Me.UltraTabPageControl5.Location = New System.Drawing.Point(-10000, -10000)
         Me.UltraTabPageControl5.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21764)
         Me.UltraTabPageControl5.Size = New System.Drawing.Size(724, 389)
         '
         'cmbSelectVMSType
         '
-        Me.cmbSelectVMSType.Location = New System.Drawing.Point(178, 329)
-        Me.cmbSelectVMSType.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21808)
-        Me.cmbSelectVMSType.Size = New System.Drawing.Size(448, 21)
-        Me.cmbSelectVMSType.TabIndex = 147
-        Me.cmbSelectVMSType.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21846)
+        Me.cmb_SelectVMSType.Location = New System.Drawing.Point(178, 329)
+        Me.cmb_SelectVMSType.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(21808)
+        Me.cmb_SelectVMSType.Size = New System.Drawing.Size(448, 21)
+        Me.cmb_SelectVMSType.TabIndex = 147
+        Me.cmb_SelectVMSType.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(21846)
         '
         'UltraLabel11
         '
@@ -700,15 +716,15 @@ Partial Public Class frmItem
         '
         'txtApplication
         '
-        Me.txtApplication.AcceptsReturn = True
-        Me.txtApplication.Location = New System.Drawing.Point(178, 192)
+        Me.txt_Application.AcceptsReturn = True
+        Me.txt_Application.Location = New System.Drawing.Point(178, 192)
         ' With AcceptsReturn set, pressing Enter inserts a line break in the text instead of being
         ' passed on to the form.
-        Me.txtApplication.Multiline = True
-        Me.txtApplication.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22102)
-        Me.txtApplication.Size = New System.Drawing.Size(384, 40)
-        Me.txtApplication.TabIndex = 144
-        Me.txtApplication.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22136)
+        Me.txt_Application.Multiline = True
+        Me.txt_Application.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22102)
+        Me.txt_Application.Size = New System.Drawing.Size(384, 40)
+        Me.txt_Application.TabIndex = 144
+        Me.txt_Application.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22136)
         '
         'btnCopySpec
         '
@@ -726,27 +742,27 @@ Partial Public Class frmItem
         '
         'chkMatListOK
         '
-        Me.chkMatListOK.Location = New System.Drawing.Point(178, 272)
-        Me.chkMatListOK.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22250)
-        Me.chkMatListOK.Size = New System.Drawing.Size(232, 24)
-        Me.chkMatListOK.TabIndex = 142
-        Me.chkMatListOK.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22280)
+        Me.chk_MatListOK.Location = New System.Drawing.Point(178, 272)
+        Me.chk_MatListOK.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22250)
+        Me.chk_MatListOK.Size = New System.Drawing.Size(232, 24)
+        Me.chk_MatListOK.TabIndex = 142
+        Me.chk_MatListOK.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22280)
         '
         'chkQtyAsReq
         '
-        Me.chkQtyAsReq.Location = New System.Drawing.Point(346, 240)
-        Me.chkQtyAsReq.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22356)
-        Me.chkQtyAsReq.Size = New System.Drawing.Size(232, 24)
-        Me.chkQtyAsReq.TabIndex = 141
-        Me.chkQtyAsReq.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22384)
+        Me.chk_QtyAsReq.Location = New System.Drawing.Point(346, 240)
+        Me.chk_QtyAsReq.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22356)
+        Me.chk_QtyAsReq.Size = New System.Drawing.Size(232, 24)
+        Me.chk_QtyAsReq.TabIndex = 141
+        Me.chk_QtyAsReq.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22384)
         '
         'txtQtyDef
         '
-        Me.txtQtyDef.Location = New System.Drawing.Point(178, 240)
-        Me.txtQtyDef.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22442)
-        Me.txtQtyDef.Size = New System.Drawing.Size(142, 21)
-        Me.txtQtyDef.TabIndex = 140
-        Me.txtQtyDef.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22466)
+        Me.txt_QtyDef.Location = New System.Drawing.Point(178, 240)
+        Me.txt_QtyDef.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22442)
+        Me.txt_QtyDef.Size = New System.Drawing.Size(142, 21)
+        Me.txt_QtyDef.TabIndex = 140
+        Me.txt_QtyDef.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22466)
         '
         'Label6
         '
@@ -770,23 +786,23 @@ Partial Public Class frmItem
         '
         'txtMatSpec
         '
-        Me.txtMatSpec.AcceptsReturn = True
-        Me.txtMatSpec.Location = New System.Drawing.Point(178, 136)
+        Me.txt_MatSpec.AcceptsReturn = True
+        Me.txt_MatSpec.Location = New System.Drawing.Point(178, 136)
         ' Same as txtApplication: Enter adds a new line in the specification text rather than
         ' leaving the box.
-        Me.txtMatSpec.Multiline = True
-        Me.txtMatSpec.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22618)
-        Me.txtMatSpec.Size = New System.Drawing.Size(384, 48)
-        Me.txtMatSpec.TabIndex = 137
-        Me.txtMatSpec.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22644)
+        Me.txt_MatSpec.Multiline = True
+        Me.txt_MatSpec.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22618)
+        Me.txt_MatSpec.Size = New System.Drawing.Size(384, 48)
+        Me.txt_MatSpec.TabIndex = 137
+        Me.txt_MatSpec.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22644)
         '
         'txtShortName
         '
-        Me.txtShortName.Location = New System.Drawing.Point(178, 82)
-        Me.txtShortName.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22680)
-        Me.txtShortName.Size = New System.Drawing.Size(240, 21)
-        Me.txtShortName.TabIndex = 66
-        Me.txtShortName.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22710)
+        Me.txt_ShortName.Location = New System.Drawing.Point(178, 82)
+        Me.txt_ShortName.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22680)
+        Me.txt_ShortName.Size = New System.Drawing.Size(240, 21)
+        Me.txt_ShortName.TabIndex = 66
+        Me.txt_ShortName.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22710)
         '
         'Label19
         '
@@ -810,15 +826,15 @@ Partial Public Class frmItem
         '
         'cmbCostingItemID
         '
-        Me.cmbCostingItemID.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(22884)
-        Me.cmbCostingItemID.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(22898)
-        Me.cmbCostingItemID.Location = New System.Drawing.Point(178, 51)
-        Me.cmbCostingItemID.MaxDropDownItems = 15
-        Me.cmbCostingItemID.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22922)
-        Me.cmbCostingItemID.Size = New System.Drawing.Size(456, 22)
-        Me.cmbCostingItemID.TabIndex = 64
-        Me.cmbCostingItemID.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22960)
-        Me.cmbCostingItemID.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(22986)
+        Me.cmb_CostingItemID.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(22884)
+        Me.cmb_CostingItemID.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(22898)
+        Me.cmb_CostingItemID.Location = New System.Drawing.Point(178, 51)
+        Me.cmb_CostingItemID.MaxDropDownItems = 15
+        Me.cmb_CostingItemID.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(22922)
+        Me.cmb_CostingItemID.Size = New System.Drawing.Size(456, 22)
+        Me.cmb_CostingItemID.TabIndex = 64
+        Me.cmb_CostingItemID.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(22960)
+        Me.cmb_CostingItemID.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(22986)
         '
         'Panel4
         '
@@ -919,12 +935,12 @@ Partial Public Class frmItem
         '
         'Panel1
         '
-        Me.Panel1.Controls.Add(Me.txtItemCode)
-        Me.Panel1.Controls.Add(Me.txtItemName)
+        Me.Panel1.Controls.Add(Me.txt_ItemCode)
+        Me.Panel1.Controls.Add(Me.txt_ItemName)
         Me.Panel1.Controls.Add(Me.Label3)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.Label22)
-        Me.Panel1.Controls.Add(Me.cmbUnit)
+        Me.Panel1.Controls.Add(Me.ComboUnit)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23386)
@@ -934,24 +950,24 @@ Partial Public Class frmItem
         'txtItemCode
         '
         Appearance8.FontData.SizeInPoints = 10.0!
-        Me.txtItemCode.Appearance = Appearance8
-        Me.txtItemCode.Location = New System.Drawing.Point(168, 12)
-        Me.txtItemCode.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23402)
-        Me.txtItemCode.Size = New System.Drawing.Size(296, 24)
+        Me.txt_ItemCode.Appearance = Appearance8
+        Me.txt_ItemCode.Location = New System.Drawing.Point(168, 12)
+        Me.txt_ItemCode.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23402)
+        Me.txt_ItemCode.Size = New System.Drawing.Size(296, 24)
         ' Tab order in the header panel runs cmbUnit (25), then txtItemName (29), then txtItemCode
         ' (30). This differs from the on-screen order, where the code box sits above the name box.
-        Me.txtItemCode.TabIndex = 30
-        Me.txtItemCode.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23430)
+        Me.txt_ItemCode.TabIndex = 30
+        Me.txt_ItemCode.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23430)
         '
         'txtItemName
         '
         Appearance9.FontData.SizeInPoints = 10.0!
-        Me.txtItemName.Appearance = Appearance9
-        Me.txtItemName.Location = New System.Drawing.Point(168, 44)
-        Me.txtItemName.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23466)
-        Me.txtItemName.Size = New System.Drawing.Size(456, 24)
-        Me.txtItemName.TabIndex = 29
-        Me.txtItemName.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23494)
+        Me.txt_ItemName.Appearance = Appearance9
+        Me.txt_ItemName.Location = New System.Drawing.Point(168, 44)
+        Me.txt_ItemName.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23466)
+        Me.txt_ItemName.Size = New System.Drawing.Size(456, 24)
+        Me.txt_ItemName.TabIndex = 29
+        Me.txt_ItemName.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23494)
         '
         'Label3
         '
@@ -988,31 +1004,31 @@ Partial Public Class frmItem
         Appearance10.BackColor = System.Drawing.SystemColors.ControlLightLight
         ' Read-only, but the combo still uses its own light background so it matches the editable
         ' fields beside it.
-        Me.cmbUnit.Appearance = Appearance10
-        Me.cmbUnit.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(23678)
-        Me.cmbUnit.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(23692)
-        Me.cmbUnit.Font = New System.Drawing.Font(Global.StringDecryptor.Strings2.KVhKw3jxK(23712), 10.0!)
-        Me.cmbUnit.Location = New System.Drawing.Point(544, 12)
-        Me.cmbUnit.MaxDropDownItems = 15
-        Me.cmbUnit.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23726)
+        Me.ComboUnit.Appearance = Appearance10
+        Me.ComboUnit.DataMember = Global.StringDecryptor.Strings2.KVhKw3jxK(23678)
+        Me.ComboUnit.DisplayMember = Global.StringDecryptor.Strings2.KVhKw3jxK(23692)
+        Me.ComboUnit.Font = New System.Drawing.Font(Global.StringDecryptor.Strings2.KVhKw3jxK(23712), 10.0!)
+        Me.ComboUnit.Location = New System.Drawing.Point(544, 12)
+        Me.ComboUnit.MaxDropDownItems = 15
+        Me.ComboUnit.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23726)
         ' The user cannot change the unit through this combo. Its value can only come from code or
         ' data binding.
-        Me.cmbUnit.ReadOnly = True
-        Me.cmbUnit.Size = New System.Drawing.Size(72, 25)
-        Me.cmbUnit.TabIndex = 25
-        Me.cmbUnit.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23748)
-        Me.cmbUnit.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(23774)
+        Me.ComboUnit.ReadOnly = True
+        Me.ComboUnit.Size = New System.Drawing.Size(72, 25)
+        Me.ComboUnit.TabIndex = 25
+        Me.ComboUnit.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23748)
+        Me.ComboUnit.ValueMember = Global.StringDecryptor.Strings2.KVhKw3jxK(23774)
         '
         'chkBOMNonStd
         '
-        Me.chkBOMNonStd.Location = New System.Drawing.Point(170, 30)
-        Me.chkBOMNonStd.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23794)
-        Me.chkBOMNonStd.Size = New System.Drawing.Size(232, 24)
+        Me.chk_BOMNonStd.Location = New System.Drawing.Point(170, 30)
+        Me.chk_BOMNonStd.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(23794)
+        Me.chk_BOMNonStd.Size = New System.Drawing.Size(232, 24)
         ' chkBOMNonStd shares TabIndex 142 with chkMatListOK, and txtSectionDim2 shares 65 with
         ' PanelSection. TabIndex only orders controls within the same parent, so these values do
         ' not clash.
-        Me.chkBOMNonStd.TabIndex = 142
-        Me.chkBOMNonStd.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23824)
+        Me.chk_BOMNonStd.TabIndex = 142
+        Me.chk_BOMNonStd.Text = Global.StringDecryptor.Strings2.KVhKw3jxK(23824)
         '
         'frmItem
         '
@@ -1040,55 +1056,55 @@ Partial Public Class frmItem
         Me.UltraTabPageControl1.PerformLayout()
         Me.PanelInv.ResumeLayout(False)
         Me.PanelInv.PerformLayout()
-        CType(Me.txtShelfLife, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbItemSizeID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtOldCode, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtOldName, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbSubcatID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_ShelfLife, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_ItemSizeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_OldCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_OldName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_subcatID, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UltraTabPageControl2.ResumeLayout(False)
         Me.UltraTabPageControl3.ResumeLayout(False)
         Me.UltraTabPageControl3.PerformLayout()
-        CType(Me.cmbSValue, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbPValue, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbZValue, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbYValue, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbXValue, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_sValue, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_pValue, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_zValue, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_yValue, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_xValue, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UltraTabPageControl4.ResumeLayout(False)
         Me.PanelSection.ResumeLayout(False)
         Me.PanelSection.PerformLayout()
-        CType(Me.txtSectionDim3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtSectionDim2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtSectionDim1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtBOMMatSection, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_SectionDim3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_SectionDim2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_SectionDim1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_BOMMatSection, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelWtNo.ResumeLayout(False)
         Me.PanelWtNo.PerformLayout()
-        CType(Me.txtWtPerNo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_wtperno, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelPerMtr.ResumeLayout(False)
         Me.PanelPerMtr.PerformLayout()
-        CType(Me.txtAreaPerMtr, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtWtPerMtr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_AreaPerMtr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_WtPerMtr, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelThk.ResumeLayout(False)
         Me.PanelThk.PerformLayout()
-        CType(Me.txtBOMThk, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_BOMThk, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UltraTabPageControl5.ResumeLayout(False)
         Me.UltraTabPageControl5.PerformLayout()
-        CType(Me.cmbSelectVMSType, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtApplication, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.chkMatListOK, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.chkQtyAsReq, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtQtyDef, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtMatSpec, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtShortName, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbCostingItemID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_SelectVMSType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_Application, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chk_MatListOK, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chk_QtyAsReq, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_QtyDef, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_MatSpec, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_ShortName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb_CostingItemID, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel4.ResumeLayout(False)
         CType(Me.UltraTabControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UltraTabControl1.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
-        CType(Me.txtItemCode, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtItemName, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cmbUnit, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.chkBOMNonStd, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_ItemCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_ItemName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ComboUnit, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chk_BOMNonStd, System.ComponentModel.ISupportInitialize).EndInit()
         ' Passing False means the form does not lay itself out here. The layout runs on the next
         ' layout pass.
         Me.ResumeLayout(False)
