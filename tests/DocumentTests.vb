@@ -47,7 +47,13 @@ Module Docs
                                     If Not answered Then tm.Start()
                                 End Sub
             tm.Start()
-            act()
+            Try
+                act()
+            Finally
+                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                    f.Close()
+                Next
+            End Try
         End Using
         Assert.True(answered)
     End Sub
@@ -159,6 +165,7 @@ Public Class PdfStoreTests
         Assert.Equal({"Are you sure you want to delete the file"}, UI.Run(Sub() c.btnRemoveFTP.PerformClick(), DialogResult.Yes))
         Assert.Equal("", c.docSource)
         Assert.False(myFTP.DeleteFile(address))
+        c.FindForm.Close()
     End Sub
 
     <Fact>
@@ -171,6 +178,7 @@ Public Class PdfStoreTests
         Assert.Equal("xdg-open " & notes, Opened(Sub() c.btnViewFile.PerformClick()))
         c.btnClearFile.PerformClick()
         Assert.Equal({"", ""}, {c.TextDocFile.Text, c.docSource})
+        c.FindForm.Close()
     End Sub
 
     <Fact>
@@ -191,6 +199,7 @@ Public Class PdfStoreTests
                                                           If v IsNot Nothing Then v.Close()
                                                           Return v IsNot Nothing
                                                       End Function)
+        c.FindForm.Close()
         Docs.Init(True)
         Dim notes As String = Path.Combine(Dir, "notes.txt")
         File.WriteAllText(notes, "ftp notes")
@@ -198,6 +207,7 @@ Public Class PdfStoreTests
         Dim temp As String = Path.Combine(Path.GetTempPath(), "temp.txt")
         Assert.Equal("xdg-open " & temp, Opened(Sub() c.btnViewFTP.PerformClick()))
         Assert.Equal("ftp notes", File.ReadAllText(temp))
+        c.FindForm.Close()
     End Sub
 End Class
 

@@ -84,7 +84,8 @@ namespace C1.C1Report
                     for (int c = 0; c < cols.Length; c++)
                     {
                         object v = Data.Rows[r][c];
-                        if (v is IConvertible && !(v is string) && !(v is bool) && !(v is DateTime) && !(v is char))
+                        TypeCode t = Convert.GetTypeCode(v);
+                        if (t >= TypeCode.SByte && t <= TypeCode.Decimal)
                             rec(0x0003, cell(r + 2, c).Concat(BitConverter.GetBytes(Convert.ToDouble(v))).ToArray());
                         else
                             label(r + 2, c, Convert.ToString(v));
