@@ -12,9 +12,8 @@ End Class
 ''' boundary, descrip), each value the child of its filter through clientfilterid (rFilterID).
 ''' </summary>
 Public Class clsFiltData
-    Public ds As New DataSet("filters")
-    Public filts As DataTable, vals As DataTable
-    Public rFilterID As DataRelation
+    Private ds As New DataSet("filters"), filts As DataTable
+    Public vals As DataTable, rFilterID As DataRelation
 
     Public Sub New()
         filts = myUtils.AddTable(ds, SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, "select * from clientfilters"), "filts", 0)
