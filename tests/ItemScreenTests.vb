@@ -44,15 +44,18 @@ Public Module ItemData
         Return f
     End Function
 
-    ''' <summary>Runs act, which opens a dialog T, and handles the dialog with answer once it shows; the dialog is closed after.</summary>
+    ''' <summary>
+    ''' Runs act, which opens a dialog T, and handles the dialog with answer once it shows; the
+    ''' dialog is closed and then disposed (Mono's finalizer of an undisposed owned form throws).
+    ''' </summary>
     Public Sub OnDialog(Of T As Form)(ByVal act As Action, ByVal answer As Action(Of T))
-        Dim failure As Exception = Nothing, seen As Boolean = False
+        Dim failure As Exception = Nothing, seen As T = Nothing
         Using tm As New Timer With {.Interval = 100}
             AddHandler tm.Tick, Sub()
                                     Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
                                     If d Is Nothing Then Return
                                     tm.Stop()
-                                    seen = True
+                                    seen = d
                                     Try
                                         answer(d)
                                     Catch ex As Exception
@@ -63,7 +66,8 @@ Public Module ItemData
             tm.Start()
             act()
         End Using
-        Assert.True(seen, GetType(T).Name & " did not open")
+        Assert.True(seen IsNot Nothing, GetType(T).Name & " did not open")
+        seen.Dispose()
         If failure IsNot Nothing Then Throw failure
     End Sub
 
