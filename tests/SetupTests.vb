@@ -41,10 +41,11 @@ Public Class SetupTests
     Private Function Setup(ByVal answer As Action(Of Form), Optional ByVal reply As DialogResult = DialogResult.OK) As Boolean
         Dim result As Boolean
         shown.Clear()
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.Visible AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso Not shown.Contains(f) Then
+                                       If f.Visible AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso Not shown.Contains(f) AndAlso Not before.Contains(f) Then
                                            shown.Add(f)
                                            answer(f)
                                        End If

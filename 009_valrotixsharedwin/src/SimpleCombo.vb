@@ -48,11 +48,6 @@ Public Class SimpleCombo
         UltraTextEditor1.Text = If(r Is Nothing, "", myUtils.cStrTN(r(DisplayMember)))
     End Sub
 
-    ''' <summary>A click chooses the row, also the one the grid shows as selected at first.</summary>
-    Private Sub UltraGrid1_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles UltraGrid1.CellClick
-        If e.RowIndex >= 0 Then UltraGrid1.Rows(e.RowIndex).Selected = True
-    End Sub
-
     Private Sub UltraGrid1_AfterSelectChange(ByVal sender As Object, ByVal e As AfterSelectChangeEventArgs) Handles UltraGrid1.AfterSelectChange
         Dim row As UltraGridRow = UltraGrid1.Rows.FirstOrDefault(Function(r) r.Selected)
         If row IsNot Nothing Then ShowRow(myUtils.RowOf(row))

@@ -226,6 +226,13 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
+        // The view selects a row by itself when it binds: show the grid's own selection instead.
+        protected override void OnDataBindingComplete(DataGridViewBindingCompleteEventArgs e)
+        {
+            base.OnDataBindingComplete(e);
+            if (syncing == 0) SyncSelectionToView();
+        }
+
         protected override void OnSelectionChanged(EventArgs e)
         {
             base.OnSelectionChanged(e);
