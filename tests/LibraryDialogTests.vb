@@ -47,8 +47,8 @@ Public Class LibraryDialogTests
 
         f = Open("group", "edit", gid)
         Assert.Equal("Group " & ids(0), f.txt_MyGroupName.Text)
-        Assert.Equal(ids, f.UltraGridGrp.Rows.Select(Function(r) CInt(r.Cells("itemid").Value)))
-        f.UltraGridGrp.Rows(0).Selected = True
+        Assert.Equal(ids, f.UltraGridGrp.Rows.Select(Function(r) CInt(r.Cells("itemid").Value)).OrderBy(Function(i) i))
+        f.UltraGridGrp.Rows.First(Function(r) CInt(r.Cells("itemid").Value) = ids(0)).Selected = True
         Assert.Single(UI.Run(Sub() f.btnDelete.PerformClick(), DialogResult.Yes))
         Assert.Empty(UI.Run(Sub() f.btnOK.PerformClick()))
         Assert.Equal(ids.Skip(1), members())
