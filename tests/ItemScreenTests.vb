@@ -93,6 +93,22 @@ Public Class ItemScreenTests
     End Sub
 
     <Fact>
+    Public Sub SaveAndOKSaveTheItemCancelClosesWithoutSaving()
+        Dim ids = NewItem("", Nothing)
+        For i As Integer = 0 To 2
+            Using f = Screen(ids(0))
+                Dim btn = {f.btnSave, f.btnCancel, f.btnOK}(i)
+                f.txt_ItemName.Focus()
+                f.txt_ItemName.Text = "Name " & i
+                btn.Focus()
+                btn.PerformClick()
+                Assert.Equal(i = 0, f.Visible)
+                Assert.Equal(If(i = 1, "Name 0", "Name " & i), CStr(Sql("select itemname from items where itemid = @p0", ids(0))))
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SelectingARevisionFillsItsDetailsSpecsAndBOM()
         Dim ids = NewItem("", Nothing, "1.0", "1.1")
         Dim st As Integer = CInt(Sql("insert into stanspecs (specnum, writeas) values ('IS 1', 'IS 1') returning stanspecid"))

@@ -10,6 +10,7 @@ Partial Public Class frmItem
     Public Sub New()
         MyBase.New()
         BuildLayout()
+        myWinForms.SetButtonConf(btnOK, btnCancel, btnSave, Nothing)
     End Sub
 
     ''' <summary>
@@ -20,6 +21,13 @@ Partial Public Class frmItem
         InitData("select * from items where itemid = " & CInt(Val(prepIDX)), "", oView, prepMode, prepIDX, strXML)
         txt_ItemCode.DataBindings.Add("Text", dsForm, strT & ".itemcode")
         txt_ItemName.DataBindings.Add("Text", dsForm, strT & ".itemname")
+        Return True
+    End Function
+
+    ''' <summary>Saves the item's row.</summary>
+    Public Overrides Function VSave() As Boolean
+        cm.EndCurrentEdit()
+        valrotix.[shared].win.SQLHelper2.SaveResults(myRow.Row.Table, sqlForm, Nothing, False, "")
         Return True
     End Function
 
