@@ -64,7 +64,7 @@ Public Class SpecVersionTests
     End Sub
 
     <Fact>
-    Public Sub EditingAVersionInUseAddsANewVersionWithItsNumbers()
+    Public Sub EditingAVersionInUseAddsANewVersionWithItsOwnNumbers()
         Dim ids = NewItem("", Nothing, "1.0")
         Dim parent = NewItem("", Nothing, "1.0")
         Sql("insert into itemvmsbom (itemvmsid, childitemvmsid, qty) values (@p0, @p1, 1)", parent(1), ids(1))
@@ -72,11 +72,12 @@ Public Class SpecVersionTests
             Dim msgs = UI.Run(Sub() OnDialog(Of frmSpecs2)(Sub() f.CtlItemVMS21.btnEdit.PerformClick(),
                 Sub(d)
                     Assert.Equal(EnumfrmMode.acAddM, d.frmMode)
-                    Assert.Equal({"1", "0", "K1.0"}, {d.txt_SpecNum.Text, d.txt_RevNum.Text, d.txt_KanSpecs.Text})
+                    Assert.Equal({"", "", "2", ""}, {d.txt_SpecNum.Text, d.txt_RevNum.Text, d.txt_VMSIndex.Text, d.txt_KanSpecs.Text})
                     d.btnOK.PerformClick()
                 End Sub), DialogResult.Yes)
             Assert.Equal({"This version is used in 1 bill of materials." & vbCrLf & "Would you like to add a new version?"}, msgs)
-            Assert.Equal(2, Rows("select 1 from itemvms where itemid = @p0 and specnum = 1 and revnum = 0 and kanspecs = 'K1.0'", ids(0)))
+            Assert.Equal(1, Rows("select 1 from itemvms where itemid = @p0 and specnum = 1 and revnum = 0", ids(0)))
+            Assert.Equal(1, Rows("select 1 from itemvms where itemid = @p0 and specnum is null and vmsindex = 2 and kanspecs is null", ids(0)))
         End Using
     End Sub
 

@@ -23,12 +23,10 @@ Friend Class frmSpecs2
             Dim strVMSUsage As String = VMSUtils.GiveVMSUsage(prepIDX)
             If strVMSUsage <> "" Then
                 ' Editing a version reported in use offers to start a new version instead, which
-                ' switches the whole form to new mode with a copy of this version.
+                ' switches the whole form to new mode.
                 result = MsgBox(strVMSUsage & vbCrLf & "Would you like to add a new version?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, myApp.Vars("appname"))
                 If result = MsgBoxResult.Yes Then
                     prepMode = EnumfrmMode.eNew
-                    prepIDXOrg = prepIDX
-                    blnRepeat = True
                 End If
             End If
         ElseIf prepMode = EnumfrmMode.eClone Then
@@ -47,11 +45,11 @@ Friend Class frmSpecs2
             dtDetails = SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, strSQL).Tables(0)
             If dtDetails.Rows.Count > 0 Then
                 ' The merge copies every field of the source version, so the id is cleared to save
-                ' as a new row, and revnum and specnum are put back from vBag where it holds them.
-                myUtils.MergeDataRow(myRow.Row, dtDetails.Rows(0), "", False, "")
+                ' as a new row, and revnum and specnum are put back from vBag.
+                myUtils.MergeDataRow(myRow.Row, dtDetails.Rows(0), "", True, "")
                 myRow("itemvmsid") = System.DBNull.Value
-                myRow("revnum") = If(vBag("revnum"), myRow("revnum"))
-                myRow("specnum") = If(vBag("specnum"), myRow("specnum"))
+                myRow("revnum") = vBag("revnum")
+                myRow("specnum") = vBag("specnum")
             End If
         End If
         ' A positive subcatid makes this a category version; otherwise it is an item version, and

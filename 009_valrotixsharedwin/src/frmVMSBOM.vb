@@ -59,7 +59,7 @@ Namespace Global.valrotix.app.mdata
             If Not CanSave Then Return False
             Dim dt As DataTable = pView.mainGrid.myDS.Tables(0)
             Dim r As DataRow = If(frmMode = EnumfrmMode.acEditM, myUtils.RowOf(pView.ContextRow), dt.NewRow)
-            myUtils.MergeDataRow(r, dsCombo.Tables("versions").Select("childitemvmsid = " & CInt(cmb_childitemvmsid.Value))(0), "", False, "")
+            myUtils.MergeDataRow(r, dsCombo.Tables("versions").Select("childitemvmsid = " & CInt(cmb_childitemvmsid.Value))(0), "", True, "")
             r("qty") = CDbl(txt_qty.Text)
             r("qtyformula") = If(txt_qtyformula.Text = "", DBNull.Value, CObj(txt_qtyformula.Text))
             If r.RowState = DataRowState.Detached Then dt.Rows.Add(r)

@@ -68,23 +68,24 @@ Public Module myUtils
 
     ''' <summary>
     ''' Copies into rTo the fields of rFrom that it has by name, but those listed in strSkip (comma
-    ''' separated); with accept the row is then taken as unchanged. strOnly, when given, limits the
-    ''' copy to the fields it lists.
+    ''' separated); with asChange the copy is a change of the row (a new row stays new, to be saved),
+    ''' else the row is then taken as unchanged. strOnly, when given, limits the copy to the fields
+    ''' it lists.
     ''' </summary>
-    Public Sub MergeDataRow(ByVal rTo As DataRow, ByVal rFrom As DataRow, ByVal strSkip As String, ByVal accept As Boolean, ByVal strOnly As String)
+    Public Sub MergeDataRow(ByVal rTo As DataRow, ByVal rFrom As DataRow, ByVal strSkip As String, ByVal asChange As Boolean, ByVal strOnly As String)
         For Each c As DataColumn In rFrom.Table.Columns
             If rTo.Table.Columns.Contains(c.ColumnName) AndAlso Not rTo.Table.Columns(c.ColumnName).ReadOnly _
                 AndAlso Not IsInList(c.ColumnName, strSkip.Split(","c)) AndAlso (strOnly = "" OrElse IsInList(c.ColumnName, strOnly.Split(","c))) Then
                 rTo(c.ColumnName) = rFrom(c)
             End If
         Next
-        If accept Then rTo.AcceptChanges()
+        If Not asChange Then rTo.AcceptChanges()
     End Sub
 
     ''' <summary>Copies a saved row into the grid row showing it, which stays unchanged; no grid row, nothing to do.</summary>
     Public Sub MergeGridRow(ByVal gRow As UltraGridRow, ByVal r As DataRow)
         Dim rTo As DataRow = RowOf(gRow)
-        If rTo IsNot Nothing Then MergeDataRow(rTo, r, "", True, "")
+        If rTo IsNot Nothing Then MergeDataRow(rTo, r, "", False, "")
     End Sub
 
     ''' <summary>Marks the rows deleted.</summary>
