@@ -88,6 +88,7 @@ Public Class SpecVersionTests
         Using f = Screen(ids(0))
             OnDialog(Of frmSpecs2)(Sub() f.CtlItemVMS21.btnEdit.PerformClick(),
                 Sub(d)
+                    Assert.Equal("Standard Spec", d.UltraGrid1.Columns("writeas").HeaderText)
                     OnDialog(Of frmStSpec)(Sub() d.btnAdd.PerformClick(),
                         Sub(s)
                             s.txt_SpecNum.Text = name

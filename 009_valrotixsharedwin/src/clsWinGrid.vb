@@ -67,19 +67,14 @@ Public Class clsWinGrid
         mGrid.AutoResizeColumns(If(blnAll, DataGridViewAutoSizeColumnsMode.AllCells, DataGridViewAutoSizeColumnsMode.AllCellsExceptHeader))
     End Sub
 
-    ''' <summary>Heads the columns by "field|caption" pairs (comma separated); with blnHideOthers the other columns are hidden.</summary>
+    ''' <summary>
+    ''' Heads the columns by "field|caption" pairs (comma separated); with blnHideOthers the other
+    ''' columns are hidden. Kept in the settings (MAPCOLS, MAPHIDE), they hold for columns to come.
+    ''' </summary>
     Public Sub MapCols(ByVal band As Integer, ByVal blnHideOthers As Boolean, ByVal strMap As String)
-        Dim map As New clsCollecString(Of String)
-        For Each pair As String In strMap.Split(","c)
-            If pair.Contains("|") Then map(pair.Split("|"c)(0).Trim) = pair.Split("|"c)(1)
-        Next
-        For Each c As DataGridViewColumn In mGrid.Columns
-            If map.ContainsKey(c.DataPropertyName) Then
-                c.HeaderText = map(c.DataPropertyName)
-            ElseIf blnHideOthers Then
-                c.Visible = False
-            End If
-        Next
+        myCMain("MAPCOLS") = strMap
+        myCMain("MAPHIDE") = blnHideOthers
+        ApplyConf()
     End Sub
 
     ''' <summary>Colours the rows whose field is true.</summary>
@@ -190,10 +185,15 @@ Public Class clsWinGrid
         Next
     End Sub
 
-    ''' <summary>Shows the settings of myCMain on the grid: HIDECOLS hides the columns it lists, AutoRowHt fits the rows to their text.</summary>
+    ''' <summary>Shows the settings of myCMain on the grid: HIDECOLS hides the columns it lists, MAPCOLS heads them (MapCols), AutoRowHt fits the rows to their text.</summary>
     Friend Sub ApplyConf()
+        Dim map As New clsCollecString(Of String)
+        For Each pair As String In myUtils.cStrTN(myCMain("MAPCOLS")).Split(","c)
+            If pair.Contains("|") Then map(pair.Split("|"c)(0).Trim) = pair.Split("|"c)(1)
+        Next
         For Each c As DataGridViewColumn In mGrid.Columns
-            c.Visible = Not myUtils.IsInList(c.DataPropertyName, myUtils.cStrTN(myCMain("HIDECOLS")).Split(","c))
+            c.Visible = Not myUtils.IsInList(c.DataPropertyName, myUtils.cStrTN(myCMain("HIDECOLS")).Split(","c)) AndAlso (map.ContainsKey(c.DataPropertyName) OrElse Not myUtils.cBoolTN(myCMain("MAPHIDE")))
+            If map.ContainsKey(c.DataPropertyName) Then c.HeaderText = map(c.DataPropertyName)
             c.ReadOnly = noEdit.Contains(c.DataPropertyName, StringComparer.OrdinalIgnoreCase) OrElse (blnFormEdit AndAlso Not String.Equals(c.DataPropertyName, TickField, StringComparison.OrdinalIgnoreCase))
         Next
         mGrid.AutoSizeRowsMode = If(myUtils.cBoolTN(myCMain("AutoRowHt")), DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
