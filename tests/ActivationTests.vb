@@ -10,11 +10,9 @@ Public Class ActivationTests
         Return f
     End Function
 
-    ''' <summary>Fills the licence panel; the key box's mask (a hidden string) is cleared so a key can be typed.</summary>
     Private Sub Fill(ByVal f As frmActivate)
         f.txtUser.Text = "user"
         f.txtCompany.Text = "company"
-        f.txtKey.Mask = ""
         f.txtKey.Text = "KEY-1234"
     End Sub
 
@@ -61,6 +59,7 @@ Public Class ActivationTests
                 Assert.Equal({"Error opening license"}, UI.Run(Sub() f.btnNext.PerformClick()))
                 Assert.Same(f.Start, f.TabControl1.SelectedTab)
                 Assert.False(f.btnBack.Enabled)
+                Assert.Equal("KEY-1234", If(rb Is f.rbEmail, f.txtLicEmail, f.txtLicWeb).Text)
             Next
         End Using
     End Sub
@@ -84,6 +83,31 @@ Public Class ActivationTests
             Assert.True(p.WaitForExit(60000), "the wizard waited for input")
             Assert.Equal(CInt(ApplicationExitCode.Cancelled), p.ExitCode)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub InstallerLaunchesTheWizardWithTheContextsSwitches()
+        Dim exe As String = GetType(frmActivate).Assembly.Location
+        Dim tool As String = IO.Path.GetFullPath(Application.StartupPath & "/../../../../stubs/installutil/bin/Debug/net48/installutil.exe")
+        Dim user As String = "ann" & Process.GetCurrentProcess().Id
+        Using p As Process = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" /targetdir=valrotix.shared.activation.exe /user={1} /launchhost=yes ""{2}""", tool, user, exe)) With {.UseShellExecute = False})
+            Assert.True(p.WaitForExit(60000), "the installer waited")
+            Assert.Equal(0, p.ExitCode)
+        End Using
+        Dim wizard As Process = Nothing, cmd As String() = Nothing
+        Assert.True(Threading.SpinWait.SpinUntil(Function()
+                                                     For Each q As Process In Process.GetProcesses()
+                                                         Try
+                                                             cmd = IO.File.ReadAllText("/proc/" & q.Id & "/cmdline").Split(ChrW(0))
+                                                         Catch ex As IO.IOException
+                                                             Continue For
+                                                         End Try
+                                                         If cmd.Contains("/targetdir=valrotix.shared.activation.exe/user=" & user) Then wizard = q : Return True
+                                                     Next
+                                                     Return False
+                                                 End Function, 30000), "no program was launched with the helper's switches")
+        wizard.Kill()
+        Assert.Equal(exe, cmd(1))
     End Sub
 
     <Fact>

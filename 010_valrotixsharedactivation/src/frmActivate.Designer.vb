@@ -619,7 +619,6 @@ Partial Class frmActivate
         Me.txtKey.Font = New System.Drawing.Font(StringLookup.Strings2.cz(4162), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtKey.Location = New System.Drawing.Point(117, 49)
         Me.txtKey.Margin = New System.Windows.Forms.Padding(2)
-        Me.txtKey.Mask = StringLookup.Strings2.cz(4188)
         Me.txtKey.Name = StringLookup.Strings2.cz(4252)
         Me.txtKey.Size = New System.Drawing.Size(298, 21)
         Me.txtKey.TabIndex = 5

@@ -230,8 +230,8 @@ Partial Public Class frmActivate
             errList.Add("Inventory Code not entered")
         End If
 
-        If Len(Trim(txtKey.Text)) = 0 OrElse txtKey.MaskedTextProvider?.AssignedEditPositionCount = 0 Then
-            ' The license is only opened when a key was entered; the mask's literals alone are no key.
+        If Len(Trim(txtKey.Text)) = 0 Then
+            ' The license is only opened when a key was entered.
             errList.Add("License Key not entered")
         ElseIf LicenseUtils.OpenLicense(LicenseData, txtKey.Text) = False Then
             errList.Add("Error opening license")
