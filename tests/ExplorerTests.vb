@@ -152,7 +152,12 @@ Public Class ExplorerTests
     <Fact>
     Public Sub TypedPathOpensOnEnterOrGoAndAMissingOneChangesNothing()
         Using f = Open("*")
+            ' The address toolbar (12114) is hidden until it is ticked in the toolbar area's right-click menu.
+            Dim menu As ContextMenuStrip = f._MainForm_Toolbars_Dock_Area_Top.ContextMenuStrip
+            menu.Show(f._MainForm_Toolbars_Dock_Area_Top, Point.Empty)
+            menu.Items(StringDecryptor.Strings2.KVhKw3jxK(12114)).PerformClick()
             Dim combo As ToolStripComboBox = CType(Tool(f, 12156), ToolStripComboBox)
+            Assert.True(combo.Visible)
             Dim enter As MethodInfo = GetType(ToolStripControlHost).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
             combo.Text = tree.Entry("Beta")
             enter.Invoke(combo, {New KeyPressEventArgs(ChrW(13))})

@@ -338,6 +338,7 @@ namespace Infragistics.Win.UltraWinToolbars
     public class UltraToolbarsManager : Component, ISupportInitialize
     {
         internal readonly List<UltraToolbarsDockArea> DockAreas = new List<UltraToolbarsDockArea>();
+        ContextMenuStrip toolbarsMenu;
         bool initializing;
 
         public UltraToolbarsManager()
@@ -380,6 +381,7 @@ namespace Infragistics.Win.UltraWinToolbars
             var area = TopArea();
             if (area == null) return;
             area.SuspendLayout();
+            area.ContextMenuStrip = ToolbarsMenu();
             foreach (var old in area.Controls.OfType<ToolStrip>().ToArray()) { area.Controls.Remove(old); old.Dispose(); }
             foreach (var tb in Toolbars) tb.Strip = null;
             // With Dock = Top the last control added is docked first, so add the lowest row last.
@@ -391,6 +393,7 @@ namespace Infragistics.Win.UltraWinToolbars
                 strip.Tag = tb;
                 strip.Dock = DockStyle.Top;
                 strip.GripStyle = ToolStripGripStyle.Hidden;
+                strip.ContextMenuStrip = area.ContextMenuStrip;
                 foreach (var t in tb.NonInheritedTools) AddItem(strip.Items, t, tb.IsMainMenuBar);
                 strip.Visible = tb.Visible;
                 strip.SizeChanged += (s, e) => SizeDockAreas();
@@ -399,6 +402,20 @@ namespace Infragistics.Win.UltraWinToolbars
             }
             area.ResumeLayout(true);
             SizeDockAreas();
+        }
+
+        /// <summary>The dock area's right-click menu: each toolbar by its Text, ticked when visible; choosing one shows or hides it.</summary>
+        ContextMenuStrip ToolbarsMenu()
+        {
+            if (toolbarsMenu != null) return toolbarsMenu;
+            toolbarsMenu = new ContextMenuStrip();
+            toolbarsMenu.Opening += (s, e) =>
+            {
+                toolbarsMenu.Items.Clear();
+                foreach (var tb in Toolbars) { var t = tb; toolbarsMenu.Items.Add(new ToolStripMenuItem(t.Text, null, (o, a) => t.Visible = !t.Visible) { Name = t.Key, Checked = t.Visible }); }
+                e.Cancel = false;
+            };
+            return toolbarsMenu;
         }
 
         internal void SizeDockAreas()
