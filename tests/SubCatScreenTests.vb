@@ -75,12 +75,17 @@ Public Class SubCatScreenTests
                     Assert.Equal(i, Array.FindIndex(lists, Function(l) l.Visible))
                     Assert.Equal(DockStyle.Fill, lists(i).Dock)
                 Next
-                f.UltraTabControl5.Tabs(2).Selected = True
+                ' Each tab of the strip down the left is clicked in the middle of its own place.
+                Dim strip As ToolStrip = f.UltraTabControl5.Controls.OfType(Of ToolStrip)().Single()
+                Dim clickTab = Sub(i As Integer) UI.Click(strip, Point.Add(strip.Items(i).Bounds.Location, New Size(strip.Items(i).Width \ 2, strip.Items(i).Height \ 2)))
+                clickTab(2)
                 Assert.True(f.UGridParam.Visible AndAlso f.btnAddParam.Visible AndAlso f.btnDelParam.Visible)
                 Assert.False(f.PanelPrm.Visible)
-                f.UltraTabControl5.Tabs(1).Selected = True
+                clickTab(1)
                 Assert.True(f.cmb_vxDesTableColID.Visible)
                 Assert.False(f.UGridParam.Visible)
+                clickTab(0)
+                Assert.True(f.txt_xName.Visible)
             End Sub)
     End Sub
 

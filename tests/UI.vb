@@ -36,6 +36,14 @@ Public Class UI
         Next
     End Sub
 
+    ''' <summary>A left click at a point of a control, as the mouse gives it (move, press, release).</summary>
+    Public Shared Sub Click(ByVal c As Control, ByVal p As Point)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)
+        For Each name In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Next
+    End Sub
+
     ''' <summary>Shows a form and lets it handle its start-up messages.</summary>
     Public Shared Sub Show(ByVal f As Form)
         f.Show()

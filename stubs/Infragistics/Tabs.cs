@@ -166,6 +166,7 @@ namespace Infragistics.Win.UltraWinTabControl
                 {
                     int w = Math.Min(Math.Max(pref.Width, 60), r.Width);
                     header.Bounds = new Rectangle(r.X, r.Y, w, r.Height);
+                    header.PerformLayout();   // Mono leaves the buttons where the horizontal layout put them otherwise
                     r = new Rectangle(r.X + w, r.Y, Math.Max(0, r.Width - w), r.Height);
                 }
                 else
