@@ -48,10 +48,11 @@ Public Class LibraryDialogTests
         f = Open("group", "edit", gid)
         Assert.Equal("Group " & ids(0), f.txt_MyGroupName.Text)
         Assert.Equal(ids, f.UltraGridGrp.Rows.Select(Function(r) CInt(r.Cells("itemid").Value)).OrderBy(Function(i) i))
-        f.UltraGridGrp.Rows.First(Function(r) CInt(r.Cells("itemid").Value) = ids(0)).Selected = True
+        Dim first As Integer = f.UltraGridGrp.Rows(0).Cells("itemid").Value
+        UI.ClickRow(f.UltraGridGrp, 0)
         Assert.Single(UI.Run(Sub() f.btnDelete.PerformClick(), DialogResult.Yes))
         Assert.Empty(UI.Run(Sub() f.btnOK.PerformClick()))
-        Assert.Equal(ids.Skip(1), members())
+        Assert.Equal(ids.Where(Function(i) i <> first), members())
     End Sub
 
     <Fact>
@@ -66,10 +67,10 @@ Public Class LibraryDialogTests
         f.UltraButton3.PerformClick()
         Assert.Equal(DialogResult.None, f.DialogResult)
         Assert.Equal("", f.SimpleCombo1.Text)
-        grid.Rows(3).Selected = True
+        UI.ClickRow(grid, 0)
         f.UltraButton2.PerformClick()
         Assert.Equal(DialogResult.OK, f.DialogResult)
-        Assert.Equal({"2|South|eq|Region = South", "4|West|eq|Region = West"}, Vals(f, "value1", "dispValue", "opertype", "descrip"))
+        Assert.Equal({"2|South|eq|Region = South", "1|North|eq|Region = North"}, Vals(f, "value1", "dispValue", "opertype", "descrip"))
         f.Close()
     End Sub
 
@@ -78,10 +79,10 @@ Public Class LibraryDialogTests
         For Each def As String() In {New String() {"lookupsql", "select * from (values (1, ''N'', ''North''), (2, ''S'', ''South'')) as v(id, code, name)"}, New String() {"strenum", "1;N;North|2;S;South"}}
             Dim id = Col("insert into clientfilters (dispname, " & def(0) & ") values ('Region', '" & def(1) & "') returning clientfilterid")(0)
             Dim f As frmFilterEnumCode = Open("filterenumcode", id)
-            f.DoubleCombo1.UltraGrid1.Rows(1).Selected = True
-            Assert.Equal({"S", "South"}, {f.DoubleCombo1.TextCode, f.DoubleCombo1.TextName})
+            UI.ClickRow(f.DoubleCombo1.UltraGrid1, 0)
+            Assert.Equal({"N", "North"}, {f.DoubleCombo1.TextCode, f.DoubleCombo1.TextName})
             f.UltraButton2.PerformClick()
-            Assert.Equal({"2|South (Code:S)|Region = South (Code:S)"}, Vals(f, "value1", "dispValue", "descrip"))
+            Assert.Equal({"1|North (Code:N)|Region = North (Code:N)"}, Vals(f, "value1", "dispValue", "descrip"))
             f.Close()
         Next
     End Sub

@@ -44,6 +44,12 @@ Public Class UI
         Next
     End Sub
 
+    ''' <summary>Clicks the header of a grid's row, which selects the row.</summary>
+    Public Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer)
+        Dim r As Rectangle = grid.GetRowDisplayRectangle(row, True)
+        Click(grid, New Point(grid.RowHeadersWidth \ 2, r.Y + r.Height \ 2))
+    End Sub
+
     ''' <summary>Shows a form and lets it handle its start-up messages.</summary>
     Public Shared Sub Show(ByVal f As Form)
         f.Show()

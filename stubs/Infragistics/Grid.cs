@@ -162,6 +162,7 @@ namespace Infragistics.Win.UltraWinGrid
                 if (item is DataRowView v) v.Delete();
                 else l.Remove(item);
             }
+            SyncSelectionToView();
         }
 
         internal void ApplyOverride()
@@ -184,8 +185,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         protected override void OnColumnAdded(DataGridViewColumnEventArgs e) { base.OnColumnAdded(e); ApplySortMode(e.Column); }
 
-        protected override void OnDataSourceChanged(EventArgs e) { ResetRows(); base.OnDataSourceChanged(e); }
-        protected override void OnDataMemberChanged(EventArgs e) { ResetRows(); base.OnDataMemberChanged(e); }
+        protected override void OnDataSourceChanged(EventArgs e) { ResetRows(); base.OnDataSourceChanged(e); SyncSelectionToView(); }
+        protected override void OnDataMemberChanged(EventArgs e) { ResetRows(); base.OnDataMemberChanged(e); SyncSelectionToView(); }
         void ResetRows() { rowCache.Clear(); selectedKeys.Clear(); activeKey = null; }
 
         protected override void OnCurrentCellChanged(EventArgs e)
@@ -226,12 +227,15 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        // The view selects a row by itself when it binds: show the grid's own selection instead.
+        // The view selects a row by itself when it binds (under Mono after this event, so again once
+        // DataSource or DataMember has changed), when its window is made and after a delete: show the
+        // grid's own selection instead.
         protected override void OnDataBindingComplete(DataGridViewBindingCompleteEventArgs e)
         {
             base.OnDataBindingComplete(e);
             if (syncing == 0) SyncSelectionToView();
         }
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); SyncSelectionToView(); }
 
         protected override void OnSelectionChanged(EventArgs e)
         {
