@@ -36,6 +36,20 @@ Public Class UI
         Next
     End Sub
 
+    ''' <summary>A left click at a point of a control, as the mouse gives it (move, press, release).</summary>
+    Public Shared Sub Click(ByVal c As Control, ByVal p As Point)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)
+        For Each name In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Next
+    End Sub
+
+    ''' <summary>Clicks the header of a grid's row, which selects the row.</summary>
+    Public Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer)
+        Dim r As Rectangle = grid.GetRowDisplayRectangle(row, True)
+        Click(grid, New Point(grid.RowHeadersWidth \ 2, r.Y + r.Height \ 2))
+    End Sub
+
     ''' <summary>Shows a form and lets it handle its start-up messages.</summary>
     Public Shared Sub Show(ByVal f As Form)
         f.Show()
