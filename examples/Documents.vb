@@ -27,14 +27,15 @@ Module ExampleDocuments
         Return Nothing
     End Function
 
-    ''' <summary>ctlUpLoad on a form in edit mode over the FTP store ("ftp") or the file server folder ("file"), for the document named name (its extension its kind), stored at source (blank for none).</summary>
-    Public Function UpLoad(ByVal store As String, ByVal name As String, ByVal source As String) As Form
+    ''' <summary>ctlUpLoad on a form in edit mode over the FTP store ("ftp") or the file server folder ("file"), for the document named name (its extension its kind), stored at source (blank for none) with its password; on closing, prints the source and password the host would save.</summary>
+    Public Function UpLoad(ByVal store As String, ByVal name As String, ByVal source As String, ByVal password As String) As Form
         Dim ftp As Boolean = LCase(store) = "ftp"
         myApp.objAppExtender.UseFTPServer = ftp
         Dim f As New Form With {.Text = name, .ClientSize = New Drawing.Size(592, 40)}
         Dim c As New ctlUpLoad With {.Dock = DockStyle.Fill}
         f.Controls.Add(c)
-        c.Init(EnumfrmMode.mEdit, name, source, "", "/docs", If(IO.Path.HasExtension(name), IO.Path.GetExtension(name).TrimStart("."c), "*"), ftp)
+        AddHandler f.FormClosed, Sub() Console.WriteLine(c.docSource & vbLf & c.docPass)
+        c.Init(EnumfrmMode.mEdit, name, source, password, "/docs", If(IO.Path.HasExtension(name), IO.Path.GetExtension(name).TrimStart("."c), "*"), ftp)
         Return f
     End Function
 

@@ -18,7 +18,7 @@ Module Program
         ExampleDocuments.InitStores()
         Dim f As Form = Open(args)
         If f Is Nothing Then
-            Console.Error.WriteLine("usage: valrotix.example stspec new | stspec edit ID | group new [IDS] | group edit ID | filterenum ID | filterenumcode ID | filterdate ID | databrowser [TABLE...] | divider CAPTION | pdfview SOURCE DOCUMENT [PASSWORD] | upload ftp|file NAME.EXT [SOURCE] | mail")
+            Console.Error.WriteLine("usage: valrotix.example stspec new | stspec edit ID | group new [IDS] | group edit ID | filterenum ID | filterenumcode ID | filterdate ID | databrowser [TABLE...] | divider CAPTION | pdfview SOURCE DOCUMENT [PASSWORD] | upload ftp|file NAME.EXT [SOURCE [PASSWORD]] | mail")
             Environment.ExitCode = 2
             Return
         End If
@@ -35,7 +35,7 @@ Module Program
             Case "databrowser" : Return DataBrowser(args.Skip(1).ToArray)
             Case "divider" : Return Divider(arg(1))
             Case "pdfview" : Return ExampleDocuments.PDFView(arg(1), arg(2), arg(3))
-            Case "upload" : Return ExampleDocuments.UpLoad(arg(1), arg(2), arg(3))
+            Case "upload" : Return ExampleDocuments.UpLoad(arg(1), arg(2), arg(3), arg(4))
             Case "mail" : Return ExampleDocuments.Mail()
         End Select
         Return Nothing

@@ -182,6 +182,44 @@ Public Class PdfStoreTests
     End Sub
 
     <Fact>
+    Public Sub UploadPrintsWhatTheHostSavesAndReopensTheSecuredPdfWithIt()
+        Docs.Init(True)
+        Dim name As String = "Again " & Id & ".pdf", printed As New StringWriter, out As TextWriter = Console.Out
+        Dim c As ctlUpLoad = UpLoadControl("upload", "ftp", name)
+        Answering(Sub() c.btnBrowseFTP.PerformClick(), PickFile(c.OpenFileDialog1, Pdf))
+        c.btnUpLoadFTP.PerformClick()
+        Console.SetOut(printed)
+        c.FindForm.Close()
+        Console.SetOut(out)
+        Dim saved() As String = printed.ToString.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal({c.docSource, c.docPass}, saved)
+        c = UpLoadControl("upload", "ftp", name, saved(0), saved(1))
+        Answering(Sub() c.btnViewFTP.PerformClick(), Function()
+                                                         Dim v As frmPDFView = Shown(Of frmPDFView)()
+                                                         If v IsNot Nothing Then v.Close()
+                                                         Return v IsNot Nothing
+                                                     End Function)
+        c.FindForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FolderStoreViewsADrawingInTheCadViewerByItsPathInTheFolder()
+        Dim dwg As String = Path.Combine(Files, "sub", "part.dwg")
+        File.WriteAllText(dwg, "drawing")
+        Dim c As ctlUpLoad = UpLoadControl("upload", "file", "part.dwg", Path.Combine("sub", "part.dwg"))
+        Dim opened As String = ""
+        Answering(Sub() c.btnViewFile.PerformClick(), Function()
+                                                          Dim v As CadViewer.frmCadViewer = Shown(Of CadViewer.frmCadViewer)()
+                                                          If v Is Nothing Then Return False
+                                                          opened = v.CurrFile
+                                                          v.Close()
+                                                          Return True
+                                                      End Function)
+        Assert.Equal(dwg, opened)
+        c.FindForm.Close()
+    End Sub
+
+    <Fact>
     Public Sub DownloadToMemoryStreamReadsEitherStore()
         Dim bytes() As Byte = File.ReadAllBytes(Pdf)
         Dim m As New clsMultiFiler

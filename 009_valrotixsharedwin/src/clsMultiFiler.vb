@@ -17,10 +17,10 @@ Public Class clsMultiFiler
 
         ' Path.Combine returns str2 alone when str2 starts with a separator, so one leading
         ' separator is stripped to keep str1. Only one is removed, so a path starting with two
-        ' separators still replaces str1.
+        ' separators still replaces str1. A path already under str1 is kept as it is.
         Dim ch = Left(str2, 1)
 
-        If myUtils.IsInList(ch, Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar) Then
+        If myUtils.IsInList(ch, Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar) AndAlso Not str2.StartsWith(str1) Then
             str2 = Right(str2, str2.Length - 1)
         End If
 

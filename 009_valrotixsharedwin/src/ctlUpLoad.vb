@@ -216,7 +216,7 @@ Public Class ctlUpLoad
 
 
         If TextDocFile.Text.Trim.Length > 0 Then
-            filename = TextDocFile.Text
+            filename = IO.Path.Combine(myApp.objAppExtender.FileServerPath, TextDocFile.Text)
         End If
 
         btnView_Click(filename)

@@ -1,5 +1,6 @@
 ' Stand-in for the CAD viewer of the host program, which the program gives the library as
-' myApp.objAppExtender.fView to view drawings (DWG, DXF): a window that names the file it opened.
+' myApp.objAppExtender.fView to view drawings (DWG, DXF): a window that reads the file it is given and
+' names it with its size (False and the error for a file it can't read).
 Public Class frmCadViewer
     Inherits valrotix.shared.win.frmMax
     Implements IViewer
@@ -14,8 +15,13 @@ Public Class frmCadViewer
 
     Public Function OpenFile(ByVal filename As String) As Object Implements IViewer.OpenFile
         mFile = filename
-        lblFile.Text = filename
-        Return True
+        Try
+            lblFile.Text = filename & " (" & IO.File.ReadAllBytes(filename).Length & " bytes)"
+            Return True
+        Catch ex As Exception
+            lblFile.Text = filename & ": " & ex.Message
+            Return False
+        End Try
     End Function
 
     Public ReadOnly Property CurrFile() As String Implements IViewer.CurrFile

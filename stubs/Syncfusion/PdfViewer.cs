@@ -1,5 +1,6 @@
 // Stand-in for the Syncfusion PdfViewerControl (Syncfusion.Windows.Forms.PdfViewer, paid licence):
-// shows one page of a loaded document as a bitmap, rendered by Docnet.Core (pdfium).
+// shows one page of a loaded document as a bitmap, rendered by Docnet.Core (pdfium); with ShowToolBar, a
+// toolbar of previous page, next page and "page n of N".
 using System;
 using System.Drawing;
 using System.Drawing.Imaging;
@@ -16,15 +17,29 @@ namespace Syncfusion.Windows.Forms.PdfViewer
         /// <summary>Pixels per point of a rendered page (96 dpi).</summary>
         private const double Scale = 96.0 / 72.0;
         private readonly PictureBox picture = new PictureBox { SizeMode = PictureBoxSizeMode.AutoSize };
+        private readonly ToolStrip bar = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden, Visible = false };
+        private readonly ToolStripButton previous = new ToolStripButton("Previous") { Enabled = false };
+        private readonly ToolStripButton next = new ToolStripButton("Next") { Enabled = false };
+        private readonly ToolStripLabel pageLabel = new ToolStripLabel();
         private PdfLoadedDocument doc;
+        private bool showToolBar;
+        private int current;
 
         public PdfViewerControl()
         {
             AutoScroll = true;
             Controls.Add(picture);
+            previous.Click += (s, e) => GoToPageAtIndex(current - 1);
+            next.Click += (s, e) => GoToPageAtIndex(current + 1);
+            bar.Items.AddRange(new ToolStripItem[] { previous, next, pageLabel });
+            Controls.Add(bar);
         }
 
-        public bool ShowToolBar { get; set; }
+        public bool ShowToolBar
+        {
+            get { return showToolBar; }
+            set { showToolBar = bar.Visible = value; picture.Top = value ? bar.Height : 0; }
+        }
 
         public void Load(PdfLoadedDocument document)
         {
@@ -36,6 +51,11 @@ namespace Syncfusion.Windows.Forms.PdfViewer
         public void GoToPageAtIndex(int page)
         {
             picture.Image = ExportAsImage(page);
+            current = page;
+            int count = doc == null ? 0 : doc.Pages.Count;
+            previous.Enabled = page > 1;
+            next.Enabled = page < count;
+            pageLabel.Text = "page " + page + " of " + count;
         }
 
         /// <summary>The page (from 1) of the loaded document as a bitmap on white; Nothing when it has no such page.</summary>
