@@ -18,11 +18,12 @@ Module Program
         ExampleDocuments.InitStores()
         Dim f As Form = Open(args)
         If f Is Nothing Then
-            Console.Error.WriteLine("usage: valrotix.example stspec new | stspec edit ID | group new [IDS] | group edit ID | filterenum ID | filterenumcode ID | filterdate ID | databrowser [TABLE...] | divider CAPTION | pdfview SOURCE DOCUMENT [PASSWORD] | upload ftp|file NAME.EXT [SOURCE [PASSWORD]] | mail")
+            Console.Error.WriteLine("usage: valrotix.example stspec new | stspec edit ID | group new [IDS] | group edit ID | filterenum ID | filterenumcode ID | filterdate ID | databrowser [TABLE...] | divider CAPTION | recordselector TABLE | pdfview SOURCE DOCUMENT [PASSWORD] | upload ftp|file NAME.EXT [SOURCE [PASSWORD]] | mail")
             Environment.ExitCode = 2
             Return
         End If
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     ''' <summary>The dialog the command line names, prepared; Nothing for an unknown command.</summary>
@@ -34,6 +35,7 @@ Module Program
             Case "filterenum", "filterenumcode", "filterdate" : Return Filter(LCase(arg(0)), CInt(Val(arg(1))))
             Case "databrowser" : Return DataBrowser(args.Skip(1).ToArray)
             Case "divider" : Return Divider(arg(1))
+            Case "recordselector" : Return RecordSelector(arg(1))
             Case "pdfview" : Return ExampleDocuments.PDFView(arg(1), arg(2), arg(3))
             Case "upload" : Return ExampleDocuments.UpLoad(arg(1), arg(2), arg(3), arg(4))
             Case "mail" : Return ExampleDocuments.Mail()
@@ -106,6 +108,16 @@ Module Program
     Public Function Divider(ByVal caption As String) As Form
         Dim f As New Form
         f.Controls.Add(New DividerControl With {.Text = caption, .Dock = DockStyle.Top, .Height = 20})
+        Return f
+    End Function
+
+    ''' <summary>A form with a record selector over the rows of the table, titled with the first field of the record it moved to.</summary>
+    Public Function RecordSelector(ByVal table As String) As Form
+        Dim f As New Form With {.ClientSize = New Drawing.Size(768, 46)}, dt As New DataTable, c As New ctlRecordSelector With {.Dock = DockStyle.Fill}
+        Call New clsDbSource(myApp.dbConn).GetDbDataAdapterTV(table).Fill(dt)
+        AddHandler c.OnRecordMove, Sub(i) f.Text = If(i < 0, "", dt.Rows(i)(0).ToString)
+        f.Controls.Add(c)
+        c.RecordDataTable = dt
         Return f
     End Function
 End Module

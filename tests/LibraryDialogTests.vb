@@ -128,6 +128,20 @@ Public Class LibraryDialogTests
     End Sub
 
     <Fact>
+    Public Sub RecordSelectorTitlesTheFormWithTheRecordItMovedToAndStopsAtBothEnds()
+        Dim keys = Col("select * from sysviews")
+        Dim f As Form = Open("recordselector", "sysviews")
+        Dim c As ctlRecordSelector = f.Controls(0)
+        Dim titles As New List(Of String) From {f.Text}
+        For Each b In {c.btnNext, c.btnNext, c.btnPrev, c.btnPrev, c.btnLast, c.btnFirst}
+            b.PerformClick()
+            titles.Add(f.Text)
+        Next
+        Assert.Equal({0, 1, 1, 0, 0, 1, 0}.Select(Function(i) CStr(keys(i))), titles)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub DividerDrawsItsCaptionAndTheLineAfterIt()
         Dim f As Form = Open("divider", "Parts")
         Dim c As DividerControl = f.Controls(0)
