@@ -63,6 +63,15 @@ Module Docs
         Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
     End Function
 
+    ''' <summary>An answer that closes the form of type T once it shows.</summary>
+    Function Closes(Of T As Form)() As Func(Of Boolean)
+        Return Function()
+                   Dim v As T = Shown(Of T)()
+                   If v IsNot Nothing Then v.Close()
+                   Return v IsNot Nothing
+               End Function
+    End Function
+
     ''' <summary>Answers the file dialog with the path once it shows.</summary>
     Function PickFile(ByVal d As FileDialog, ByVal strPath As String) As Func(Of Boolean)
         Dim field = Function(t As Type, n As String) t.GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
@@ -194,11 +203,7 @@ Public Class PdfStoreTests
         Dim saved() As String = printed.ToString.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal({c.docSource, c.docPass}, saved)
         c = UpLoadControl("upload", "ftp", name, saved(0), saved(1))
-        Answering(Sub() c.btnViewFTP.PerformClick(), Function()
-                                                         Dim v As frmPDFView = Shown(Of frmPDFView)()
-                                                         If v IsNot Nothing Then v.Close()
-                                                         Return v IsNot Nothing
-                                                     End Function)
+        Answering(Sub() c.btnViewFTP.PerformClick(), Closes(Of frmPDFView)())
         c.FindForm.Close()
     End Sub
 
@@ -232,11 +237,7 @@ Public Class PdfStoreTests
     Public Sub ViewShowsAFolderPdfAndAnyFtpFileFromAPlainTempName()
         File.Copy(Pdf, Path.Combine(Files, "sub", "plain.pdf"))
         Dim c As ctlUpLoad = UpLoadControl("upload", "file", "plain.pdf", Path.Combine("sub", "plain.pdf"))
-        Answering(Sub() c.btnViewFile.PerformClick(), Function()
-                                                          Dim v As frmPDFView = Shown(Of frmPDFView)()
-                                                          If v IsNot Nothing Then v.Close()
-                                                          Return v IsNot Nothing
-                                                      End Function)
+        Answering(Sub() c.btnViewFile.PerformClick(), Closes(Of frmPDFView)())
         c.FindForm.Close()
         Docs.Init(True)
         Dim notes As String = Path.Combine(Dir, "notes.txt")
