@@ -143,7 +143,7 @@ Public Class SetupTests
         Next
         Environment.SetEnvironmentVariable("SQLSETUP_SECONDS", Nothing)
         Environment.SetEnvironmentVariable("SQLSETUP_EXIT_CODE", Nothing)
-        Assert.Equal({"sqlsetup.exe SERVER=localhost;Integrated Security=True;uid=sa;pwd=pw;",
+        Assert.Equal({"sqlsetup.exe SERVER=localhost;Integrated Security=True;uid=sa; SAPWD=pw",
                       "sqlsetup.exe SERVER=localhost;Integrated Security=True"}, IO.File.ReadAllLines(Log))
     End Sub
 End Class

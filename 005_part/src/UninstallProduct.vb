@@ -32,11 +32,13 @@ Public Class UninstallProduct
         ' Blocks until msiexec ends so its exit code can be read.
         p.WaitForExit()
 
-        If p.ExitCode <> 0 Then
-            Return False
-        Else
-            Return True
-        End If
+        Using p
+            If p.ExitCode <> 0 Then
+                Return False
+            Else
+                Return True
+            End If
+        End Using
 
     End Function
 

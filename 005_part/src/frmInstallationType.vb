@@ -60,6 +60,7 @@ Public Class frmInstallationType
                     Else
                         reg.SetValue(str, "false")
                     End If
+                    reg.Close()
                 End If
             End If
         End If

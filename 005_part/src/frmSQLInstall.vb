@@ -21,10 +21,11 @@ Partial Public Class frmSQLInstall
 
         Dim connString As String = "SERVER=" & Utils.ProductInfomation.SQLInstanceName & ";Integrated Security=True"
 
-        ' Server authentication adds the sa login; otherwise only the Windows login is used.
+        ' Server authentication adds the sa login; otherwise only the Windows login is used. Its
+        ' password reaches setup in setup's environment (SAPWD), not on the command line.
         If f.rdbServerAuthentication.Checked Then
 
-            connString = connString & ";uid=sa;pwd=" & Utils.password & ";"
+            connString = connString & ";uid=sa;"
 
         End If
 
@@ -40,7 +41,7 @@ Partial Public Class frmSQLInstall
     Public Function GetInstancePath(ByVal instanceName As String) As String
         Dim instancePath As String = ""
         Dim regValue As String = ""
-        Dim key As RegistryKey
+        Dim key As RegistryKey = Nothing
         Try
 
             If Environment.Is64BitOperatingSystem Then
@@ -49,7 +50,7 @@ Partial Public Class frmSQLInstall
             End If
             key = Registry.LocalMachine.OpenSubKey(regValue & "", False)
             ' A missing key or value makes OpenSubKey or GetValue return Nothing, which throws
-            ' here and yields an empty result.
+            ' here and yields an empty result; the open key is closed either way.
             instancePath = key.GetValue(instanceName).ToString()
             key.Close()
 
@@ -60,6 +61,8 @@ Partial Public Class frmSQLInstall
 
         Catch
             instancePath = ""
+        Finally
+            If key IsNot Nothing Then key.Close()
         End Try
 
         Return instancePath
@@ -68,7 +71,7 @@ Partial Public Class frmSQLInstall
     Public Function GetSQLBrowserPath() As String
         Dim ServerPath As String = ""
         Dim regValue As String = ""
-        Dim key As RegistryKey
+        Dim key As RegistryKey = Nothing
         Try
 
             If Environment.Is64BitOperatingSystem Then
@@ -80,6 +83,8 @@ Partial Public Class frmSQLInstall
             key.Close()
         Catch
             ServerPath = ""
+        Finally
+            If key IsNot Nothing Then key.Close()
         End Try
 
         Return ServerPath
@@ -127,6 +132,8 @@ Partial Public Class frmSQLInstall
             instance_proc_startInfo2 = New ProcessStartInfo()
             instance_proc_startInfo2.FileName = instance_asp_start_in
             instance_proc_startInfo2.Arguments = strInstancePath
+            instance_proc_startInfo2.UseShellExecute = False
+            If strInstancePath.Contains(";uid=sa;") Then instance_proc_startInfo2.EnvironmentVariables("SAPWD") = Utils.password
 
             instance_proc = New Process()
             instance_proc.StartInfo = instance_proc_startInfo2
