@@ -209,4 +209,9 @@ Public Class ExplorerTests
             Assert.Equal({"a.txt", "inner"}, Listed(f))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RemovePathExNamesADriveRootByItsDrive()
+        Assert.Equal("\\C:", ExplorerHelper.RemovePathEx("C:\"))
+    End Sub
 End Class

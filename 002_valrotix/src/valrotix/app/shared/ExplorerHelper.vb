@@ -65,7 +65,7 @@ Partial Public Class ExplorerHelper
     Public Shared Function RemovePathEx(ByVal fullyQualifedName As String) As String
         If fullyQualifedName.Length = 3 Then
             If fullyQualifedName.Substring(1, 1) = ":" Then
-                If fullyQualifedName.Substring(2, 1) = ":" Then
+                If fullyQualifedName.Substring(2, 1) = "\" Then
                     Return "\\" & fullyQualifedName.Substring(0, 2) & ""
                 End If
             End If
@@ -316,8 +316,10 @@ Partial Public Class ExplorerHelper
     End Sub
 
     ''' <summary>
-    ''' Field order and sizes follow the shell's SHFILEINFO; 260 equals MAX_PATH.
+    ''' Field order and sizes follow the shell's SHFILEINFO; 260 equals MAX_PATH. Its strings take
+    ''' the character set of an Auto call, wide where the shell is.
     ''' </summary>
+    <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Auto)> _
     Private Structure ShellFileInfo
         Public IconHandle As IntPtr ' The handle to the icon that represents the file.
         Public IconIndex As Integer
