@@ -178,6 +178,21 @@ Public Class PdfStoreTests
     End Sub
 
     <Fact>
+    Public Sub PickingAnotherFileKeepsTheServerFileUntilItsReplacementIsUploaded()
+        Docs.Init(True)
+        Dim notes As String = Path.Combine(Dir, "replaced.txt")
+        File.WriteAllText(notes, "old")
+        Dim old As String = myFTP.UpLoad(notes, "old " & Id & ".txt", "/docs")
+        Dim c As ctlUpLoad = UpLoadControl("upload", "ftp", "new " & Id & ".txt", old)
+        Answering(Sub() c.btnBrowseFTP.PerformClick(), PickFile(c.OpenFileDialog1, notes))
+        Assert.Equal(3, myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(old)).Length)
+        c.btnUpLoadFTP.PerformClick()
+        Assert.False(myFTP.DeleteFile(old))
+        Assert.True(myFTP.DeleteFile(c.docSource))
+        c.FindForm.Close()
+    End Sub
+
+    <Fact>
     Public Sub FolderStoreKeepsThePathRelativeAndOpensTextWithTheDesktop()
         Dim notes As String = Path.Combine(Files, "sub", "notes.txt")
         File.WriteAllText(notes, "notes")
@@ -280,11 +295,11 @@ Public Class MailTests
                                       opened = {m.txtsub.Text, m.cbotype.Text}
                                       m.txtto.Text = "to@example.com"
                                       m.txtcc.Text = "cc@example.com"
-                                      m.txtbody.Text = "Attached"
+                                      m.txtbody.Text = "Specs & BOM" & vbCrLf & "#2"
                                       m.txtFileName.Text = "Report " & Id
                                   End Sub)
         Assert.Equal({"Standard specifications", "*.pdf[Portable Document Format]"}, opened)
-        Assert.Equal("xdg-open mailto:to@example.com?cc=cc@example.com&subject=Standard specifications&body=Attached", line)
+        Assert.Equal("xdg-open mailto:to@example.com?cc=cc@example.com&subject=Standard%20specifications&body=Specs%20%26%20BOM%0D%0A%232", line)
         Assert.True(PdfReader.Open(Path.Combine(Desktop, "Report " & Id & ".pdf"), PdfDocumentOpenMode.Import).PageCount > 0)
     End Sub
 

@@ -43,7 +43,7 @@ Partial Public Class DividerControl
         brushLine.Dispose()
     End Sub
 
-    <DefaultValue("DividerLabel"), _
+    <DefaultValue(""), _
      Description("The text that will display as the caption."), _
      Category("Appearance")> _
     Public Overrides Property Text() As String

@@ -37,9 +37,8 @@ Public Class clsMultiFiler
         'strfile might be a local file path or a ftp file path
         'this method determines whether download is required or not ...if required downloads and returns temporary
         'file path .. returns the same path otherwise
-        If strFile.Trim.ToLower().IndexOf("ftp") > -1 Then
-            ' Any path containing "ftp" anywhere, in any case, is downloaded from the FTP server,
-            ' even a local path with "ftp" in a folder name.
+        If strFile.Trim.ToLower().StartsWith("ftp://") Then
+            ' Only an ftp:// address, in any case, is downloaded from the FTP server.
             Dim str = myFTP.DownLoad(CType(myFTP, clsFTP).FilenameWithPath(strFile), "")
             Return str
         Else
@@ -170,7 +169,7 @@ Public Class clsMultiFiler
 
     Public Function DownloadToMemoryStreamCheckFileName(ByVal str1 As String) As System.IO.MemoryStream
 
-        If str1.Trim.ToLower.IndexOf("ftp") > -1 Then
+        If str1.Trim.ToLower.StartsWith("ftp://") Then
             Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(CType(myFTP, clsFTP).FilenameWithPath(str1)))
         Else
             ' Unlike DownloadTempCheckFileName, a non-FTP name is resolved under the file server

@@ -7,6 +7,7 @@ Imports valrotix.[shared].portable
 ''' </summary>
 Public Class ctlUpLoad
     Private newFTPFile As Boolean
+    Private oldFTPFile As String = ""
     Private myView As New clsWinView
     Dim txtboxname As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Dim cmbext As Infragistics.Win.UltraWinEditors.UltraComboEditor
@@ -102,13 +103,11 @@ Public Class ctlUpLoad
         Dim curFile As String = TextDocFTP.Text
         If btnBrowse_Click(sender, e) Then
             TextDocFTP.Text = OpenFileDialog1.FileName
-            ' A previous entry that is not an existing local file is taken as a server file and
-            ' deleted now, before the new file is uploaded. A failed delete only shows a message.
+            ' A previous entry that is not an existing local file is taken as a server file, which
+            ' is deleted once the new file is uploaded.
             If Not System.IO.File.Exists(curFile) Then
                 If curFile.Trim.Length > 0 Then
-                    If Not myFTP.DeleteFile(myFTP.FilenameWithPath(curFile)) Then
-                        MsgBox("Cannot delete " & curFile, MsgBoxStyle.Information, myApp.Vars("appname"))
-                    End If
+                    oldFTPFile = curFile
                 End If
 
             End If
@@ -136,6 +135,14 @@ Public Class ctlUpLoad
                 End If
 
                 TextDocFTP.Text = "ftp://" & myFTP.Server.server1 + directory + "/" + docName
+                ' The replaced server file goes unless the upload wrote over it. A failed delete only
+                ' shows a message.
+                If oldFTPFile.Length > 0 AndAlso oldFTPFile <> TextDocFTP.Text Then
+                    If Not myFTP.DeleteFile(myFTP.FilenameWithPath(oldFTPFile)) Then
+                        MsgBox("Cannot delete " & oldFTPFile, MsgBoxStyle.Information, myApp.Vars("appname"))
+                    End If
+                End If
+                oldFTPFile = ""
                 docSource = TextDocFTP.Text
                 newFTPFile = False
                 btnUpLoadFTP.Enabled = False
@@ -280,6 +287,7 @@ Public Class ctlUpLoad
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, myApp.Vars("appname"))
         End Try
 
     End Sub

@@ -65,6 +65,7 @@ Partial Friend Class frmGroup
                     If ofrm.ShowDialog(pView.fParentWin) = Windows.Forms.DialogResult.OK Then
                         dr = Globals.myApp.IDRow(CInt(ofrm.oTree.SelectedNodes(0).Key))
                     End If
+                    ofrm.Dispose()
                 End If
             End If
             If dr Is Nothing Then

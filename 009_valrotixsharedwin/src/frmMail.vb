@@ -71,12 +71,13 @@ Friend Class frmMail
         End If
 
         If txtsub.Text.Length > 0 Then
-            strParams = strParams & "subject=" & txtsub.Text & "&"
+            strParams = strParams & "subject=" & Uri.EscapeDataString(txtsub.Text) & "&"
         End If
 
         ' With cc "a@b" and subject "R" this gives "cc=a@b&subject=R&body=...". Body always comes
-        ' last, so no trailing "&" remains.
-        strParams = strParams & "body=" & txtbody.Text
+        ' last, so no trailing "&" remains. Subject and body are percent-encoded, so an "&", "#" or
+        ' line break in them stays in its field.
+        strParams = strParams & "body=" & Uri.EscapeDataString(txtbody.Text)
         CLR.RenderToFile(IO.Path.Combine(System.Environment.GetFolderPath _
             (System.Environment.SpecialFolder.Desktop) _
             , strFile.ToString), ffFormat)

@@ -113,6 +113,11 @@ Public Class frmPDFView
 
         If Not ms Is Nothing Then
 
+            ' A document loaded before is unloaded and closed before it is replaced.
+            If Not Me.oDoc Is Nothing Then
+                Me.PdfViewerControl1.Unload()
+                Me.oDoc.Close()
+            End If
             If str1.Trim.Length > 0 Then
                 Me.oDoc = New PdfLoadedDocument(ms, str1)
             Else

@@ -31,6 +31,7 @@ Public Class myPDF
         'Save the PDF document
         Dim NewFileName As String = Path.Combine(Path.GetTempPath(), docname)
         loadedDocument.Save(NewFileName)
+        loadedDocument.Close()
         Return NewFileName
     End Function
 
