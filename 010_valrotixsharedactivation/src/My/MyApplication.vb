@@ -22,6 +22,7 @@ Namespace My
                         Byte_Arr = New Byte(CInt(assemblyResource.Length)) {}
 
                         assemblyResource.Read(Byte_Arr, 0, Byte_Arr.Length)
+                        assemblyResource.Close()
 
                         ' The first matching resource is returned, so later resources are never
                         ' tried; an assembly loaded from bytes has no file location.
