@@ -35,7 +35,7 @@ Module ExampleDocuments
         Dim c As New ctlUpLoad With {.Dock = DockStyle.Fill}
         f.Controls.Add(c)
         AddHandler f.FormClosed, Sub() Console.WriteLine(c.docSource & vbLf & c.docPass)
-        c.Init(EnumfrmMode.mEdit, name, source, password, "/docs", If(IO.Path.HasExtension(name), IO.Path.GetExtension(name).TrimStart("."c), "*"), ftp)
+        c.Init(EnumfrmMode.acEditM, name, source, password, "/docs", If(IO.Path.HasExtension(name), IO.Path.GetExtension(name).TrimStart("."c), "*"), ftp)
         Return f
     End Function
 

@@ -54,7 +54,7 @@ Module Program
 
     ''' <summary>The standard specification dialog: "new", or "edit" with the stanspecid.</summary>
     Public Function StSpec(ByVal strMode As String, ByVal id As String) As Form
-        Dim mode As EnumfrmMode = If(LCase(strMode) = "edit", EnumfrmMode.frmEdit, EnumfrmMode.frmCreate)
+        Dim mode As EnumfrmMode = If(LCase(strMode) = "edit", EnumfrmMode.acEditM, EnumfrmMode.acAddM)
         Dim f As New frmStSpec
         If f.PrepForm(ViewOver("select * from stanspecs order by stanspecid", "stanspecid", id), mode, id) Then Return f
         Return Nothing
@@ -64,8 +64,8 @@ Module Program
     Public Function Group(ByVal strMode As String, ByVal id As String) As Form
         Dim f As New frmGroup
         If LCase(strMode) = "edit" Then
-            If f.PrepForm(ViewOver("select g.*, t.idfield, t.selectviewkey from mygroups g join systables t on t.systableid = g.systableid order by mygroupid", "mygroupid", id), EnumfrmMode.mdModify, id) Then Return f
-        ElseIf f.PrepForm(ViewOver("select * from items" & If(id <> "", " where itemid in (" & id & ")", "") & " order by itemid", "itemid", ""), EnumfrmMode.mdAdd, "") Then
+            If f.PrepForm(ViewOver("select g.*, t.idfield, t.selectviewkey from mygroups g join systables t on t.systableid = g.systableid order by mygroupid", "mygroupid", id), EnumfrmMode.acEditM, id) Then Return f
+        ElseIf f.PrepForm(ViewOver("select * from items" & If(id <> "", " where itemid in (" & id & ")", "") & " order by itemid", "itemid", ""), EnumfrmMode.acAddM, "") Then
             Return f
         End If
         Return Nothing
@@ -77,7 +77,7 @@ Module Program
         Select Case strKind
             Case "filterenum"
                 Dim f As New frmFilterEnum
-                f.PrepForm(filt, EnumfrmMode.Add, id)
+                f.PrepForm(filt, EnumfrmMode.acAddM, id)
                 Return f
             Case "filterenumcode"
                 Dim f As New frmFilterEnumCode
@@ -85,7 +85,7 @@ Module Program
                 Return f
         End Select
         Dim fd As New frmFilterDate
-        fd.PrepForm(filt, EnumfrmMode.modeadd, id)
+        fd.PrepForm(filt, EnumfrmMode.acAddM, id)
         Return fd
     End Function
 

@@ -71,7 +71,7 @@ Public Class ActivationTests
         UI.Run(Sub() f.btnCancel.PerformClick())
         Assert.True(f.IsDisposed)
         Assert.Equal(DialogResult.Cancel, f.DialogResult)
-        Assert.Equal(CInt(ApplicationExitCode.Cancelled), Environment.ExitCode)
+        Assert.Equal(CInt(ApplicationExitCode.Cancel), Environment.ExitCode)
         Environment.ExitCode = 0
     End Sub
 
@@ -81,7 +81,7 @@ Public Class ActivationTests
         Dim sw As String = StringLookup.Strings2.cz(5252) & StringLookup.Strings2.cz(5266) & "=CODE123"
         Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & sw) With {.UseShellExecute = False})
             Assert.True(p.WaitForExit(60000), "the wizard waited for input")
-            Assert.Equal(CInt(ApplicationExitCode.Cancelled), p.ExitCode)
+            Assert.Equal(CInt(ApplicationExitCode.Cancel), p.ExitCode)
         End Using
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public Class frmActivate
     End Sub
 
     Private Sub HandleCancelClick(sender As Object, e As EventArgs) Handles btnCancel.Click
-        CloseWithResult(ApplicationExitCode.Cancelled, DialogResult.Cancel)
+        CloseWithResult(ApplicationExitCode.Cancel, DialogResult.Cancel)
     End Sub
 
     Private Sub HandleTimerTick(sender As Object, e As EventArgs) Handles btnBack.Click
@@ -140,7 +140,7 @@ Partial Public Class frmActivate
                 If LicenseUtils.CheckActivationCode(licKey, hwCode, actCode) Then
                     If TryActivateLicense(licKey, hwCode, actCode) Then
                         MsgBox("", MsgBoxStyle.OkOnly)
-                        CloseWithResult(ApplicationExitCode.Activated, DialogResult.OK)
+                        CloseWithResult(ApplicationExitCode.LicenseActivated, DialogResult.OK)
                     End If
                 End If
             End If
@@ -260,7 +260,7 @@ Partial Public Class frmActivate
         If IsCompleted Then
             ' Only a completed run sets the exit code. When busy, an Activated or AlreadyActivated
             ' result is reported as 0; any other value keeps its numeric enum value.
-            If IsBusy AndAlso (exitCode = ApplicationExitCode.Activated OrElse exitCode = ApplicationExitCode.AlreadyActivated) Then
+            If IsBusy AndAlso (exitCode = ApplicationExitCode.LicenseActivated OrElse exitCode = ApplicationExitCode.AlreadyActivated) Then
                 Environment.ExitCode = 0
             Else
                 Environment.ExitCode = CInt(exitCode)
@@ -365,13 +365,13 @@ Partial Public Class frmActivate
             If Me.LicenseUtils.IsActivated Then
                 ' Both outcomes return DialogResult.Cancel, so only the exit code tells success
                 ' from failure.
-                CloseWithResult(ApplicationExitCode.Activated, DialogResult.Cancel)
+                CloseWithResult(ApplicationExitCode.LicenseActivated, DialogResult.Cancel)
             Else
-                CloseWithResult(ApplicationExitCode.Cancelled, DialogResult.Cancel)
+                CloseWithResult(ApplicationExitCode.Cancel, DialogResult.Cancel)
             End If
 
         Else
-            CloseWithResult(ApplicationExitCode.Cancelled, DialogResult.Cancel)
+            CloseWithResult(ApplicationExitCode.Cancel, DialogResult.Cancel)
         End If
 
     End Sub

@@ -56,7 +56,7 @@ Public Class clsWinView
         Next
         If blnHistory Then History.PushView(Nothing, False)
         myMode = viewMode
-        GenView(doc.DocumentElement.GetAttribute("KEY"), String.Join(" and ", filt), EnumViewCallType.vcNormal)
+        GenView(doc.DocumentElement.GetAttribute("KEY"), String.Join(" and ", filt), EnumViewCallType.acNormal)
         mainGrid.BindView(Nothing, Nothing, -100)
     End Sub
 

@@ -18,7 +18,7 @@ Public Class ctlItemVMS2
     Private dvStd As DataView, dvRev As DataView, dvBOM As DataView
     Private dic As clsCollecString(Of Boolean), sqlwhere As String, strParam As String
     Event VMSChanged()
-    Private myMode As EnumVMSMode = EnumVMSMode.Item
+    Private myMode As EnumVMSMode = EnumVMSMode.acItem
     Private InitDone As Boolean = False
     ''' <summary>
     ''' All three buttons are switched together; they start disabled.
@@ -35,7 +35,7 @@ Public Class ctlItemVMS2
         End Get
         Set(ByVal value As EnumVMSMode)
             myMode = value
-            If myMode = EnumVMSMode.Item Then
+            If myMode = EnumVMSMode.acItem Then
                 Me.lbltitle.Text = "Specification Version Management system"
             Else
                 Me.lbltitle.Text = "Specification Version Template system"
@@ -44,7 +44,7 @@ Public Class ctlItemVMS2
     End Property
     Public Sub New()
         InitializeComponent()
-        Mode = EnumVMSMode.Item
+        Mode = EnumVMSMode.acItem
         myVueSpecNum.SetGrid(Me.UGridSpecNum, Nothing, Nothing)
         myVueRevNum.SetGrid(Me.UGridRevNum, Nothing, Nothing)
         myVueStdSpec.SetGrid(Me.UGridStdSpec, Nothing, Nothing)
@@ -65,14 +65,14 @@ Public Class ctlItemVMS2
                 If value > 0 OrElse InitDone Then
                     ' With no parent loaded yet, the parent is looked up from the revision itself:
                     ' its itemid, or its subcatid when itemid is null.
-                    If (Me.myMode = EnumVMSMode.Item AndAlso Me.myItemID = 0) OrElse (Me.myMode = EnumVMSMode.SubCat AndAlso Me.mySubCatID = 0) Then
+                    If (Me.myMode = EnumVMSMode.acItem AndAlso Me.myItemID = 0) OrElse (Me.myMode = EnumVMSMode.acSubCat AndAlso Me.mySubCatID = 0) Then
                         Dim dt As DataTable = SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, "select case when itemid is null then subcatid else itemid end as parentid from itemvms where itemvmsid = " & value).Tables(0)
                         If dt.Rows.Count > 0 Then
                             ' Passing -1 makes InitVMS skip its own selection step, so it does not
                             ' call back into this setter.
-                            InitVMS(CInt(dt.Rows(0).Item("parentid")), -1, EnumWantEvent.No)
+                            InitVMS(CInt(dt.Rows(0).Item("parentid")), -1, EnumWantEvent.acNoEvent)
                         Else
-                            InitVMS(0, 0, EnumWantEvent.No)
+                            InitVMS(0, 0, EnumWantEvent.acNoEvent)
                         End If
                     End If
                     Dim rowsp As UltraGridRow
@@ -100,14 +100,14 @@ Public Class ctlItemVMS2
             End If
         End Set
     End Property
-    Public Sub InitVMS(ByVal ParentID As Integer, Optional ByVal VMSID As Integer = 0, Optional ByVal eventPolicy As EnumWantEvent = EnumWantEvent.No)
+    Public Sub InitVMS(ByVal ParentID As Integer, Optional ByVal VMSID As Integer = 0, Optional ByVal eventPolicy As EnumWantEvent = EnumWantEvent.acNoEvent)
 
         ' Set first so that later ItemVMSID assignments, including 0, are acted on.
         InitDone = True
         dic = myApp.objAppExtender.dicMat()
         Me.myItemID = 0 : Me.mySubCatID = 0
         Dim writerow As DataRow, ds As DataSet
-        If myMode = EnumVMSMode.Item Then
+        If myMode = EnumVMSMode.acItem Then
             Me.myItemID = ParentID
             Dim ssql As String = "select * from items where itemid = " & myItemID
             ssql &= "; select * from itemsubcats where subcatid = (select subcatid from items where itemid=" & myItemID & ")"
@@ -152,7 +152,7 @@ Public Class ctlItemVMS2
         myVueBOM.mainGrid.DataSource = dvBOM
         myVueBOM.mainGrid.myCMain.Item("AutoRowHt") = True
         myVueBOM.mainGrid.myCMain.Item("HIDECOLS") = "QtyFormula"
-        If myMode = EnumVMSMode.SubCat AndAlso dic.Item("des") Then myVueBOM.mainGrid.myCMain.Item("HIDECOLS") = ""
+        If myMode = EnumVMSMode.acSubCat AndAlso dic.Item("des") Then myVueBOM.mainGrid.myCMain.Item("HIDECOLS") = ""
         myVueBOM.mainGrid.myCMain.QuickConf("", True, "1-2-5-1", True, "", True)
 
         ' 0 selects the first spec, -1 leaves the selection alone, and any other value selects
@@ -165,7 +165,7 @@ Public Class ctlItemVMS2
                 Me.ClearVMS()
                 ' The event is raised here only on request, whereas every revision selection
                 ' change raises it.
-                If eventPolicy = EnumWantEvent.Yes Then
+                If eventPolicy = EnumWantEvent.acForceEvent Then
                     RaiseEvent VMSChanged()
                 End If
             End If
@@ -271,7 +271,7 @@ Public Class ctlItemVMS2
                     Dim frm As New frmSpecs2
                     ' The new spec number is one above the highest loaded one. With specs 1 and 2
                     ' it is 3, and it starts at REVNUM 0.
-                    If frm.PrepForm(myVueRevNum, EnumfrmMode.add, "", "<PARAMS " & strParam & " SPECNUM=""" & (myUtils.cValTN(Me.myVueSpecNum.mainGrid.myDS.Tables(0).Compute("max(specnum)", "")) + 1) & """ REVNUM=""0""/>") Then
+                    If frm.PrepForm(myVueRevNum, EnumfrmMode.acAddM, "", "<PARAMS " & strParam & " SPECNUM=""" & (myUtils.cValTN(Me.myVueSpecNum.mainGrid.myDS.Tables(0).Compute("max(specnum)", "")) + 1) & """ REVNUM=""0""/>") Then
                         If frm.ShowDialog(Me.ParentForm) = DialogResult.OK Then
                             isOK = True
                         End If
@@ -279,7 +279,7 @@ Public Class ctlItemVMS2
                 Case "btnedit"
                     If itemvmsid > 0 Then
                         Dim frm As New frmSpecs2
-                        If frm.PrepForm(myVueRevNum, EnumfrmMode.Edit, itemvmsid, "<PARAMS " & strParam & "/>") Then
+                        If frm.PrepForm(myVueRevNum, EnumfrmMode.acEditM, itemvmsid, "<PARAMS " & strParam & "/>") Then
                             If frm.ShowDialog(Me.ParentForm) = DialogResult.OK Then
                                 isOK = True
                             End If
@@ -290,7 +290,7 @@ Public Class ctlItemVMS2
                         Dim frm As New frmSpecs2
                         ' The next revision is one above the highest revnum of this spec only.
                         ' Revisions 0, 1 and 2 give 3.
-                        If frm.PrepForm(myVueRevNum, EnumfrmMode.Copy, itemvmsid, "<PARAMS " & strParam & " SPECNUM=""" & SpecNum & """ REVNUM=""" & (myUtils.cValTN(Me.myVueRevNum.mainGrid.myDS.Tables(0).Compute("max(revnum)", "specnum=" & SpecNum)) + 1) & """/>") Then
+                        If frm.PrepForm(myVueRevNum, EnumfrmMode.acCopyM, itemvmsid, "<PARAMS " & strParam & " SPECNUM=""" & SpecNum & """ REVNUM=""" & (myUtils.cValTN(Me.myVueRevNum.mainGrid.myDS.Tables(0).Compute("max(revnum)", "specnum=" & SpecNum)) + 1) & """/>") Then
                             If frm.ShowDialog(Me.ParentForm) = DialogResult.OK Then
                                 ' Marks every other revision of this spec number and parent as not
                                 ' current, keeping only the row just saved. The "i1." alias is
@@ -305,7 +305,7 @@ Public Class ctlItemVMS2
             If isOK Then
                 ' Reloads everything and reselects the revision that was active before the dialog,
                 ' not the newly saved row.
-                InitVMS(IIf(myMode = EnumVMSMode.Item, myItemID, mySubCatID), itemvmsid, EnumWantEvent.No)
+                InitVMS(IIf(myMode = EnumVMSMode.acItem, myItemID, mySubCatID), itemvmsid, EnumWantEvent.acNoEvent)
             End If
         Else
             MsgBox("You need to select or save the item before proceeding.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, myApp.Vars("appname"))

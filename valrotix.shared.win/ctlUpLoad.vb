@@ -38,7 +38,7 @@ Public Class ctlUpLoad
         Dim [oR] As New Random
         ' Only edit mode loads an attachment. Any other mode shows the first tab, whose label asks
         ' the user to save before uploading.
-        If fMode = EnumfrmMode.mEdit Then
+        If fMode = EnumfrmMode.acEditM Then
             docSource = mDocSource
             docName = mDocName
             docPass = mDocPass
@@ -244,7 +244,7 @@ Public Class ctlUpLoad
                     Dim mSource As String = "<PARAMS PDFSOURCE =""" & XMLUtils.ReplaceSpecialChars(filename) & _
                         """ DOCUMENT=""" & XMLUtils.ReplaceSpecialChars(docName) & """  PASSWORD=""" & _
                         XMLUtils.ReplaceSpecialChars(docPass) & """/>"
-                    If frm.PrepForm(myView, EnumfrmMode.mEdit, 0, mSource) Then
+                    If frm.PrepForm(myView, EnumfrmMode.acEditM, 0, mSource) Then
                         frm.ShowDialog()
                         ' The default-program step runs only when no viewer was shown.
                         oK = False

@@ -25,7 +25,7 @@ Friend Class frmFilterDate
 
         ' In add mode prepIDX names a filter row; otherwise it names a value row, and the filter
         ' row is reached through its parent relation.
-        If PrepMode = EnumfrmMode.modeadd Then
+        If PrepMode = EnumfrmMode.acAddM Then
             fr = myView.ListFilts.myFiltData.GetFilterRow(prepIDX)
         Else
             vr = myView.ListFilts.myFiltData.GetValueRow(prepIDX)
@@ -35,7 +35,7 @@ Friend Class frmFilterDate
 
         ' Boundary and operator are restored only when stored. Otherwise the defaults set above
         ' remain.
-        If PrepMode <> EnumfrmMode.modeadd Then
+        If PrepMode <> EnumfrmMode.acAddM Then
             DateTimePicker1.Value = vr.Item("value1")
             DateTimePicker2.Value = vr.Item("Value2")
             If vr.Item("boundary") IsNot DBNull.Value Then UltraComboEditor1.SelectedIndex = vr.Item("boundary")
@@ -124,14 +124,14 @@ Friend Class frmFilterDate
                 If DoDone() Then
                     ' This resets the form in add mode for the same filter so that another
                     ' condition can be entered.
-                    PrepForm(myView.ListFilts, EnumfrmMode.modeadd, fr.Item("clientfilterid"))
+                    PrepForm(myView.ListFilts, EnumfrmMode.acAddM, fr.Item("clientfilterid"))
                 End If
         End Select
     End Sub
 
     Private Function DoDone() As Boolean
         DoDone = False
-        If frmMode = EnumfrmMode.modeadd Then
+        If frmMode = EnumfrmMode.acAddM Then
             ' Other modes overwrite the row that PrepForm loaded, so PrepForm must run first.
             vr = myView.ListFilts.myFiltData.vals.NewRow
         End If
@@ -153,7 +153,7 @@ Friend Class frmFilterDate
         vr.Item("dispValue") = BuildDispValue()
         vr.Item("descrip") = fr.Item("dispname") & " Is " & vr.Item("dispValue")
         ' Edited rows are changed in place. Only new rows are added.
-        If frmMode = EnumfrmMode.modeadd Then myView.ListFilts.myFiltData.AddVal(vr)
+        If frmMode = EnumfrmMode.acAddM Then myView.ListFilts.myFiltData.AddVal(vr)
         DoDone = True
     End Function
 

@@ -20,7 +20,7 @@ Friend Class frmFilterEnum
         Me.SimpleCombo1.ValueMember = dt.Columns(0).Caption
         Me.SimpleCombo1.DisplayMember = bll("displaymember")
         Me.SimpleCombo1.Text = Nothing
-        If PrepMode <> EnumfrmMode.Add Then
+        If PrepMode <> EnumfrmMode.acAddM Then
             Me.SimpleCombo1.SelectedValue = Me.vr("value1")
         End If
 
@@ -42,7 +42,7 @@ Friend Class frmFilterEnum
                 If DoDone() Then
                     ' After saving, this reloads for the same filter in Add mode, so the next pick
                     ' adds another row.
-                    Me.PrepForm(myView.ListFilts, EnumfrmMode.Add, Me.fr("clientfilterid"))
+                    Me.PrepForm(myView.ListFilts, EnumfrmMode.acAddM, Me.fr("clientfilterid"))
                 End If
         End Select
     End Sub
@@ -55,7 +55,7 @@ Friend Class frmFilterEnum
         If Me.SimpleCombo1.SelectedValue Is Nothing Then Exit Function
         ' Only Add mode makes a new row and appends it below; otherwise the row already held in vr
         ' is changed in place.
-        If Me.frmMode = EnumfrmMode.Add Then Me.vr = Me.myView.ListFilts.myFiltData.vals.NewRow
+        If Me.frmMode = EnumfrmMode.acAddM Then Me.vr = Me.myView.ListFilts.myFiltData.vals.NewRow
         Me.vr("clientfilterid") = Me.fr("clientfilterid")
         Me.vr("value1") = Me.SimpleCombo1.SelectedValue
         Me.vr("dispValue") = Me.SimpleCombo1.Text
@@ -63,7 +63,7 @@ Friend Class frmFilterEnum
         ' This reads dispValue, so it must come after that is set; for example, "Region" and
         ' "North" give "Region = North".
         Me.vr("descrip") = Me.fr("dispname") & " = " & Me.vr("dispValue")
-        If frmMode = EnumfrmMode.Add Then
+        If frmMode = EnumfrmMode.acAddM Then
             Me.myView.ListFilts.myFiltData.AddVal(vr)
         End If
         ok = True

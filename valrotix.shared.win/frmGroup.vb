@@ -25,7 +25,7 @@ Partial Friend Class frmGroup
         pView = oView
         SID = 0
 
-        If frmMode = EnumfrmMode.mdAdd Then
+        If frmMode = EnumfrmMode.acAddM Then
             ' A new group has no id yet, so the query selects id 0. This gives an empty table that
             ' still has the columns needed for binding before AddNew.
             frmIDX = 0
@@ -37,7 +37,7 @@ Partial Friend Class frmGroup
         myWinSQL.BindControls(Me, dsForm, strT)
         cm = Me.BindingContext(dsForm, strT)
 
-        If frmMode = EnumfrmMode.mdAdd Then
+        If frmMode = EnumfrmMode.acAddM Then
             cm.AddNew()
             dt.Columns.Add("systableid", GetType(Integer))
             dt.Columns.Add("descripid", GetType(String))
@@ -79,7 +79,7 @@ Partial Friend Class frmGroup
             If LCase(dr("selectviewkey")) = pView.mainGrid.myCMain("currview") Then
                 myView.History.PopView(pView.History.PushView(Nothing, False))
             Else
-                myView.GenView(dr("Selectviewkey"), dr("selectviewfilt").ToString, EnumViewCallType.vcNormal)
+                myView.GenView(dr("Selectviewkey"), dr("selectviewfilt").ToString, EnumViewCallType.acNormal)
                 myView.mainGrid.Initialize(Nothing)
                 Globals.myData.DeleteNotIncluded(myView.mainGrid.myDS.Tables(0), pView.mainGrid.IDTable(0, dr("idfield"), ""), dr("idfield"))
                 myView.mainGrid.BindView(myView.mainGrid.myDS, Nothing, -100)
@@ -143,8 +143,8 @@ GetOut:
             dt = SqlHelper.ExecuteDataset(Globals.myApp.dbConn, CommandType.Text, "select * from mygroupitems where mygroupid=" & frmIDX).Tables(0)
             ' The member list is replaced as a whole. Switching to modify means a second save also
             ' replaces the list and does not add duplicate items.
-            If frmMode = EnumfrmMode.mdModify Then myUtils.DeleteRows(dt.Select())
-            frmMode = EnumfrmMode.mdModify
+            If frmMode = EnumfrmMode.acEditM Then myUtils.DeleteRows(dt.Select())
+            frmMode = EnumfrmMode.acEditM
 
             ' Select() with no filter skips rows marked deleted.
             For Each myDrV In myView.mainGrid.myDS.Tables(0).Select

@@ -19,25 +19,25 @@ Friend Class frmSpecs2
         Dim blnRepeat As Boolean
         Dim dtDetails As DataTable, dtWO As DataTable, result As MsgBoxResult
 
-        If prepMode = EnumfrmMode.eEdit Then
+        If prepMode = EnumfrmMode.acEditM Then
             Dim strVMSUsage As String = VMSUtils.GiveVMSUsage(prepIDX)
             If strVMSUsage <> "" Then
                 ' Editing a version reported in use offers to start a new version instead, which
                 ' switches the whole form to new mode.
                 result = MsgBox(strVMSUsage & vbCrLf & "Would you like to add a new version?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, myApp.Vars("appname"))
                 If result = MsgBoxResult.Yes Then
-                    prepMode = EnumfrmMode.eNew
+                    prepMode = EnumfrmMode.acAddM
                 End If
             End If
-        ElseIf prepMode = EnumfrmMode.eClone Then
-            prepMode = EnumfrmMode.eNew
+        ElseIf prepMode = EnumfrmMode.acCopyM Then
+            prepMode = EnumfrmMode.acAddM
             prepIDXOrg = prepIDX
             blnRepeat = True
         End If
 
         ' Clone keeps the source id in prepIDXOrg because prepIDX is reset to 0 here for every new
         ' version.
-        If prepMode = EnumfrmMode.eNew Then prepIDX = 0
+        If prepMode = EnumfrmMode.acAddM Then prepIDX = 0
         strSQL = "Select * from itemvms where itemvmsid = " & myUtils.cValTN(prepIDX)
         InitData(strSQL, "itemid,subcatid,revnum,specnum", oView, prepMode, prepIDX, strXML, "", "")
         If blnRepeat Then
@@ -55,14 +55,14 @@ Friend Class frmSpecs2
         ' A positive subcatid makes this a category version; otherwise it is an item version, and
         ' only item versions show the work-order panel.
         If myUtils.cValTN(myRow("subcatid")) > 0 Then
-            myMode = EnumVMSMode.eCategory
+            myMode = EnumVMSMode.acSubCat
             sqlwhere = "subcatid = " & myUtils.cValTN(myRow("subcatid"))
             strParam = "subcatid = """ & myUtils.cValTN(myRow("subcatid")) & """"
             btnAddTemp.Visible = True
             PanelWO.Visible = False
             strSQL = "select * from itemsubcats where subcatid = " & myUtils.cValTN(myRow("subcatid"))
         Else
-            myMode = EnumVMSMode.eItem
+            myMode = EnumVMSMode.acItem
             sqlwhere = "itemid = " & myUtils.cValTN(myRow("itemid"))
             strParam = "itemid = """ & myUtils.cValTN(myRow("itemid")) & """"
             btnAddTemp.Visible = False
@@ -74,10 +74,10 @@ Friend Class frmSpecs2
 
         dtDetails = SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, strSQL).Tables(0)
         dtWO = dtDetails.DataSet.Tables(1)
-        If frmMode = EnumfrmMode.eNew Then
+        If frmMode = EnumfrmMode.acAddM Then
             myRow("iscurrent") = True
             Dim dtVMS As DataTable
-            If myMode = EnumVMSMode.eItem Then
+            If myMode = EnumVMSMode.acItem Then
                 dtVMS = SqlHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, "select matspec,nextindex, (select max(vmsindex) from itemvms where itemvms.itemid = items.itemid) as maxindex from items where itemid = " & myUtils.cValTN(myRow("itemid"))).Tables(0)
                 ' The index is the larger of the item's nextindex and one past its highest stored
                 ' index, e.g. nextindex 4 and max 6 give 7.
@@ -114,7 +114,7 @@ Friend Class frmSpecs2
         myView.mainGrid.HighlightRows("sysincl")
         myView.mainGrid.PrepEdit("<BAND INDEX=""0"" TABLE=""itemspecs"" IDFIELD=""itemspecID""><COL KEY=""itemvmsid,stanspecid""/></BAND>", Nothing, Nothing, Nothing, EnumEditType.eForm)
 
-        myVueBOM.mainGrid.myCMain.QuickConf("select * from deslistitemvmsbom() where itemvmsid = " & myUtils.cValTN(frmIDX), True, IIf(myMode = EnumVMSMode.eItem, "0-2-5-0-1", "1-2-5-2-1"), True, "", True)
+        myVueBOM.mainGrid.myCMain.QuickConf("select * from deslistitemvmsbom() where itemvmsid = " & myUtils.cValTN(frmIDX), True, IIf(myMode = EnumVMSMode.acItem, "0-2-5-0-1", "1-2-5-2-1"), True, "", True)
 
         strSQL = "<BAND INDEX=""0"" IDFIELD=""itemvmsbomid"" TABLE=""itemvmsbom""><COL NOEDIT=""1"" KEY=""itemvmsid,childitemvmsid,qtyformula""/><COL KEY=""qty""/></BAND>"
         myVueBOM.mainGrid.PrepEdit(strSQL, Nothing, btnDelBOM, Nothing, EnumEditType.eGrid)
@@ -133,7 +133,7 @@ Friend Class frmSpecs2
         VSave = False
         myWinForms.InitError(Me, eBag)
         myVueBOM.mainGrid.CheckValid("qty", "", "", "", Nothing)
-        If frmMode = EnumfrmMode.eEdit Then
+        If frmMode = EnumfrmMode.acEditM Then
             ' The circular reference check runs only in edit mode.
             If Not myVMSBOM.CheckTree(frmIDX, myVueBOM.mainGrid.myDS.Tables(0).Select) Then myWinForms.AddError(myVueBOM.mainGrid.myGrid, "Circular reference", Nothing, "", Nothing)
         End If
@@ -145,17 +145,17 @@ Friend Class frmSpecs2
             ' frmIDX must hold the saved id before the child grids save, since both filter on
             ' itemvmsid.
             frmIDX = myRow("itemvmsid")
-            If myMode = EnumVMSMode.eItem Then
+            If myMode = EnumVMSMode.acItem Then
                 ' Only a newly added item version advances nextindex, e.g. a saved index 7 sets it
                 ' to 8.
                 strSQL = "update items set nextindex=" & myRow("vmsindex") + 1 & " where itemid =  " & myRow("itemid")
-                If frmMode = EnumfrmMode.eNew Then
+                If frmMode = EnumfrmMode.acAddM Then
                     SqlHelper.ExecuteNonQuery(myApp.dbConn, CommandType.Text, strSQL)
                 End If
             End If
             ' Switching to edit mode makes a second Save update the row and not bump nextindex
             ' again.
-            frmMode = EnumfrmMode.eEdit
+            frmMode = EnumfrmMode.acEditM
             myView.mainGrid.SaveChanges(0, "itemvmsid=" & frmIDX, Nothing)
             myVueBOM.mainGrid.SaveChanges(0, "itemvmsid=" & frmIDX, Nothing)
             myVMSBOM.RefreshBOMDs()
@@ -177,13 +177,13 @@ Friend Class frmSpecs2
             Case "btnedit"
                 If UltraGrid1.ActiveRow IsNot Nothing Then
                     Dim myFrm As New frmStSpec
-                    If myFrm.PrepForm(myView, EnumfrmMode.eEdit, UltraGrid1.ActiveRow.Cells("stanspecid").Value, "") Then
+                    If myFrm.PrepForm(myView, EnumfrmMode.acEditM, UltraGrid1.ActiveRow.Cells("stanspecid").Value, "") Then
                         myFrm.ShowDialog(Me)
                     End If
                 End If
             Case "btnadd"
                 Dim myFrm As New frmStSpec
-                If myFrm.PrepForm(myView, EnumfrmMode.eNew, "", "") Then
+                If myFrm.PrepForm(myView, EnumfrmMode.acAddM, "", "") Then
                     myFrm.ShowDialog(Me)
                 End If
         End Select
@@ -192,7 +192,7 @@ Friend Class frmSpecs2
     Private Sub btnAddBOM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddBOM.Click
         Dim myFrm As New frmVMSBOM
 
-        If myFrm.PrepForm(myVueBOM, EnumfrmMode.eNew, "", "") Then
+        If myFrm.PrepForm(myVueBOM, EnumfrmMode.acAddM, "", "") Then
             myFrm.ShowDialog()
         End If
     End Sub
@@ -210,7 +210,7 @@ Friend Class frmSpecs2
 
         End If
         ' myFrm stays Nothing when no BOM row is active, so no form opens.
-        If myFrm IsNot Nothing AndAlso myFrm.PrepForm(myVueBOM, EnumfrmMode.eEdit, "", "") Then
+        If myFrm IsNot Nothing AndAlso myFrm.PrepForm(myVueBOM, EnumfrmMode.acEditM, "", "") Then
             myFrm.ShowDialog()
         End If
     End Sub
@@ -225,7 +225,7 @@ Friend Class frmSpecs2
     Private Sub btnAddTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddTemp.Click
         Dim myFrm As New frmVMSBOMTemp
 
-        If myFrm.PrepForm(myVueBOM, EnumfrmMode.eNew, "", "") Then
+        If myFrm.PrepForm(myVueBOM, EnumfrmMode.acAddM, "", "") Then
             myFrm.ShowDialog()
         End If
     End Sub

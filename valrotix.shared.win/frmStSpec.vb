@@ -7,7 +7,7 @@ Partial Class frmStSpec
     End Sub
 
     Public Overrides Function PrepForm(ByRef oView As clsWinView, ByVal prepMode As EnumfrmMode, ByVal prepIDX As String, Optional ByVal strXML As String = "") As Boolean
-        If prepMode = EnumfrmMode.frmCreate Then
+        If prepMode = EnumfrmMode.acAddM Then
             ' New records are loaded with id 0 instead of any index that was passed in.
             prepIDX = 0
         End If
@@ -24,14 +24,14 @@ Partial Class frmStSpec
             SQLHelper2.SaveResults(myRow.Row.Table, sqlForm, Nothing, False, "")
             ' Read after saving so the stored id is used.
             frmIDX = myRow("stanspecid")
-            If frmMode = EnumfrmMode.frmCreate Then
+            If frmMode = EnumfrmMode.acAddM Then
                 myUtils.CopyOneRow(myRow.Row, pView.mainGrid.myDS.Tables(0), -1, True, "", 0, "", 0)
             Else
                 myUtils.MergeGridRow(pView.mainGrid.ActiveRow, myRow.Row)
             End If
             ' The form switches to edit mode after the first save, so saving again merges into the
             ' grid row instead of adding a second copy.
-            frmMode = EnumfrmMode.frmEdit
+            frmMode = EnumfrmMode.acEditM
             tSave = True
         End If
         Me.Refresh()

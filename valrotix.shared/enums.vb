@@ -36,8 +36,6 @@ Public Enum ApplicationExitCode
     ActivationDenied = 12
     EvalInstalled = 13
     AlreadyActivated = 14
-    Activated = LicenseActivated
-    Cancelled = Cancel
 End Enum
 
 #Region "enumerations"
@@ -45,8 +43,6 @@ Public Enum EnumWantEvent
     acForceEvent = 1 'Events will be forced whether or not variable changes
     acEventifChange = 2 'Events will be forced to false is variable does not change
     acNoEvent = 3 'No events should be performed irrespective of variable change
-    No = acNoEvent
-    Yes = acForceEvent
 End Enum
 
 ''' <summary>
@@ -60,18 +56,6 @@ Public Enum EnumfrmMode
     modefilter = 5
     modemulti = 6
     modeRemove = 7
-    Edit = acEditM
-    eEdit = acEditM
-    mEdit = acEditM
-    frmEdit = acEditM
-    mdModify = acEditM
-    Add = acAddM
-    eNew = acAddM
-    frmCreate = acAddM
-    mdAdd = acAddM
-    modeadd = acAddM
-    Copy = acCopyM
-    eClone = acCopyM
 End Enum
 
 ''' <summary>
@@ -90,7 +74,6 @@ Public Enum EnumViewCallType
     acNormal = 1
     acRefresh = 2
     acFilter = 3
-    vcNormal = acNormal
 End Enum
 
 Public Enum EnumViewState
@@ -146,10 +129,6 @@ Public Enum EnumVMSMode
     'VMS works for any particular object.
     acItem = 1 'Only Header information
     acSubCat = 2 'Information present in the TABs of OM/BM/MTO
-    Item = acItem
-    eItem = acItem
-    SubCat = acSubCat
-    eCategory = acSubCat
 End Enum
 
 Public Enum EnumGridID

@@ -332,7 +332,7 @@ Partial Public Class frmItem
         Me.CtlItemVMS21.Font = New System.Drawing.Font(Global.StringDecryptor.Strings2.KVhKw3jxK(19844), 8.25!)
         Me.CtlItemVMS21.ItemVMSID = 0
         Me.CtlItemVMS21.Location = New System.Drawing.Point(0, 0)
-        Me.CtlItemVMS21.Mode = valrotix.[shared].EnumVMSMode.Item
+        Me.CtlItemVMS21.Mode = valrotix.[shared].EnumVMSMode.acItem
         Me.CtlItemVMS21.Name = Global.StringDecryptor.Strings2.KVhKw3jxK(19858)
         Me.CtlItemVMS21.Size = New System.Drawing.Size(724, 389)
         Me.CtlItemVMS21.TabIndex = 0
