@@ -34,7 +34,7 @@ namespace AxDWGTHUMBNAILLib
                 Click(sender, e);
         }
 
-        internal void RaiseOnDblClick(object sender, EventArgs e)
+        internal void RaiseOnDblClickEvent(object sender, EventArgs e)
         {
             if (DblClick != null)
                 DblClick(sender, e);

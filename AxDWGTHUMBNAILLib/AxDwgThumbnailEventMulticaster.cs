@@ -18,16 +18,14 @@ namespace AxDWGTHUMBNAILLib
 
         public virtual void Click()
         {
-            System.EventArgs e = new System.EventArgs();
             // Passes the wrapper as sender, so form handlers see the hosting control rather than
             // this sink.
-            parent.RaiseOnClickEvent(parent, e);
+            parent.RaiseOnClickEvent(parent, new EventArgs());
         }
 
         public virtual void DblClick()
         {
-            System.EventArgs e = new System.EventArgs();
-            parent.RaiseOnDblClick(parent, e);
+            parent.RaiseOnDblClickEvent(parent, new EventArgs());
         }
     }
 }
