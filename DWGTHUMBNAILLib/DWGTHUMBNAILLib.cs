@@ -14,7 +14,7 @@ namespace DWGTHUMBNAILLib
 
 	// Wrapper class implementing "_DDwgThumbnailEvents" events
 
-	[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ClassInterface(ClassInterfaceType.None)]
     public sealed class _DDwgThumbnailEvents_SinkHelper : _DDwgThumbnailEvents
     {
@@ -50,7 +50,7 @@ namespace DWGTHUMBNAILLib
 	// Interface definition for "_DDwgThumbnailEvents"
     [Guid("037AD39E-8B20-46B2-9E61-8EF06A0AEC8F")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)0x1000)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [ComImport]
     public interface _DDwgThumbnailEvents
     {
@@ -79,7 +79,7 @@ namespace DWGTHUMBNAILLib
     [DefaultMember("DwgFileName")]
     [Guid("5CFA7BB7-1A93-45A6-93B0-F0A057272332")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)0x1010)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
     [ComImport]
     public interface _DDwgThumbnail
     {
@@ -111,7 +111,7 @@ namespace DWGTHUMBNAILLib
     [Guid("E77DB0EC-296F-4E26-9FB4-237246E6EB4D")]
     [ComImport]
     [ClassInterface(ClassInterfaceType.None)]
-    [TypeLibType((short)34)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl)]
     [ComSourceInterfaces("DWGTHUMBNAILLib._DDwgThumbnailEvents\0\0")]
     public class DwgThumbnailClass : _DDwgThumbnail, DwgThumbnail, _DDwgThumbnailEvents_Event
     {
