@@ -4,12 +4,12 @@ Imports System.Data.SqlClient
 Imports valrotix.shared
 Public Class SmoConnector
     Public Shared Function ConnectServer(ByVal serverName As String, ByVal dbname As String, ByVal username As String, ByVal password As String, ByRef errormsg As String) As Server
-        Dim connection1 As Server = Nothing
+        Dim srv As Server = Nothing
         Try
             Dim sc As New Microsoft.SqlServer.Management.Common.ServerConnection(serverName.ToString())
             ' A blank or all-space password selects Windows sign-in, and the user name is then
             ' ignored.
-            If password.ToString().Trim().Length = 0 Then
+            If password.Trim().Length = 0 Then
                 sc.LoginSecure = True
             Else
                 sc.LoginSecure = False
@@ -19,14 +19,14 @@ Public Class SmoConnector
             If dbname.Trim().Length > 0 Then
                 sc.DatabaseName = dbname
             End If
-            connection1 = New Server(sc)
+            srv = New Server(sc)
             errormsg = ""
         Catch ex As Exception
-            errormsg = (ex.Message)
+            errormsg = ex.Message
         End Try
         ' Nothing is returned whenever an error was caught, including for a Nothing argument, so
         ' callers must check errormsg.
-        Return connection1
+        Return srv
 
     End Function
     Friend Shared Function BuildServerConnection(ByVal constr) As ServerConnection
