@@ -32,44 +32,44 @@ Partial Public Class frmSubCatParamDef
         Dim UltraTab8 As UltraTab = New UltraTab()
         ' All instances are created before any property is set or any AddControl call runs. That
         ' way a container can take a child that is configured further down the method.
-        SetTabPageControlA(Me, New UltraTabPageControl())
-        SetXmlListA(Me, New Global.valrotix.[shared].win.ctlXMLVList())
-        SetTabPageControlB(Me, New UltraTabPageControl())
-        SetXmlListB(Me, New Global.valrotix.[shared].win.ctlXMLVList())
-        SetTabPageControlC(Me, New UltraTabPageControl())
-        SetXmlListC(Me, New Global.valrotix.[shared].win.ctlXMLVList())
-        SetTabPageControlD(Me, New UltraTabPageControl())
-        SetXmlListD(Me, New Global.valrotix.[shared].win.ctlXMLVList())
-        SetTabPageControlE(Me, New UltraTabPageControl())
-        SetXmlListE(Me, New Global.valrotix.[shared].win.ctlXMLVList())
-        SetTabPageControlF(Me, New UltraTabPageControl())
-        SetTabControlA(Me, New UltraTabControl())
-        SetSharedControlsPageA(Me, New UltraTabSharedControlsPage())
-        SetPanelA(Me, New System.Windows.Forms.Panel())
-        SetPanelB(Me, New System.Windows.Forms.Panel())
-        SetComboA(Me, New UltraCombo())
-        SetComboB(Me, New UltraCombo())
-        SetLabelA(Me, New System.Windows.Forms.Label())
-        SetComboC(Me, New UltraCombo())
-        SetComboD(Me, New UltraCombo())
-        SetLabelB(Me, New System.Windows.Forms.Label())
-        SetLabelC(Me, New System.Windows.Forms.Label())
-        SetEditorA(Me, New UltraTextEditor())
-        SetComboE(Me, New UltraCombo())
-        SetEditorB(Me, New UltraTextEditor())
-        SetEditorC(Me, New UltraTextEditor())
-        SetEditorD(Me, New UltraTextEditor())
-        SetEditorE(Me, New UltraTextEditor())
-        SetComboF(Me, New UltraCombo())
-        SetComboG(Me, New UltraCombo())
-        SetComboH(Me, New UltraCombo())
-        SetComboI(Me, New UltraCombo())
-        SetLabelD(Me, New System.Windows.Forms.Label())
-        SetEditorF(Me, New UltraTextEditor())
-        SetLabelE(Me, New System.Windows.Forms.Label())
-        SetEditorG(Me, New UltraTextEditor())
-        SetLabelF(Me, New System.Windows.Forms.Label())
-        SetEditorH(Me, New UltraTextEditor())
+        SetTabPageControl17(Me, New UltraTabPageControl())
+        SetXmlList1(Me, New Global.valrotix.[shared].win.ctlXMLVList())
+        SetTabPageControl18(Me, New UltraTabPageControl())
+        SetXmlList2(Me, New Global.valrotix.[shared].win.ctlXMLVList())
+        SetTabPageControl19(Me, New UltraTabPageControl())
+        SetXmlList3(Me, New Global.valrotix.[shared].win.ctlXMLVList())
+        SetTabPageControl20(Me, New UltraTabPageControl())
+        SetXmlList4(Me, New Global.valrotix.[shared].win.ctlXMLVList())
+        SetTabPageControl21(Me, New UltraTabPageControl())
+        SetXmlList5(Me, New Global.valrotix.[shared].win.ctlXMLVList())
+        SetTabPageControl25(Me, New UltraTabPageControl())
+        SetTabControl3(Me, New UltraTabControl())
+        SetSharedControlsPage3(Me, New UltraTabSharedControlsPage())
+        SetParamPanel(Me, New System.Windows.Forms.Panel())
+        SetDesParam1Panel(Me, New System.Windows.Forms.Panel())
+        SetPDesTableColIdCombo(Me, New UltraCombo())
+        SetZDesTableColIdCombo(Me, New UltraCombo())
+        SetLabel46(Me, New System.Windows.Forms.Label())
+        SetYDesTableColIdCombo(Me, New UltraCombo())
+        SetXDesTableColIdCombo(Me, New UltraCombo())
+        SetLabel28(Me, New System.Windows.Forms.Label())
+        SetLabel27(Me, New System.Windows.Forms.Label())
+        SetSFixedValueEditor(Me, New UltraTextEditor())
+        SetSDesParamIdCombo(Me, New UltraCombo())
+        SetPFixedValueEditor(Me, New UltraTextEditor())
+        SetZFixedValueEditor(Me, New UltraTextEditor())
+        SetYFixedValueEditor(Me, New UltraTextEditor())
+        SetXFixedValueEditor(Me, New UltraTextEditor())
+        SetPDesParamIdCombo(Me, New UltraCombo())
+        SetZDesParamIdCombo(Me, New UltraCombo())
+        SetYDesParamIdCombo(Me, New UltraCombo())
+        SetXDesParamIdCombo(Me, New UltraCombo())
+        SetLabel17(Me, New System.Windows.Forms.Label())
+        SetSNameEditor(Me, New UltraTextEditor())
+        SetSLabel(Me, New System.Windows.Forms.Label())
+        SetPNameEditor(Me, New UltraTextEditor())
+        SetLabel5(Me, New System.Windows.Forms.Label())
+        SetZNameEditor(Me, New UltraTextEditor())
         SetZLabel(Me, New System.Windows.Forms.Label())
         SetYNameEditor(Me, New UltraTextEditor())
         SetYLabel(Me, New System.Windows.Forms.Label())
@@ -995,118 +995,118 @@ Partial Public Class frmSubCatParamDef
     End Sub
 
     ' Each control of the form is created into its field and read back from it by these helpers.
-    Private Shared Sub SetTabPageControlA(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+    Private Shared Sub SetTabPageControl17(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
         f.UltraTabPageControl17 = c
     End Sub
-    Private Shared Sub SetXmlListA(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+    Private Shared Sub SetXmlList1(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
         f.CtlXMLVList1 = c
     End Sub
-    Private Shared Sub SetTabPageControlB(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+    Private Shared Sub SetTabPageControl18(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
         f.UltraTabPageControl18 = c
     End Sub
-    Private Shared Sub SetXmlListB(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+    Private Shared Sub SetXmlList2(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
         f.CtlXMLVList2 = c
     End Sub
-    Private Shared Sub SetTabPageControlC(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+    Private Shared Sub SetTabPageControl19(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
         f.UltraTabPageControl19 = c
     End Sub
-    Private Shared Sub SetXmlListC(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+    Private Shared Sub SetXmlList3(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
         f.CtlXMLVList3 = c
     End Sub
-    Private Shared Sub SetTabPageControlD(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+    Private Shared Sub SetTabPageControl20(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
         f.UltraTabPageControl20 = c
     End Sub
-    Private Shared Sub SetXmlListD(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+    Private Shared Sub SetXmlList4(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
         f.CtlXMLVList4 = c
     End Sub
-    Private Shared Sub SetTabPageControlE(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+    Private Shared Sub SetTabPageControl21(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
         f.UltraTabPageControl21 = c
     End Sub
-    Private Shared Sub SetXmlListE(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
+    Private Shared Sub SetXmlList5(ByVal f As frmSubCatParamDef, ByVal c As Global.valrotix.[shared].win.ctlXMLVList)
         f.CtlXMLVList5 = c
     End Sub
-    Private Shared Sub SetTabPageControlF(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
+    Private Shared Sub SetTabPageControl25(ByVal f As frmSubCatParamDef, ByVal c As UltraTabPageControl)
         f.UltraTabPageControl25 = c
     End Sub
-    Private Shared Sub SetTabControlA(ByVal f As frmSubCatParamDef, ByVal c As UltraTabControl)
+    Private Shared Sub SetTabControl3(ByVal f As frmSubCatParamDef, ByVal c As UltraTabControl)
         f.UltraTabControl3 = c
     End Sub
-    Private Shared Sub SetSharedControlsPageA(ByVal f As frmSubCatParamDef, ByVal c As UltraTabSharedControlsPage)
+    Private Shared Sub SetSharedControlsPage3(ByVal f As frmSubCatParamDef, ByVal c As UltraTabSharedControlsPage)
         f.UltraTabSharedControlsPage3 = c
     End Sub
-    Private Shared Sub SetPanelA(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
+    Private Shared Sub SetParamPanel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
         f.PanelPrm = c
     End Sub
-    Private Shared Sub SetPanelB(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
+    Private Shared Sub SetDesParam1Panel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Panel)
         f.PanelDesParam1 = c
     End Sub
-    Private Shared Sub SetComboA(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetPDesTableColIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_pDesTableColID = c
     End Sub
-    Private Shared Sub SetComboB(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetZDesTableColIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_zDesTableColID = c
     End Sub
-    Private Shared Sub SetLabelA(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+    Private Shared Sub SetLabel46(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
         f.Label46 = c
     End Sub
-    Private Shared Sub SetComboC(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetYDesTableColIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_yDesTableColID = c
     End Sub
-    Private Shared Sub SetComboD(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetXDesTableColIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_xDesTableColID = c
     End Sub
-    Private Shared Sub SetLabelB(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+    Private Shared Sub SetLabel28(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
         f.Label28 = c
     End Sub
-    Private Shared Sub SetLabelC(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+    Private Shared Sub SetLabel27(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
         f.Label27 = c
     End Sub
-    Private Shared Sub SetEditorA(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetSFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_sFixedValue = c
     End Sub
-    Private Shared Sub SetComboE(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetSDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_sDesParamID = c
     End Sub
-    Private Shared Sub SetEditorB(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetPFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_pFixedValue = c
     End Sub
-    Private Shared Sub SetEditorC(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetZFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_zFixedValue = c
     End Sub
-    Private Shared Sub SetEditorD(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetYFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_yFixedValue = c
     End Sub
-    Private Shared Sub SetEditorE(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetXFixedValueEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_xFixedValue = c
     End Sub
-    Private Shared Sub SetComboF(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetPDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_pDesParamID = c
     End Sub
-    Private Shared Sub SetComboG(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetZDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_zDesParamID = c
     End Sub
-    Private Shared Sub SetComboH(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetYDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_yDesParamID = c
     End Sub
-    Private Shared Sub SetComboI(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
+    Private Shared Sub SetXDesParamIdCombo(ByVal f As frmSubCatParamDef, ByVal c As UltraCombo)
         f.cmb_xDesParamID = c
     End Sub
-    Private Shared Sub SetLabelD(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+    Private Shared Sub SetLabel17(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
         f.Label17 = c
     End Sub
-    Private Shared Sub SetEditorF(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetSNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_sName = c
     End Sub
-    Private Shared Sub SetLabelE(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+    Private Shared Sub SetSLabel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
         f.lblS = c
     End Sub
-    Private Shared Sub SetEditorG(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetPNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_pname = c
     End Sub
-    Private Shared Sub SetLabelF(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
+    Private Shared Sub SetLabel5(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
         f.Label5 = c
     End Sub
-    Private Shared Sub SetEditorH(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
+    Private Shared Sub SetZNameEditor(ByVal f As frmSubCatParamDef, ByVal c As UltraTextEditor)
         f.txt_zName = c
     End Sub
     Private Shared Sub SetZLabel(ByVal f As frmSubCatParamDef, ByVal c As System.Windows.Forms.Label)
