@@ -646,11 +646,11 @@ Partial Public Class frmSubCatParamDef
         'TabPageControl1
         '
         AddControl(GetChildControls(GetTabPageControl1(Me)), GetDesParam2Panel(Me))
-        AddControl(GetChildControls(GetTabPageControl1(Me)), GetParamNameLabel(Me))
+        AddControl(GetChildControls(GetTabPageControl1(Me)), GetLabel43(Me))
         AddControl(GetChildControls(GetTabPageControl1(Me)), GetVyNameEditor(Me))
-        AddControl(GetChildControls(GetTabPageControl1(Me)), GetParamTypeLabel(Me))
+        AddControl(GetChildControls(GetTabPageControl1(Me)), GetLabel44(Me))
         AddControl(GetChildControls(GetTabPageControl1(Me)), GetVxNameEditor(Me))
-        AddControl(GetChildControls(GetTabPageControl1(Me)), GetParamValueLabel(Me))
+        AddControl(GetChildControls(GetTabPageControl1(Me)), GetLabel45(Me))
         ' This is the only page of TabControl5 not parked at (-10000, -10000). Its x of 69 leaves
         ' room for the tab strip on the left.
         SetLocation(GetTabPageControl1(Me), New System.Drawing.Point(69, 1))
@@ -659,13 +659,13 @@ Partial Public Class frmSubCatParamDef
         '
         'DesParam2Panel
         '
-        AddControl(GetChildControls(GetDesParam2Panel(Me)), GetParamDefaultLabel(Me))
+        AddControl(GetChildControls(GetDesParam2Panel(Me)), GetLabel48(Me))
         AddControl(GetChildControls(GetDesParam2Panel(Me)), GetVyFixedValueEditor(Me))
         AddControl(GetChildControls(GetDesParam2Panel(Me)), GetVxFixedValueEditor(Me))
-        AddControl(GetChildControls(GetDesParam2Panel(Me)), GetParamHeaderLabel(Me))
+        AddControl(GetChildControls(GetDesParam2Panel(Me)), GetLabel41(Me))
         AddControl(GetChildControls(GetDesParam2Panel(Me)), GetVyDesTableColIdCombo(Me))
         AddControl(GetChildControls(GetDesParam2Panel(Me)), GetVxDesTableColIdCombo(Me))
-        AddControl(GetChildControls(GetDesParam2Panel(Me)), GetParamDescriptionLabel(Me))
+        AddControl(GetChildControls(GetDesParam2Panel(Me)), GetLabel42(Me))
         AddControl(GetChildControls(GetDesParam2Panel(Me)), GetVYDesParamIdCombo(Me))
         AddControl(GetChildControls(GetDesParam2Panel(Me)), GetVxDesParamIdCombo(Me))
         SetDock(GetDesParam2Panel(Me), System.Windows.Forms.DockStyle.Right)
@@ -676,17 +676,17 @@ Partial Public Class frmSubCatParamDef
         SetSize(GetDesParam2Panel(Me), New System.Drawing.Size(476, 502))
         SetTabIndex(GetDesParam2Panel(Me), 170)
         '
-        'ParamDefaultLabel
+        'Label48
         '
-        SetFont(GetParamDefaultLabel(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(55158), 8.25F))
+        SetFont(GetLabel48(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(55158), 8.25F))
         ' Top 36 + height 47 = 83, the same bottom edge as the 24-high headers at y = 59 (59 +
         ' 24). This header is taller, and all headers end on one line.
-        SetLocation(GetParamDefaultLabel(Me), New System.Drawing.Point(395, 36))
-        SetName(GetParamDefaultLabel(Me), StringDecryptor.Strings2.GetString(55172))
-        SetSize(GetParamDefaultLabel(Me), New System.Drawing.Size(79, 47))
-        SetTabIndex(GetParamDefaultLabel(Me), 185)
-        SetLabelText(GetParamDefaultLabel(Me), StringDecryptor.Strings2.GetString(55190))
-        SetLabelTextAlign(GetParamDefaultLabel(Me), System.Drawing.ContentAlignment.MiddleLeft)
+        SetLocation(GetLabel48(Me), New System.Drawing.Point(395, 36))
+        SetName(GetLabel48(Me), StringDecryptor.Strings2.GetString(55172))
+        SetSize(GetLabel48(Me), New System.Drawing.Size(79, 47))
+        SetTabIndex(GetLabel48(Me), 185)
+        SetLabelText(GetLabel48(Me), StringDecryptor.Strings2.GetString(55190))
+        SetLabelTextAlign(GetLabel48(Me), System.Drawing.ContentAlignment.MiddleLeft)
         '
         'VyFixedValueEditor
         '
@@ -704,15 +704,15 @@ Partial Public Class frmSubCatParamDef
         SetTabIndex(GetVxFixedValueEditor(Me), 183)
         SetEditorText(GetVxFixedValueEditor(Me), StringDecryptor.Strings2.GetString(55370))
         '
-        'ParamHeaderLabel
+        'Label41
         '
-        SetFont(GetParamHeaderLabel(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(55406), 8.25F))
-        SetLocation(GetParamHeaderLabel(Me), New System.Drawing.Point(203, 59))
-        SetName(GetParamHeaderLabel(Me), StringDecryptor.Strings2.GetString(55420))
-        SetSize(GetParamHeaderLabel(Me), New System.Drawing.Size(184, 24))
-        SetTabIndex(GetParamHeaderLabel(Me), 182)
-        SetLabelText(GetParamHeaderLabel(Me), StringDecryptor.Strings2.GetString(55438))
-        SetLabelTextAlign(GetParamHeaderLabel(Me), System.Drawing.ContentAlignment.MiddleLeft)
+        SetFont(GetLabel41(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(55406), 8.25F))
+        SetLocation(GetLabel41(Me), New System.Drawing.Point(203, 59))
+        SetName(GetLabel41(Me), StringDecryptor.Strings2.GetString(55420))
+        SetSize(GetLabel41(Me), New System.Drawing.Size(184, 24))
+        SetTabIndex(GetLabel41(Me), 182)
+        SetLabelText(GetLabel41(Me), StringDecryptor.Strings2.GetString(55438))
+        SetLabelTextAlign(GetLabel41(Me), System.Drawing.ContentAlignment.MiddleLeft)
         '
         'VyDesTableColIdCombo
         '
@@ -740,15 +740,15 @@ Partial Public Class frmSubCatParamDef
         SetComboText(GetVxDesTableColIdCombo(Me), StringDecryptor.Strings2.GetString(55686))
         SetValueMember(GetVxDesTableColIdCombo(Me), StringDecryptor.Strings2.GetString(55712))
         '
-        'ParamDescriptionLabel
+        'Label42
         '
-        SetFont(GetParamDescriptionLabel(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(55732), 8.25F))
-        SetLocation(GetParamDescriptionLabel(Me), New System.Drawing.Point(3, 59))
-        SetName(GetParamDescriptionLabel(Me), StringDecryptor.Strings2.GetString(55746))
-        SetSize(GetParamDescriptionLabel(Me), New System.Drawing.Size(184, 24))
-        SetTabIndex(GetParamDescriptionLabel(Me), 179)
-        SetLabelText(GetParamDescriptionLabel(Me), StringDecryptor.Strings2.GetString(55764))
-        SetLabelTextAlign(GetParamDescriptionLabel(Me), System.Drawing.ContentAlignment.MiddleLeft)
+        SetFont(GetLabel42(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(55732), 8.25F))
+        SetLocation(GetLabel42(Me), New System.Drawing.Point(3, 59))
+        SetName(GetLabel42(Me), StringDecryptor.Strings2.GetString(55746))
+        SetSize(GetLabel42(Me), New System.Drawing.Size(184, 24))
+        SetTabIndex(GetLabel42(Me), 179)
+        SetLabelText(GetLabel42(Me), StringDecryptor.Strings2.GetString(55764))
+        SetLabelTextAlign(GetLabel42(Me), System.Drawing.ContentAlignment.MiddleLeft)
         '
         'VYDesParamIdCombo
         '
@@ -774,15 +774,15 @@ Partial Public Class frmSubCatParamDef
         SetComboText(GetVxDesParamIdCombo(Me), StringDecryptor.Strings2.GetString(56022))
         SetValueMember(GetVxDesParamIdCombo(Me), StringDecryptor.Strings2.GetString(56048))
         '
-        'ParamNameLabel
+        'Label43
         '
-        SetFont(GetParamNameLabel(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(56068), 8.25F))
-        SetLocation(GetParamNameLabel(Me), New System.Drawing.Point(93, 59))
-        SetName(GetParamNameLabel(Me), StringDecryptor.Strings2.GetString(56082))
-        SetSize(GetParamNameLabel(Me), New System.Drawing.Size(128, 24))
-        SetTabIndex(GetParamNameLabel(Me), 169)
-        SetLabelText(GetParamNameLabel(Me), StringDecryptor.Strings2.GetString(56100))
-        SetLabelTextAlign(GetParamNameLabel(Me), System.Drawing.ContentAlignment.MiddleLeft)
+        SetFont(GetLabel43(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(56068), 8.25F))
+        SetLocation(GetLabel43(Me), New System.Drawing.Point(93, 59))
+        SetName(GetLabel43(Me), StringDecryptor.Strings2.GetString(56082))
+        SetSize(GetLabel43(Me), New System.Drawing.Size(128, 24))
+        SetTabIndex(GetLabel43(Me), 169)
+        SetLabelText(GetLabel43(Me), StringDecryptor.Strings2.GetString(56100))
+        SetLabelTextAlign(GetLabel43(Me), System.Drawing.ContentAlignment.MiddleLeft)
         '
         'VyNameEditor
         '
@@ -795,15 +795,15 @@ Partial Public Class frmSubCatParamDef
         SetTabIndex(GetVyNameEditor(Me), 166)
         SetEditorText(GetVyNameEditor(Me), StringDecryptor.Strings2.GetString(56156))
         '
-        'ParamTypeLabel
+        'Label44
         '
-        SetFont(GetParamTypeLabel(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(56192), 8.25F))
-        SetLocation(GetParamTypeLabel(Me), New System.Drawing.Point(13, 123))
-        SetName(GetParamTypeLabel(Me), StringDecryptor.Strings2.GetString(56206))
-        SetSize(GetParamTypeLabel(Me), New System.Drawing.Size(64, 16))
-        SetTabIndex(GetParamTypeLabel(Me), 165)
-        SetLabelText(GetParamTypeLabel(Me), StringDecryptor.Strings2.GetString(56224))
-        SetLabelTextAlign(GetParamTypeLabel(Me), System.Drawing.ContentAlignment.MiddleRight)
+        SetFont(GetLabel44(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(56192), 8.25F))
+        SetLocation(GetLabel44(Me), New System.Drawing.Point(13, 123))
+        SetName(GetLabel44(Me), StringDecryptor.Strings2.GetString(56206))
+        SetSize(GetLabel44(Me), New System.Drawing.Size(64, 16))
+        SetTabIndex(GetLabel44(Me), 165)
+        SetLabelText(GetLabel44(Me), StringDecryptor.Strings2.GetString(56224))
+        SetLabelTextAlign(GetLabel44(Me), System.Drawing.ContentAlignment.MiddleRight)
         '
         'VxNameEditor
         '
@@ -814,15 +814,15 @@ Partial Public Class frmSubCatParamDef
         SetTabIndex(GetVxNameEditor(Me), 164)
         SetEditorText(GetVxNameEditor(Me), StringDecryptor.Strings2.GetString(56264))
         '
-        'ParamValueLabel
+        'Label45
         '
-        SetFont(GetParamValueLabel(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(56300), 8.25F))
-        SetLocation(GetParamValueLabel(Me), New System.Drawing.Point(13, 91))
-        SetName(GetParamValueLabel(Me), StringDecryptor.Strings2.GetString(56314))
-        SetSize(GetParamValueLabel(Me), New System.Drawing.Size(64, 16))
-        SetTabIndex(GetParamValueLabel(Me), 163)
-        SetLabelText(GetParamValueLabel(Me), StringDecryptor.Strings2.GetString(56332))
-        SetLabelTextAlign(GetParamValueLabel(Me), System.Drawing.ContentAlignment.MiddleRight)
+        SetFont(GetLabel45(Me), New System.Drawing.Font(StringDecryptor.Strings2.GetString(56300), 8.25F))
+        SetLocation(GetLabel45(Me), New System.Drawing.Point(13, 91))
+        SetName(GetLabel45(Me), StringDecryptor.Strings2.GetString(56314))
+        SetSize(GetLabel45(Me), New System.Drawing.Size(64, 16))
+        SetTabIndex(GetLabel45(Me), 163)
+        SetLabelText(GetLabel45(Me), StringDecryptor.Strings2.GetString(56332))
+        SetLabelTextAlign(GetLabel45(Me), System.Drawing.ContentAlignment.MiddleRight)
         '
         'TabPageControl4
         '
@@ -877,7 +877,7 @@ Partial Public Class frmSubCatParamDef
         '
         'TabControl5
         '
-        AddControl(GetChildControls(GetTabControl5(Me)), GetSharedControlsTabPage(Me))
+        AddControl(GetChildControls(GetTabControl5(Me)), GetSharedControlsPage5(Me))
         AddControl(GetChildControls(GetTabControl5(Me)), GetTabPageControl25(Me))
         AddControl(GetChildControls(GetTabControl5(Me)), GetTabPageControl1(Me))
         AddControl(GetChildControls(GetTabControl5(Me)), GetTabPageControl4(Me))
@@ -889,7 +889,7 @@ Partial Public Class frmSubCatParamDef
         ' Only the selected tab of TabControl5 gets Appearance1. Unselected tabs keep the default
         ' font.
         SetSelectedTabAppearance(GetTabControl5(Me), Appearance1)
-        SetSharedControlsPage(GetTabControl5(Me), GetSharedControlsTabPage(Me))
+        SetSharedControlsPage(GetTabControl5(Me), GetSharedControlsPage5(Me))
         SetSize(GetTabControl5(Me), New System.Drawing.Size(775, 506))
         SetTabIndex(GetTabControl5(Me), 1)
         ' LeftTop puts the outer tabs in a column down the left side. This column is where the 72
@@ -910,11 +910,11 @@ Partial Public Class frmSubCatParamDef
         ' The tab text stays horizontal even though the tabs run down the left side.
         SetTabTextOrientation(GetTabControl5(Me), Infragistics.Win.UltraWinTabs.TextOrientation.Horizontal)
         '
-        'SharedControlsTabPage
+        'SharedControlsPage5
         '
-        SetLocation(GetSharedControlsTabPage(Me), New System.Drawing.Point(-10000, -10000))
-        SetName(GetSharedControlsTabPage(Me), StringDecryptor.Strings2.GetString(56654))
-        SetSize(GetSharedControlsTabPage(Me), New System.Drawing.Size(703, 502))
+        SetLocation(GetSharedControlsPage5(Me), New System.Drawing.Point(-10000, -10000))
+        SetName(GetSharedControlsPage5(Me), StringDecryptor.Strings2.GetString(56654))
+        SetSize(GetSharedControlsPage5(Me), New System.Drawing.Size(703, 502))
         '
         'frmSubCatParamDef
         '
@@ -1331,22 +1331,22 @@ Partial Public Class frmSubCatParamDef
     Private Shared Function GetDesParam2Panel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Panel
         Return f.PanelDesParam2
     End Function
-    Private Shared Function GetParamDefaultLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+    Private Shared Function GetLabel48(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
         Return f.Label48
     End Function
-    Private Shared Function GetParamHeaderLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+    Private Shared Function GetLabel41(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
         Return f.Label41
     End Function
-    Private Shared Function GetParamDescriptionLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+    Private Shared Function GetLabel42(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
         Return f.Label42
     End Function
-    Private Shared Function GetParamNameLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+    Private Shared Function GetLabel43(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
         Return f.Label43
     End Function
-    Private Shared Function GetParamTypeLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+    Private Shared Function GetLabel44(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
         Return f.Label44
     End Function
-    Private Shared Function GetParamValueLabel(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
+    Private Shared Function GetLabel45(ByVal f As frmSubCatParamDef) As System.Windows.Forms.Label
         Return f.Label45
     End Function
     Private Shared Function GetVyFixedValueEditor(ByVal f As frmSubCatParamDef) As UltraTextEditor
@@ -1388,7 +1388,7 @@ Partial Public Class frmSubCatParamDef
     Private Shared Function GetTabControl5(ByVal f As frmSubCatParamDef) As UltraTabControl
         Return f.UltraTabControl5
     End Function
-    Private Shared Function GetSharedControlsTabPage(ByVal f As frmSubCatParamDef) As UltraTabSharedControlsPage
+    Private Shared Function GetSharedControlsPage5(ByVal f As frmSubCatParamDef) As UltraTabSharedControlsPage
         Return f.UltraTabSharedControlsPage5
     End Function
 
