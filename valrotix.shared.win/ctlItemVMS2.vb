@@ -23,11 +23,11 @@ Public Class ctlItemVMS2
     ''' <summary>
     ''' All three buttons are switched together; they start disabled.
     ''' </summary>
-    Public Function DoButtons(ByVal Enable As Boolean)
+    Public Sub DoButtons(ByVal Enable As Boolean)
         btnAdd.Enabled = Enable
         btnEdit.Enabled = Enable
         btnRev.Enabled = Enable
-    End Function
+    End Sub
 
     Public Property Mode() As EnumVMSMode
         Get
