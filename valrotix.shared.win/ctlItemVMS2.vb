@@ -106,7 +106,7 @@ Public Class ctlItemVMS2
         InitDone = True
         dic = myApp.objAppExtender.dicMat()
         Me.myItemID = 0 : Me.mySubCatID = 0
-        Dim writerow As DataRow, ds As DataSet
+        Dim subCatRow As DataRow, ds As DataSet
         If myMode = EnumVMSMode.acItem Then
             Me.myItemID = ParentID
             Dim ssql As String = "select * from items where itemid = " & myItemID
@@ -117,8 +117,8 @@ Public Class ctlItemVMS2
             Else
                 Me.txtMatSpec.Text = ""
             End If
-            ' writerow stays Nothing when there is no subcategory row.
-            If ds.Tables(1).Rows.Count > 0 Then writerow = ds.Tables(1).Rows(0)
+            ' subCatRow stays Nothing when there is no subcategory row.
+            If ds.Tables(1).Rows.Count > 0 Then subCatRow = ds.Tables(1).Rows(0)
             sqlwhere = "i1.itemid = " & Me.myItemID
             ' Quoted attribute text, later inserted into the PARAMS string passed to frmSpecs2.
             strParam = "itemid = """ & Me.myItemID & """"
@@ -126,11 +126,11 @@ Public Class ctlItemVMS2
             Me.mySubCatID = ParentID
             Me.txtMatSpec.Text = "... Version Template ..."
             ds = SQLHelper.ExecuteDataset(myApp.dbConn, CommandType.Text, "select * from itemsubcats where subcatid = " & mySubCatID)
-            If ds.Tables(0).Rows.Count > 0 Then writerow = ds.Tables(0).Rows(0)
+            If ds.Tables(0).Rows.Count > 0 Then subCatRow = ds.Tables(0).Rows(0)
             sqlwhere = "i1.subcatid = " & Me.mySubCatID
             strParam = "subcatid = """ & Me.mySubCatID & """"
         End If
-        VMSUtils.HandleParams(writerow, Nothing, Me.UltraTabControl1, False)
+        VMSUtils.HandleParams(subCatRow, Nothing, Me.UltraTabControl1, False)
 
         myVueSpecNum.mainGrid.myCMain.QuickConf("select distinct specnum, 'Spec ' + convert(varchar,specnum) as Spec from itemvms as i1 where " & sqlwhere, True, "0-1", False, "", True)
         ' Ordered by specnum, then revnum, so the last row under a spec filter is its highest
