@@ -3,7 +3,7 @@
 ''' </summary>
 Public Interface IDataConnectionConfiguration
     Function GetSelectedSource() As String
-    Sub SaveSelectedSource(ByVal provider As String)
+    Sub SaveSelectedSource(ByVal source As String)
     Function GetSelectedProvider() As String
     Sub SaveSelectedProvider(ByVal provider As String)
 End Interface
