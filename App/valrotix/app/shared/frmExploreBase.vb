@@ -52,7 +52,7 @@ Partial Public Class frmExploreBase
         mStrHome = valrotix.[shared].rsKnownFolders.Relations
         mFileSearchPattern = ""
         'Initialize the rest of the form.
-        RefreshExplorer()
+        WireEvents()
         ' Both calls run after every state field above is set, so moving them earlier would let
         ' them read an unset history, index or home location.
         ReloadExplorer()
@@ -73,7 +73,7 @@ Partial Public Class frmExploreBase
     ''' Wires the toolbar tools, the tree's select and expand events, the explorer bar's items, the
     ''' folders label's border and the details pane.
     ''' </summary>
-    Private Sub RefreshExplorer()
+    Private Sub WireEvents()
         WireToolEvents()
         AddHandler Me.ultraTree1.BeforeSelect, AddressOf OnNodeBeforeSelect
         AddHandler Me.ultraTree1.AfterSelect, AddressOf OnNodeSelect
@@ -103,7 +103,7 @@ Partial Public Class frmExploreBase
     ''' an empty string, shown as the computer node. A rooted path gives a root keyed by that path
     ''' in lower case, with the path in its Tag. Any other path returns Nothing.
     ''' </summary>
-    Private Function FindNode(ByVal strPath As String) As UltraTreeNode
+    Private Function AddRootNode(ByVal strPath As String) As UltraTreeNode
         Dim node As UltraTreeNode = Nothing
         If Len(Trim(strPath)) = 0 Then
             node = Me.UltraTree1.Nodes.Add("", ExplorerHelper.MYCOMPUTER)
@@ -128,7 +128,7 @@ Partial Public Class frmExploreBase
         Else
             mFileSearchPattern = StringDecryptor.Strings2.KVhKw3jxK(16474)
         End If
-        ' Nodes was cleared just before, so index 0 is the root that FindNode added. Its children
+        ' Nodes was cleared just before, so index 0 is the root that AddRootNode added. Its children
         ' are loaded before it is expanded and before a child is selected.
         LoadNodeChildren(Me.UltraTree1.Nodes(0), True, False)
         node.Expanded = True
@@ -149,14 +149,14 @@ Partial Public Class frmExploreBase
     Public Sub LoadHomeSelect(ByVal strHome As String, ByVal strSelect As String, ByVal fileSearchPattern As String)
         Dim node As UltraTreeNode = Nothing
         Me.UltraTree1.Nodes.Clear()
-        node = FindNode(strHome)
+        node = AddRootNode(strHome)
         ApplyNavigation(node, strHome, strSelect, fileSearchPattern)
     End Sub
 
     Public Sub LoadHome(ByVal strHome As String, ByVal fileSearchPattern As String)
         Dim node As UltraTreeNode = Nothing
         Me.UltraTree1.Nodes.Clear()
-        node = FindNode(strHome)
+        node = AddRootNode(strHome)
         ' The home path doubles as the selection. For a blank home the selection is blank too, so
         ' the first child of the computer node is selected.
         ApplyNavigation(node, strHome, strHome, fileSearchPattern)
@@ -166,9 +166,9 @@ Partial Public Class frmExploreBase
         Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16516)).SharedProps.Visible = False
         Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16528)).SharedProps.Visible = False
         Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16550)).SharedProps.Visible = False
-        AddHandler Office2007ColorTable.ColorSchemeChanged, AddressOf OnFormLoad
-        AddHandler Me.ListView1.SelectedIndexChanged, AddressOf OnListViewItemActivate
-        AddHandler Me.ListView1.DoubleClick, AddressOf OnListViewClick
+        AddHandler Office2007ColorTable.ColorSchemeChanged, AddressOf OnColorSchemeChanged
+        AddHandler Me.ListView1.SelectedIndexChanged, AddressOf OnListViewSelectedIndexChanged
+        AddHandler Me.ListView1.DoubleClick, AddressOf OnListViewDoubleClick
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16566)).ToolClick, AddressOf OnToolClick
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16586)).BeforeToolDropdown, AddressOf PopulateBackMenu
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16598)).ToolClick, AddressOf GoBack
@@ -178,10 +178,10 @@ Partial Public Class frmExploreBase
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16672)).ToolClick, AddressOf GoUp
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16680)).ToolClick, AddressOf GoToSelectedPath
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16688)).ToolKeyPress, AddressOf OnPathKeyPress
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16716)).BeforeToolDropdown, AddressOf UpdateSearchText
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16744)).AfterToolCloseup, AddressOf OnPathDropdown
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16716)).BeforeToolDropdown, AddressOf SavePathBeforeDropdown
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16744)).AfterToolCloseup, AddressOf OnPathCloseup
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16772)).ToolClick, AddressOf ChangeViewStyle
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16786)).ToolClick, AddressOf RefreshView
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16786)).ToolClick, AddressOf CloseExplorer
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16800)).ToolClick, AddressOf ToggleViewOption
     End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class frmExploreBase
         MessageBox.Show(Me, StringDecryptor.Strings2.KVhKw3jxK(16818) & e.Item.Text & StringDecryptor.Strings2.KVhKw3jxK(16824), StringDecryptor.Strings2.KVhKw3jxK(16850), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
     End Sub
 
-    Private Sub OnListViewClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnListViewDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' A double-click only acts on the item under the cursor. Only folders move the tree, but
         ' the type filter follows any entry.
         Dim pt As Point = Me.ListView1.PointToClient(Control.MousePosition)
@@ -228,7 +228,7 @@ Partial Public Class frmExploreBase
         SetEntryTypeFilter(entry.EntryType)
     End Sub
 
-    Private Sub OnListViewItemActivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnListViewSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' SelectedIndexChanged also fires when the selection is cleared. The item under the mouse
         ' is then used, and the method does nothing if there is none.
         Dim pt As Point = Me.ListView1.PointToClient(Control.MousePosition)
@@ -441,7 +441,7 @@ Partial Public Class frmExploreBase
         End If
     End Sub
 
-    Private Sub UpdateSearchText(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
+    Private Sub SavePathBeforeDropdown(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
         Dim tool As ComboBoxTool = CType(GetCancelableTool(e), ComboBoxTool)
         ' With no combo tool the saved text is cleared, so an old folder cannot stop the next
         ' drop-down from navigating.
@@ -452,11 +452,11 @@ Partial Public Class frmExploreBase
         _currentFolder = CStr(GetTextBoxToolText(tool))
     End Sub
 
-    Private Sub OnPathDropdown(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolDropdownEventArgs)
+    Private Sub OnPathCloseup(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolDropdownEventArgs)
         Dim tool As ComboBoxTool = CType(GetEventTool(e), ComboBoxTool)
         If tool Is Nothing Then Exit Sub
 
-        ' Navigates only when the text differs from the value saved in UpdateSearchText before the
+        ' Navigates only when the text differs from the value saved in SavePathBeforeDropdown before the
         ' list opened, so opening and closing the list without a change does not reload the
         ' folder.
         If CompareStringValues(GetTextBoxToolText(tool), _currentFolder, True) <> 0 Then
@@ -560,7 +560,7 @@ Partial Public Class frmExploreBase
     End Sub
 #End Region
 
-    Private Sub RefreshView(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub CloseExplorer(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         CloseForm(Me)
     End Sub
 
@@ -620,7 +620,7 @@ Partial Public Class frmExploreBase
         End If
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnColorSchemeChanged(ByVal sender As Object, ByVal e As EventArgs)
         RunPendingRefresh(Me)
     End Sub
 
