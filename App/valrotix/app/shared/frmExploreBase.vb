@@ -294,23 +294,23 @@ Partial Public Class frmExploreBase
     Private Sub PopulateBackMenu(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
         Dim tool As ListTool = CType(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(16878)), ListTool)
         If tool Is Nothing Then Exit Sub
-        ClearListToolItems(GetListToolItems2(tool))
+        ClearListToolItems(GetListToolItems(tool))
         Dim i As Integer
         ' Walks from the entry just before the current position down to 0, so the most recently
         ' visited folder is listed first.
-        For i = GetNodeTotal(Me) - 1 To 0 Step -1
+        For i = GetCurrentIndex(Me) - 1 To 0 Step -1
             ' The full path is the item key that OpenHistoryItem navigates to, and the shortened
             ' path is the displayed text.
-            AddListToolItem(GetListToolItems2(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
+            AddListToolItem(GetListToolItems(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
         Next
     End Sub
 
     Private Sub GoBack(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
-        If GetNodeTotal(Me) - 1 > -1 Then
+        If GetCurrentIndex(Me) - 1 > -1 Then
             ' ArrayList throws on an out-of-range index, so the index is checked against the
             ' history count before it is read.
-            If GetNodeTotal(Me) - 1 < GetArrayListCount(_history) Then
-                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetNodeTotal(Me) - 1)))
+            If GetCurrentIndex(Me) - 1 < GetArrayListCount(_history) Then
+                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetCurrentIndex(Me) - 1)))
             End If
         End If
     End Sub
@@ -324,19 +324,19 @@ Partial Public Class frmExploreBase
     Private Sub PopulateForwardMenu(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
         Dim tool As ListTool = CType(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(16898)), ListTool)
         If tool Is Nothing Then Exit Sub
-        ClearListToolItems(GetListToolItems2(tool))
+        ClearListToolItems(GetListToolItems(tool))
         Dim i As Integer
         ' Lists only the entries after the current position. At the last entry the loop runs zero
         ' times and the menu stays empty.
-        For i = GetNodeTotal(Me) + 1 To GetArrayListCount(_history) - 1
-            AddListToolItem(GetListToolItems2(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
+        For i = GetCurrentIndex(Me) + 1 To GetArrayListCount(_history) - 1
+            AddListToolItem(GetListToolItems(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
         Next
     End Sub
 
     Private Sub GoForward(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
-        If GetNodeTotal(Me) + 1 > -1 Then
-            If GetNodeTotal(Me) + 1 < GetArrayListCount(_history) Then
-                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetNodeTotal(Me) + 1)))
+        If GetCurrentIndex(Me) + 1 > -1 Then
+            If GetCurrentIndex(Me) + 1 < GetArrayListCount(_history) Then
+                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetCurrentIndex(Me) + 1)))
             End If
         End If
     End Sub
@@ -367,7 +367,7 @@ Partial Public Class frmExploreBase
         Return tools(key)
     End Function
 
-    Private Shared Function GetListToolItems2(ByVal tool As ListTool) As ListToolItemsCollection
+    Private Shared Function GetListToolItems(ByVal tool As ListTool) As ListToolItemsCollection
         Return tool.ListToolItems
     End Function
 
@@ -379,7 +379,7 @@ Partial Public Class frmExploreBase
         items.Add(key, text, isChecked)
     End Sub
 
-    Private Shared Function GetNodeTotal(ByVal f As frmExploreBase) As Integer
+    Private Shared Function GetCurrentIndex(ByVal f As frmExploreBase) As Integer
         Return f.CurrentIndex
     End Function
 
@@ -551,12 +551,12 @@ Partial Public Class frmExploreBase
         list.View = view
     End Sub
 
-    Private Shared Sub ShowPathContents(ByVal f As frmExploreBase, ByVal path As String, ByVal new_ As Boolean, ByVal old As Boolean)
-        f.ShowPathContents(path, new_, old)
+    Private Shared Sub ShowPathContents(ByVal f As frmExploreBase, ByVal path As String, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean)
+        f.ShowPathContents(path, loadDirectories, loadFiles)
     End Sub
 
-    Private Sub ShowPathContents(ByVal path As String, ByVal new_ As Boolean, ByVal old As Boolean)
-        LoadDirectory(path, new_, old)
+    Private Sub ShowPathContents(ByVal path As String, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean)
+        LoadDirectory(path, loadDirectories, loadFiles)
     End Sub
 #End Region
 
@@ -607,16 +607,16 @@ Partial Public Class frmExploreBase
         ' (0, 19) to (149, 19).
         Dim startPoint As Point = New Point(0, GetControlHeight(GetFoldersLabel(Me)) - 1)
         Dim endPoint As Point = New Point(GetControlWidth(GetFoldersLabel(Me)) - 1, GetControlHeight(GetFoldersLabel(Me)) - 1)
-        DrawLine2(graphics, pen, startPoint, endPoint)
+        DrawLine(graphics, pen, startPoint, endPoint)
     End Sub
 
-    Private Sub LoadDirectory(ByVal path As String, ByVal new_ As Boolean, ByVal old As Boolean)
+    Private Sub LoadDirectory(ByVal path As String, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean)
         Dim vs As ViewStyle
         ' An empty path loads nothing. Of the view styles, only ListViewWithDetails loads the
         ' folder here.
         If CompareStringsWithOption(path, "", False) <> 0 Then
             vs = _savedViewStyle
-            If vs = ViewStyle.ListViewWithDetails Then LoadListViewWithDetails(Me, path, new_, old, mFileSearchPattern)
+            If vs = ViewStyle.ListViewWithDetails Then LoadListViewWithDetails(Me, path, loadDirectories, loadFiles, mFileSearchPattern)
         End If
     End Sub
 
@@ -631,8 +631,8 @@ Partial Public Class frmExploreBase
     Public Sub SetToolbarButtonsEnabledStatus()
         ' Back is enabled when the position is above 0. Forward is enabled only before the last
         ' entry: with 3 entries, position 1 enables both and position 2 disables Forward.
-        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17126))), GetNodeTotal(Me) > 0)
-        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17138))), GetNodeTotal(Me) < GetArrayListCount(_history) - 1)
+        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17126))), GetCurrentIndex(Me) > 0)
+        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17138))), GetCurrentIndex(Me) < GetArrayListCount(_history) - 1)
         SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17156))), GetParentDirectory(GetCurrentPath(Me)) IsNot Nothing)
     End Sub
 
@@ -640,7 +640,7 @@ Partial Public Class frmExploreBase
         BeginExplorerBarUpdate(GetExplorerBar1(Me))
         GetExplorerBarGroup(GetExplorerBarGroups(GetExplorerBar1(Me)), StringDecryptor.Strings2.GetString(15006)).Visible = (FolderType = FileSystemEntryType.Directory)
         GetExplorerBarGroup(GetExplorerBarGroups(GetExplorerBar1(Me)), StringDecryptor.Strings2.GetString(15614)).Visible = (FolderType = FileSystemEntryType.File)
-        EndBaseControlUpdate(GetExplorerBar1(Me))
+        EndExplorerBarUpdate(GetExplorerBar1(Me))
     End Sub
 
     Private Shared Sub CloseForm(ByVal f As Form)
@@ -747,7 +747,7 @@ Partial Public Class frmExploreBase
         Return c.Width
     End Function
 
-    Private Shared Sub DrawLine2(ByVal g As Graphics, ByVal pen As Pen, ByVal startPoint As Point, ByVal endPoint As Point)
+    Private Shared Sub DrawLine(ByVal g As Graphics, ByVal pen As Pen, ByVal startPoint As Point, ByVal endPoint As Point)
         g.DrawLine(pen, startPoint, endPoint)
     End Sub
 
@@ -783,7 +783,7 @@ Partial Public Class frmExploreBase
         bar.BeginUpdate()
     End Sub
 
-    Private Shared Sub EndBaseControlUpdate(ByVal bar As UltraExplorerBar)
+    Private Shared Sub EndExplorerBarUpdate(ByVal bar As UltraExplorerBar)
         bar.EndUpdate()
     End Sub
 
