@@ -205,7 +205,7 @@ Partial Public Class frmExploreBase
                 LoadNodeChildren(e.NewSelections(0), True, False)
             End If
             SetEntryTypeFilter(FileSystemEntryType.Directory)
-            SetDetailsEntry(Me.Details1, New FileSystemEntry(FileSystemEntryType.Directory, CStr(GetCurrentPath())))
+            SetDetailsEntry(Me.Details1, New FileSystemEntry(FileSystemEntryType.Directory, GetCurrentPath()))
             UpdateToolbarButtons()
         End If
     End Sub
@@ -343,7 +343,7 @@ Partial Public Class frmExploreBase
 
     Private Sub GoUp(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         Dim dirinfo As DirectoryInfo
-        dirinfo = CType(GetParentDirectory(GetCurrentPath(Me)), DirectoryInfo)
+        dirinfo = GetParentDirectory(GetCurrentPath(Me))
         If dirinfo IsNot Nothing Then SelectTreePath(Me, GetFileSystemFullName(dirinfo))
     End Sub
 
@@ -431,7 +431,7 @@ Partial Public Class frmExploreBase
         Dim tool As ComboBoxTool
         ' Only the Enter key (character 13) navigates, and other keys pass through to the text
         ' box.
-        If GetKeyPressChar(e) <> ChrW(13) Then Exit Sub
+        If GetKeyPressChar(e) <> ControlChars.Cr Then Exit Sub
         tool = CType(GetToolByKey(GetToolbarTools(GetToolbarByKey(GetManagerToolbars(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(16976))), StringDecryptor.Strings2.GetString(17000)), ComboBoxTool)
         If tool Is Nothing Then Exit Sub
         ' The typed path is added to the drop-down list only when navigation succeeds, so paths
@@ -449,7 +449,7 @@ Partial Public Class frmExploreBase
             _currentFolder = String.Empty
             Exit Sub
         End If
-        _currentFolder = CStr(GetTextBoxToolText(tool))
+        _currentFolder = GetTextBoxToolText(tool)
     End Sub
 
     Private Sub OnPathCloseup(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolDropdownEventArgs)
@@ -517,7 +517,7 @@ Partial Public Class frmExploreBase
         ' The view switch and the reload sit inside one update pair, so the list repaints once. A
         ' key that matches none of the three styles leaves the view as it is but still reloads.
         BeginListViewUpdate(GetListView1(Me))
-        s = CStr(GetListToolItemKey(GetClickedListToolItem(e)))
+        s = GetListToolItemKey(GetClickedListToolItem(e))
 
         If CompareStringsWithOption(s, StringDecryptor.Strings2.GetString(17028), False) = 0 Then
             SetListViewView(GetListView1(Me), System.Windows.Forms.View.LargeIcon)
@@ -601,8 +601,8 @@ Partial Public Class frmExploreBase
     End Sub
 
     Private Sub DrawFoldersLabelBorder(ByVal sender As Object, ByVal e As PaintEventArgs)
-        Dim graphics As Object = GetPaintGraphics(e)
-        Dim pen As Object = GetControlDarkPen()
+        Dim graphics As Graphics = GetPaintGraphics(e)
+        Dim pen As Pen = GetControlDarkPen()
         ' The last visible row is Height - 1. For a label 20 high and 150 wide, the line runs from
         ' (0, 19) to (149, 19).
         Dim startPoint As Point = New Point(0, GetControlHeight(GetFoldersLabel(Me)) - 1)
