@@ -121,7 +121,7 @@ Partial Public Class ExplorerHelper
     ''' parent's Tag is used as the path.
     ''' </summary>
     Public Shared Function LoadTreeNodes(ByVal parentNode As UltraTreeNode, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean) As Boolean
-        Dim tree As UltraTree = CType(parentNode.Control, UltraTree)
+        Dim tree As UltraTree = parentNode.Control
         Try
             ' An empty key marks the My Computer root, whose children are the logical drives
             ' rather than folders.
@@ -140,9 +140,9 @@ Partial Public Class ExplorerHelper
                         Select Case QueryDriveType(drv)
                             ' 2 is removable and 5 is CD-ROM; 3 is fixed. Other types get no image
                             ' but reserve its space so their text lines up.
-                            Case 2, 5
+                            Case DriveRemovable, DriveCdRom
                                 newnode.Override.NodeAppearance.Image = 5
-                            Case 3
+                            Case DriveFixed
                                 newnode.Override.NodeAppearance.Image = 4
                             Case Else
                                 newnode.Override.ReserveImageSpace = DefaultableBoolean.True
@@ -324,7 +324,7 @@ Partial Public Class ExplorerHelper
         Public IconHandle As IntPtr ' The handle to the icon that represents the file.
         Public IconIndex As Integer
         Public Attributes As Integer
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)> _
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=MAX_PATH)> _
         Public DisplayName As String
         <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=80)> _
         Public TypeName As String
