@@ -2,14 +2,14 @@ Namespace valrotix.app.[shared]
 Public Class FileSystemEntry
 
 #Region "private variables"
-    Private ft As FileSystemEntryType = FileSystemEntryType.File
-    Private fu As String = ""
+    Private m_entryType As FileSystemEntryType = FileSystemEntryType.File
+    Private m_fullName As String = ""
 #End Region
 
 #Region "public methods"
     Public Sub New(ByVal fileSystemEntryType As FileSystemEntryType, ByVal fullyQualifiedName As String)
-        ft = fileSystemEntryType
-        fu = fullyQualifiedName
+        m_entryType = fileSystemEntryType
+        m_fullName = fullyQualifiedName
     End Sub
     ''' <summary>
     ''' Lists and trees display ToString, so this returns the short name, not the full path.
@@ -22,18 +22,18 @@ Public Class FileSystemEntry
 #Region "public properties"
     Public ReadOnly Property EntryType() As FileSystemEntryType
         Get
-            Return ft
+            Return m_entryType
         End Get
     End Property
     Public ReadOnly Property FullName() As String
         Get
-            Return fu
+            Return m_fullName
         End Get
     End Property
     Public ReadOnly Property Name() As String
         Get
             ' Recomputed from the full path on every read rather than stored.
-            Return ExplorerHelper.RemovePath(fu)
+            Return ExplorerHelper.RemovePath(m_fullName)
         End Get
     End Property
 #End Region
