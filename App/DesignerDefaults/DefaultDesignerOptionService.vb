@@ -16,7 +16,7 @@ Friend Class DefaultDesignerOptionService
 
     Protected Overrides Sub PopulateOptionCollection(ByVal options As DesignerOptionCollection)
         Dim child As DesignerOptions
-        Dim option1 As DesignerOptionCollection
+        Dim outerGroup As DesignerOptionCollection
         ' Nested collections return at once, so the options are added only at the top level.
         If (Not options.Parent Is Nothing) Then
             Return
@@ -27,8 +27,8 @@ Friend Class DefaultDesignerOptionService
         child.ShowGrid = False
         child.UseSnapLines = False
         child.UseSmartTags = True
-        option1 = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H25FE), Nothing)
-        MyBase.CreateOptionCollection(option1, StringDecryptor.Strings2.KVhKw3jxK(&H262A), child)
+        outerGroup = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H25FE), Nothing)
+        MyBase.CreateOptionCollection(outerGroup, StringDecryptor.Strings2.KVhKw3jxK(&H262A), child)
     End Sub
 
 End Class

@@ -24,7 +24,7 @@ Friend Class ComponentStoreSerializer
         If store IsNot Nothing Then
 
             Dim serializationService As ComponentSerializationService = TryCast(serviceProvider.GetService(GetType(ComponentSerializationService)), ComponentSerializationService)
-            Return DirectCast(serializationService.Deserialize(store), ICollection)
+            Return serializationService.Deserialize(store)
 
         Else
 

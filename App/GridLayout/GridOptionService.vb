@@ -15,7 +15,7 @@ Friend Class GridOptionService
 
     Protected Overrides Sub PopulateOptionCollection(ByVal options As DesignerOptionCollection)
         Dim child As DesignerOptions
-        Dim option1 As DesignerOptionCollection
+        Dim outerGroup As DesignerOptionCollection
         If (Not options.Parent Is Nothing) Then
             Return
         End If
@@ -23,8 +23,8 @@ Friend Class GridOptionService
         child.UseSnapLines = True
         child.UseSmartTags = False
         ' The outer group holds no value. The nested group holds the options.
-        option1 = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H2544), Nothing)
-        MyBase.CreateOptionCollection(option1, StringDecryptor.Strings2.KVhKw3jxK(&H2570), child)
+        outerGroup = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H2544), Nothing)
+        MyBase.CreateOptionCollection(outerGroup, StringDecryptor.Strings2.KVhKw3jxK(&H2570), child)
     End Sub
 
 End Class

@@ -19,7 +19,7 @@ Friend Class GridSizeOptionService
 
     Protected Overrides Sub PopulateOptionCollection(ByVal options As DesignerOptionCollection)
         Dim child As DesignerOptions
-        Dim option1 As DesignerOptionCollection
+        Dim outerGroup As DesignerOptionCollection
         If (Not options.Parent Is Nothing) Then
             Return
         End If
@@ -31,8 +31,8 @@ Friend Class GridSizeOptionService
         child.UseSmartTags = True
         ' The outer group holds no value. The nested group created next exposes the
         ' DesignerOptions properties.
-        option1 = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H2582), Nothing)
-        MyBase.CreateOptionCollection(option1, StringDecryptor.Strings2.KVhKw3jxK(&H25AE), child)
+        outerGroup = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H2582), Nothing)
+        MyBase.CreateOptionCollection(outerGroup, StringDecryptor.Strings2.KVhKw3jxK(&H25AE), child)
     End Sub
 
 End Class

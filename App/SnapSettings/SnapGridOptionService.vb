@@ -20,7 +20,7 @@ Friend Class SnapGridOptionService
 
     Protected Overrides Sub PopulateOptionCollection(ByVal options As DesignerOptionCollection)
         Dim child As DesignerOptions
-        Dim option1 As DesignerOptionCollection
+        Dim outerGroup As DesignerOptionCollection
         ' Collections with a parent return at once, so the group is added only under the top-level
         ' collection.
         If (Not options.Parent Is Nothing) Then
@@ -32,8 +32,8 @@ Friend Class SnapGridOptionService
         child.ShowGrid = True
         child.UseSnapLines = False
         child.UseSmartTags = True
-        option1 = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H25C0), Nothing)
-        MyBase.CreateOptionCollection(option1, StringDecryptor.Strings2.KVhKw3jxK(&H25EC), child)
+        outerGroup = MyBase.CreateOptionCollection(options, StringDecryptor.Strings2.KVhKw3jxK(&H25C0), Nothing)
+        MyBase.CreateOptionCollection(outerGroup, StringDecryptor.Strings2.KVhKw3jxK(&H25EC), child)
     End Sub
 
 End Class
