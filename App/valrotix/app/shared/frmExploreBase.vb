@@ -169,10 +169,10 @@ Partial Public Class frmExploreBase
         AddHandler Office2007ColorTable.ColorSchemeChanged, AddressOf OnColorSchemeChanged
         AddHandler Me.ListView1.SelectedIndexChanged, AddressOf OnListViewSelectedIndexChanged
         AddHandler Me.ListView1.DoubleClick, AddressOf OnListViewDoubleClick
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16566)).ToolClick, AddressOf OnToolClick
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16566)).ToolClick, AddressOf OpenBackHistoryItem
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16586)).BeforeToolDropdown, AddressOf PopulateBackMenu
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16598)).ToolClick, AddressOf GoBack
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16610)).ToolClick, AddressOf OpenHistoryItem
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16610)).ToolClick, AddressOf OpenForwardHistoryItem
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16636)).BeforeToolDropdown, AddressOf PopulateForwardMenu
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16654)).ToolClick, AddressOf GoForward
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16672)).ToolClick, AddressOf GoUp
@@ -185,8 +185,8 @@ Partial Public Class frmExploreBase
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16800)).ToolClick, AddressOf ToggleViewOption
     End Sub
 
-    Private Sub RaiseSelectionChanged(ByVal message As String, ByVal isFile As Boolean)
-        RaiseEvent SelectionChanged(Me, message, isFile)
+    Private Sub RaiseSelectionChanged(ByVal newFile As String, ByVal isFile As Boolean)
+        RaiseEvent SelectionChanged(Me, newFile, isFile)
     End Sub
 
     Private Sub OnNodeBeforeSelect(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTree.CancelableNodeEventArgs)
@@ -246,7 +246,7 @@ Partial Public Class frmExploreBase
     End Sub
 
 
-    Private Sub OnToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub OpenBackHistoryItem(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         ' Each list item's key is a path to select in the tree. Clicks without a list item are
         ' ignored.
         If e.ListToolItem IsNot Nothing Then
@@ -299,7 +299,7 @@ Partial Public Class frmExploreBase
         ' Walks from the entry just before the current position down to 0, so the most recently
         ' visited folder is listed first.
         For i = GetCurrentIndex(Me) - 1 To 0 Step -1
-            ' The full path is the item key that OpenHistoryItem navigates to, and the shortened
+            ' The full path is the item key that OpenBackHistoryItem navigates to, and the shortened
             ' path is the displayed text.
             AddListToolItem(GetListToolItems(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
         Next
@@ -315,7 +315,7 @@ Partial Public Class frmExploreBase
         End If
     End Sub
 
-    Private Sub OpenHistoryItem(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub OpenForwardHistoryItem(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         If GetClickedListToolItem(e) IsNot Nothing Then
             SelectTreePath(Me, GetListToolItemKey(GetClickedListToolItem(e)))
         End If
