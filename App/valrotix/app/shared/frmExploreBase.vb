@@ -52,7 +52,7 @@ Partial Public Class frmExploreBase
         mStrHome = valrotix.[shared].rsKnownFolders.Relations
         mFileSearchPattern = ""
         'Initialize the rest of the form.
-        RefreshExplorer()
+        WireEvents()
         ' Both calls run after every state field above is set, so moving them earlier would let
         ' them read an unset history, index or home location.
         ReloadExplorer()
@@ -73,7 +73,7 @@ Partial Public Class frmExploreBase
     ''' Wires the toolbar tools, the tree's select and expand events, the explorer bar's items, the
     ''' folders label's border and the details pane.
     ''' </summary>
-    Private Sub RefreshExplorer()
+    Private Sub WireEvents()
         WireToolEvents()
         AddHandler Me.ultraTree1.BeforeSelect, AddressOf OnNodeBeforeSelect
         AddHandler Me.ultraTree1.AfterSelect, AddressOf OnNodeSelect
@@ -103,7 +103,7 @@ Partial Public Class frmExploreBase
     ''' an empty string, shown as the computer node. A rooted path gives a root keyed by that path
     ''' in lower case, with the path in its Tag. Any other path returns Nothing.
     ''' </summary>
-    Private Function FindNode(ByVal strPath As String) As UltraTreeNode
+    Private Function AddRootNode(ByVal strPath As String) As UltraTreeNode
         Dim node As UltraTreeNode = Nothing
         If Len(Trim(strPath)) = 0 Then
             node = Me.UltraTree1.Nodes.Add("", ExplorerHelper.MYCOMPUTER)
@@ -128,7 +128,7 @@ Partial Public Class frmExploreBase
         Else
             mFileSearchPattern = StringDecryptor.Strings2.KVhKw3jxK(16474)
         End If
-        ' Nodes was cleared just before, so index 0 is the root that FindNode added. Its children
+        ' Nodes was cleared just before, so index 0 is the root that AddRootNode added. Its children
         ' are loaded before it is expanded and before a child is selected.
         LoadNodeChildren(Me.UltraTree1.Nodes(0), True, False)
         node.Expanded = True
@@ -149,14 +149,14 @@ Partial Public Class frmExploreBase
     Public Sub LoadHomeSelect(ByVal strHome As String, ByVal strSelect As String, ByVal fileSearchPattern As String)
         Dim node As UltraTreeNode = Nothing
         Me.UltraTree1.Nodes.Clear()
-        node = FindNode(strHome)
+        node = AddRootNode(strHome)
         ApplyNavigation(node, strHome, strSelect, fileSearchPattern)
     End Sub
 
     Public Sub LoadHome(ByVal strHome As String, ByVal fileSearchPattern As String)
         Dim node As UltraTreeNode = Nothing
         Me.UltraTree1.Nodes.Clear()
-        node = FindNode(strHome)
+        node = AddRootNode(strHome)
         ' The home path doubles as the selection. For a blank home the selection is blank too, so
         ' the first child of the computer node is selected.
         ApplyNavigation(node, strHome, strHome, fileSearchPattern)
@@ -166,27 +166,27 @@ Partial Public Class frmExploreBase
         Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16516)).SharedProps.Visible = False
         Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16528)).SharedProps.Visible = False
         Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16550)).SharedProps.Visible = False
-        AddHandler Office2007ColorTable.ColorSchemeChanged, AddressOf OnFormLoad
-        AddHandler Me.ListView1.SelectedIndexChanged, AddressOf OnListViewItemActivate
-        AddHandler Me.ListView1.DoubleClick, AddressOf OnListViewClick
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16566)).ToolClick, AddressOf OnToolClick
+        AddHandler Office2007ColorTable.ColorSchemeChanged, AddressOf OnColorSchemeChanged
+        AddHandler Me.ListView1.SelectedIndexChanged, AddressOf OnListViewSelectedIndexChanged
+        AddHandler Me.ListView1.DoubleClick, AddressOf OnListViewDoubleClick
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16566)).ToolClick, AddressOf OpenBackHistoryItem
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16586)).BeforeToolDropdown, AddressOf PopulateBackMenu
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16598)).ToolClick, AddressOf GoBack
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16610)).ToolClick, AddressOf OpenHistoryItem
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16610)).ToolClick, AddressOf OpenForwardHistoryItem
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16636)).BeforeToolDropdown, AddressOf PopulateForwardMenu
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16654)).ToolClick, AddressOf GoForward
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16672)).ToolClick, AddressOf GoUp
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16680)).ToolClick, AddressOf GoToSelectedPath
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16688)).ToolKeyPress, AddressOf OnPathKeyPress
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16716)).BeforeToolDropdown, AddressOf UpdateSearchText
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16744)).AfterToolCloseup, AddressOf OnPathDropdown
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16716)).BeforeToolDropdown, AddressOf SavePathBeforeDropdown
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16744)).AfterToolCloseup, AddressOf OnPathCloseup
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16772)).ToolClick, AddressOf ChangeViewStyle
-        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16786)).ToolClick, AddressOf RefreshView
+        AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16786)).ToolClick, AddressOf CloseExplorer
         AddHandler Me.UltraToolbarsManager1.Tools(StringDecryptor.Strings2.KVhKw3jxK(16800)).ToolClick, AddressOf ToggleViewOption
     End Sub
 
-    Private Sub RaiseSelectionChanged(ByVal message As String, ByVal isFile As Boolean)
-        RaiseEvent SelectionChanged(Me, message, isFile)
+    Private Sub RaiseSelectionChanged(ByVal newFile As String, ByVal isFile As Boolean)
+        RaiseEvent SelectionChanged(Me, newFile, isFile)
     End Sub
 
     Private Sub OnNodeBeforeSelect(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTree.CancelableNodeEventArgs)
@@ -205,7 +205,7 @@ Partial Public Class frmExploreBase
                 LoadNodeChildren(e.NewSelections(0), True, False)
             End If
             SetEntryTypeFilter(FileSystemEntryType.Directory)
-            SetDetailsEntry(Me.Details1, New FileSystemEntry(FileSystemEntryType.Directory, CStr(GetCurrentPath())))
+            SetDetailsEntry(Me.Details1, New FileSystemEntry(FileSystemEntryType.Directory, GetCurrentPath()))
             UpdateToolbarButtons()
         End If
     End Sub
@@ -214,7 +214,7 @@ Partial Public Class frmExploreBase
         MessageBox.Show(Me, StringDecryptor.Strings2.KVhKw3jxK(16818) & e.Item.Text & StringDecryptor.Strings2.KVhKw3jxK(16824), StringDecryptor.Strings2.KVhKw3jxK(16850), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
     End Sub
 
-    Private Sub OnListViewClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnListViewDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' A double-click only acts on the item under the cursor. Only folders move the tree, but
         ' the type filter follows any entry.
         Dim pt As Point = Me.ListView1.PointToClient(Control.MousePosition)
@@ -228,7 +228,7 @@ Partial Public Class frmExploreBase
         SetEntryTypeFilter(entry.EntryType)
     End Sub
 
-    Private Sub OnListViewItemActivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnListViewSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' SelectedIndexChanged also fires when the selection is cleared. The item under the mouse
         ' is then used, and the method does nothing if there is none.
         Dim pt As Point = Me.ListView1.PointToClient(Control.MousePosition)
@@ -246,7 +246,7 @@ Partial Public Class frmExploreBase
     End Sub
 
 
-    Private Sub OnToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub OpenBackHistoryItem(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         ' Each list item's key is a path to select in the tree. Clicks without a list item are
         ' ignored.
         If e.ListToolItem IsNot Nothing Then
@@ -294,28 +294,28 @@ Partial Public Class frmExploreBase
     Private Sub PopulateBackMenu(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
         Dim tool As ListTool = CType(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(16878)), ListTool)
         If tool Is Nothing Then Exit Sub
-        ClearListToolItems(GetListToolItems2(tool))
+        ClearListToolItems(GetListToolItems(tool))
         Dim i As Integer
         ' Walks from the entry just before the current position down to 0, so the most recently
         ' visited folder is listed first.
-        For i = GetNodeTotal(Me) - 1 To 0 Step -1
-            ' The full path is the item key that OpenHistoryItem navigates to, and the shortened
+        For i = GetCurrentIndex(Me) - 1 To 0 Step -1
+            ' The full path is the item key that OpenBackHistoryItem navigates to, and the shortened
             ' path is the displayed text.
-            AddListToolItem(GetListToolItems2(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
+            AddListToolItem(GetListToolItems(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
         Next
     End Sub
 
     Private Sub GoBack(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
-        If GetNodeTotal(Me) - 1 > -1 Then
+        If GetCurrentIndex(Me) - 1 > -1 Then
             ' ArrayList throws on an out-of-range index, so the index is checked against the
             ' history count before it is read.
-            If GetNodeTotal(Me) - 1 < GetArrayListCount(_history) Then
-                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetNodeTotal(Me) - 1)))
+            If GetCurrentIndex(Me) - 1 < GetArrayListCount(_history) Then
+                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetCurrentIndex(Me) - 1)))
             End If
         End If
     End Sub
 
-    Private Sub OpenHistoryItem(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub OpenForwardHistoryItem(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         If GetClickedListToolItem(e) IsNot Nothing Then
             SelectTreePath(Me, GetListToolItemKey(GetClickedListToolItem(e)))
         End If
@@ -324,26 +324,26 @@ Partial Public Class frmExploreBase
     Private Sub PopulateForwardMenu(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
         Dim tool As ListTool = CType(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(16898)), ListTool)
         If tool Is Nothing Then Exit Sub
-        ClearListToolItems(GetListToolItems2(tool))
+        ClearListToolItems(GetListToolItems(tool))
         Dim i As Integer
         ' Lists only the entries after the current position. At the last entry the loop runs zero
         ' times and the menu stays empty.
-        For i = GetNodeTotal(Me) + 1 To GetArrayListCount(_history) - 1
-            AddListToolItem(GetListToolItems2(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
+        For i = GetCurrentIndex(Me) + 1 To GetArrayListCount(_history) - 1
+            AddListToolItem(GetListToolItems(tool), ConvertToString(GetArrayListItem(_history, i)), RemoveTrailingPath(ConvertToString(GetArrayListItem(_history, i))), False)
         Next
     End Sub
 
     Private Sub GoForward(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
-        If GetNodeTotal(Me) + 1 > -1 Then
-            If GetNodeTotal(Me) + 1 < GetArrayListCount(_history) Then
-                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetNodeTotal(Me) + 1)))
+        If GetCurrentIndex(Me) + 1 > -1 Then
+            If GetCurrentIndex(Me) + 1 < GetArrayListCount(_history) Then
+                SelectTreePath(Me, ConvertToString(GetArrayListItem(_history, GetCurrentIndex(Me) + 1)))
             End If
         End If
     End Sub
 
     Private Sub GoUp(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         Dim dirinfo As DirectoryInfo
-        dirinfo = CType(GetParentDirectory(GetCurrentPath(Me)), DirectoryInfo)
+        dirinfo = GetParentDirectory(GetCurrentPath(Me))
         If dirinfo IsNot Nothing Then SelectTreePath(Me, GetFileSystemFullName(dirinfo))
     End Sub
 
@@ -367,7 +367,7 @@ Partial Public Class frmExploreBase
         Return tools(key)
     End Function
 
-    Private Shared Function GetListToolItems2(ByVal tool As ListTool) As ListToolItemsCollection
+    Private Shared Function GetListToolItems(ByVal tool As ListTool) As ListToolItemsCollection
         Return tool.ListToolItems
     End Function
 
@@ -379,7 +379,7 @@ Partial Public Class frmExploreBase
         items.Add(key, text, isChecked)
     End Sub
 
-    Private Shared Function GetNodeTotal(ByVal f As frmExploreBase) As Integer
+    Private Shared Function GetCurrentIndex(ByVal f As frmExploreBase) As Integer
         Return f.CurrentIndex
     End Function
 
@@ -431,7 +431,7 @@ Partial Public Class frmExploreBase
         Dim tool As ComboBoxTool
         ' Only the Enter key (character 13) navigates, and other keys pass through to the text
         ' box.
-        If GetKeyPressChar(e) <> ChrW(13) Then Exit Sub
+        If GetKeyPressChar(e) <> ControlChars.Cr Then Exit Sub
         tool = CType(GetToolByKey(GetToolbarTools(GetToolbarByKey(GetManagerToolbars(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(16976))), StringDecryptor.Strings2.GetString(17000)), ComboBoxTool)
         If tool Is Nothing Then Exit Sub
         ' The typed path is added to the drop-down list only when navigation succeeds, so paths
@@ -441,7 +441,7 @@ Partial Public Class frmExploreBase
         End If
     End Sub
 
-    Private Sub UpdateSearchText(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
+    Private Sub SavePathBeforeDropdown(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.BeforeToolDropdownEventArgs)
         Dim tool As ComboBoxTool = CType(GetCancelableTool(e), ComboBoxTool)
         ' With no combo tool the saved text is cleared, so an old folder cannot stop the next
         ' drop-down from navigating.
@@ -449,14 +449,14 @@ Partial Public Class frmExploreBase
             _currentFolder = String.Empty
             Exit Sub
         End If
-        _currentFolder = CStr(GetTextBoxToolText(tool))
+        _currentFolder = GetTextBoxToolText(tool)
     End Sub
 
-    Private Sub OnPathDropdown(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolDropdownEventArgs)
+    Private Sub OnPathCloseup(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolDropdownEventArgs)
         Dim tool As ComboBoxTool = CType(GetEventTool(e), ComboBoxTool)
         If tool Is Nothing Then Exit Sub
 
-        ' Navigates only when the text differs from the value saved in UpdateSearchText before the
+        ' Navigates only when the text differs from the value saved in SavePathBeforeDropdown before the
         ' list opened, so opening and closing the list without a change does not reload the
         ' folder.
         If CompareStringValues(GetTextBoxToolText(tool), _currentFolder, True) <> 0 Then
@@ -517,7 +517,7 @@ Partial Public Class frmExploreBase
         ' The view switch and the reload sit inside one update pair, so the list repaints once. A
         ' key that matches none of the three styles leaves the view as it is but still reloads.
         BeginListViewUpdate(GetListView1(Me))
-        s = CStr(GetListToolItemKey(GetClickedListToolItem(e)))
+        s = GetListToolItemKey(GetClickedListToolItem(e))
 
         If CompareStringsWithOption(s, StringDecryptor.Strings2.GetString(17028), False) = 0 Then
             SetListViewView(GetListView1(Me), System.Windows.Forms.View.LargeIcon)
@@ -551,16 +551,16 @@ Partial Public Class frmExploreBase
         list.View = view
     End Sub
 
-    Private Shared Sub ShowPathContents(ByVal f As frmExploreBase, ByVal path As String, ByVal new_ As Boolean, ByVal old As Boolean)
-        f.ShowPathContents(path, new_, old)
+    Private Shared Sub ShowPathContents(ByVal f As frmExploreBase, ByVal path As String, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean)
+        f.ShowPathContents(path, loadDirectories, loadFiles)
     End Sub
 
-    Private Sub ShowPathContents(ByVal path As String, ByVal new_ As Boolean, ByVal old As Boolean)
-        LoadDirectory(path, new_, old)
+    Private Sub ShowPathContents(ByVal path As String, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean)
+        LoadDirectory(path, loadDirectories, loadFiles)
     End Sub
 #End Region
 
-    Private Sub RefreshView(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub CloseExplorer(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         CloseForm(Me)
     End Sub
 
@@ -601,26 +601,26 @@ Partial Public Class frmExploreBase
     End Sub
 
     Private Sub DrawFoldersLabelBorder(ByVal sender As Object, ByVal e As PaintEventArgs)
-        Dim graphics As Object = GetPaintGraphics(e)
-        Dim pen As Object = GetControlDarkPen()
+        Dim graphics As Graphics = GetPaintGraphics(e)
+        Dim pen As Pen = GetControlDarkPen()
         ' The last visible row is Height - 1. For a label 20 high and 150 wide, the line runs from
         ' (0, 19) to (149, 19).
         Dim startPoint As Point = New Point(0, GetControlHeight(GetFoldersLabel(Me)) - 1)
         Dim endPoint As Point = New Point(GetControlWidth(GetFoldersLabel(Me)) - 1, GetControlHeight(GetFoldersLabel(Me)) - 1)
-        DrawLine2(graphics, pen, startPoint, endPoint)
+        DrawLine(graphics, pen, startPoint, endPoint)
     End Sub
 
-    Private Sub LoadDirectory(ByVal path As String, ByVal new_ As Boolean, ByVal old As Boolean)
+    Private Sub LoadDirectory(ByVal path As String, ByVal loadDirectories As Boolean, ByVal loadFiles As Boolean)
         Dim vs As ViewStyle
         ' An empty path loads nothing. Of the view styles, only ListViewWithDetails loads the
         ' folder here.
         If CompareStringsWithOption(path, "", False) <> 0 Then
             vs = _savedViewStyle
-            If vs = ViewStyle.ListViewWithDetails Then LoadListViewWithDetails(Me, path, new_, old, mFileSearchPattern)
+            If vs = ViewStyle.ListViewWithDetails Then LoadListViewWithDetails(Me, path, loadDirectories, loadFiles, mFileSearchPattern)
         End If
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnColorSchemeChanged(ByVal sender As Object, ByVal e As EventArgs)
         RunPendingRefresh(Me)
     End Sub
 
@@ -631,8 +631,8 @@ Partial Public Class frmExploreBase
     Public Sub SetToolbarButtonsEnabledStatus()
         ' Back is enabled when the position is above 0. Forward is enabled only before the last
         ' entry: with 3 entries, position 1 enables both and position 2 disables Forward.
-        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17126))), GetNodeTotal(Me) > 0)
-        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17138))), GetNodeTotal(Me) < GetArrayListCount(_history) - 1)
+        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17126))), GetCurrentIndex(Me) > 0)
+        SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17138))), GetCurrentIndex(Me) < GetArrayListCount(_history) - 1)
         SetSharedPropsEnabled(GetSharedProps(GetToolByKey(GetManagerTools(GetToolbarsManager1(Me)), StringDecryptor.Strings2.GetString(17156))), GetParentDirectory(GetCurrentPath(Me)) IsNot Nothing)
     End Sub
 
@@ -640,7 +640,7 @@ Partial Public Class frmExploreBase
         BeginExplorerBarUpdate(GetExplorerBar1(Me))
         GetExplorerBarGroup(GetExplorerBarGroups(GetExplorerBar1(Me)), StringDecryptor.Strings2.GetString(15006)).Visible = (FolderType = FileSystemEntryType.Directory)
         GetExplorerBarGroup(GetExplorerBarGroups(GetExplorerBar1(Me)), StringDecryptor.Strings2.GetString(15614)).Visible = (FolderType = FileSystemEntryType.File)
-        EndBaseControlUpdate(GetExplorerBar1(Me))
+        EndExplorerBarUpdate(GetExplorerBar1(Me))
     End Sub
 
     Private Shared Sub CloseForm(ByVal f As Form)
@@ -747,7 +747,7 @@ Partial Public Class frmExploreBase
         Return c.Width
     End Function
 
-    Private Shared Sub DrawLine2(ByVal g As Graphics, ByVal pen As Pen, ByVal startPoint As Point, ByVal endPoint As Point)
+    Private Shared Sub DrawLine(ByVal g As Graphics, ByVal pen As Pen, ByVal startPoint As Point, ByVal endPoint As Point)
         g.DrawLine(pen, startPoint, endPoint)
     End Sub
 
@@ -783,7 +783,7 @@ Partial Public Class frmExploreBase
         bar.BeginUpdate()
     End Sub
 
-    Private Shared Sub EndBaseControlUpdate(ByVal bar As UltraExplorerBar)
+    Private Shared Sub EndExplorerBarUpdate(ByVal bar As UltraExplorerBar)
         bar.EndUpdate()
     End Sub
 
