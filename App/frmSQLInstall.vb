@@ -2,10 +2,10 @@ Imports Microsoft.Win32
 Imports System.IO
 
 Partial Public Class frmSQLInstall
-    Private strInstancePath As String
+    Private setupArguments As String
     Private instance_proc As Process
-    Private instance_proc_startInfo2 As ProcessStartInfo
-    Private instance_asp_start_in As String
+    Private instance_proc_startInfo As ProcessStartInfo
+    Private sqlSetupPath As String
     Public Installed As Boolean
 
 
@@ -31,30 +31,30 @@ Partial Public Class frmSQLInstall
 
         connString = connString & ""
 
-        strInstancePath = connString
+        setupArguments = connString
 
-        instance_asp_start_in = Application.StartupPath & Utils.ProductInfomation.SQLSetupLocation
+        sqlSetupPath = Application.StartupPath & Utils.ProductInfomation.SQLSetupLocation
 
         Me.InstallSQLServer()
     End Sub
 
     Public Function GetInstancePath(ByVal instanceName As String) As String
         Dim instancePath As String = ""
-        Dim regValue As String = ""
+        Dim keyPath As String = ""
         Dim key As RegistryKey = Nothing
         Try
 
             If Environment.Is64BitOperatingSystem Then
 
-                regValue = regValue & "\WOW6432Node"
+                keyPath = keyPath & "\WOW6432Node"
             End If
-            key = Registry.LocalMachine.OpenSubKey(regValue & "", False)
+            key = Registry.LocalMachine.OpenSubKey(keyPath & "", False)
             ' A missing key or value makes OpenSubKey or GetValue return Nothing, which throws
             ' here and yields an empty result; the open key is closed either way.
             instancePath = key.GetValue(instanceName).ToString()
             key.Close()
 
-            key = Registry.LocalMachine.OpenSubKey(regValue & "" & instancePath & "", False)
+            key = Registry.LocalMachine.OpenSubKey(keyPath & "" & instancePath & "", False)
             instancePath = key.GetValue("ODBCPATH").ToString() & ""
             key.Close()
 
@@ -70,15 +70,15 @@ Partial Public Class frmSQLInstall
 
     Public Function GetSQLBrowserPath() As String
         Dim ServerPath As String = ""
-        Dim regValue As String = ""
+        Dim keyPath As String = ""
         Dim key As RegistryKey = Nothing
         Try
 
             If Environment.Is64BitOperatingSystem Then
-                regValue = regValue & "\WOW6432Node"
+                keyPath = keyPath & "\WOW6432Node"
             End If
 
-            key = Registry.LocalMachine.OpenSubKey(regValue & "", True)
+            key = Registry.LocalMachine.OpenSubKey(keyPath & "", True)
             ServerPath = key.GetValue("ODBCPATH").ToString() & ""
             key.Close()
         Catch
@@ -90,11 +90,11 @@ Partial Public Class frmSQLInstall
         Return ServerPath
     End Function
 
-    Private Sub InstallSQLServerProject()
+    Private Sub FinishInstall()
         ' Exited fires on a thread-pool thread because no SynchronizingObject is set, so this
         ' re-enters on the UI thread before touching controls.
         If Me.InvokeRequired Then
-            Me.Invoke(New Action(AddressOf InstallSQLServerProject))
+            Me.Invoke(New Action(AddressOf FinishInstall))
         Else
             If instance_proc.ExitCode <> 0 Then
                 Me.Installed = False
@@ -129,14 +129,14 @@ Partial Public Class frmSQLInstall
         Try
             Directory.CreateDirectory(Application.StartupPath)
 
-            instance_proc_startInfo2 = New ProcessStartInfo()
-            instance_proc_startInfo2.FileName = instance_asp_start_in
-            instance_proc_startInfo2.Arguments = strInstancePath
-            instance_proc_startInfo2.UseShellExecute = False
-            If strInstancePath.Contains(";uid=sa;") Then instance_proc_startInfo2.EnvironmentVariables("SAPWD") = Utils.password
+            instance_proc_startInfo = New ProcessStartInfo()
+            instance_proc_startInfo.FileName = sqlSetupPath
+            instance_proc_startInfo.Arguments = setupArguments
+            instance_proc_startInfo.UseShellExecute = False
+            If setupArguments.Contains(";uid=sa;") Then instance_proc_startInfo.EnvironmentVariables("SAPWD") = Utils.password
 
             instance_proc = New Process()
-            instance_proc.StartInfo = instance_proc_startInfo2
+            instance_proc.StartInfo = instance_proc_startInfo
 
             ' Without this, Exited is never raised and the form would never close or set
             ' Installed.
@@ -163,7 +163,7 @@ Partial Public Class frmSQLInstall
     End Sub
 
     Private Sub instance_Exited(ByVal sender As Object, ByVal e As EventArgs)
-        InstallSQLServerProject()
+        FinishInstall()
     End Sub
 
     Private Sub instance_OutputDataReceived(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
