@@ -5,14 +5,14 @@ Public Class UninstallProduct
     Public Function RemoveProduct(ByVal productName As String) As Boolean
         Dim p As New Process
         Dim startInfo As ProcessStartInfo
-        Dim product As String
+        Dim uninstallString As String
 
         startInfo = New ProcessStartInfo
 
-        product = GetProductCode(productName)
+        uninstallString = GetUninstallString(productName)
 
         ' With no matching entry there is nothing to remove, so this counts as success.
-        If String.IsNullOrEmpty(product) Then
+        If String.IsNullOrEmpty(uninstallString) Then
             Return True
         End If
 
@@ -24,7 +24,7 @@ Public Class UninstallProduct
         startInfo.FileName = "msiexec.exe"
         ' Skips the first 14 characters of the uninstall command, the length of "MsiExec.exe /I",
         ' so the rest is passed after /x.
-        startInfo.Arguments = "/x" & product.Substring(14, product.Length - 14)
+        startInfo.Arguments = "/x" & uninstallString.Substring(14, uninstallString.Length - 14)
 
         p.StartInfo = startInfo
         p.Start()
@@ -42,10 +42,10 @@ Public Class UninstallProduct
 
     End Function
 
-    Private Function GetProductCode(ByVal productName As String) As String
+    Private Function GetUninstallString(ByVal productName As String) As String
 
         Dim codes() As String
-        Dim code As String = ""
+        Dim uninstallString As String = ""
         Dim uninstallKey = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
 
         Dim regKey As RegistryKey
@@ -55,7 +55,7 @@ Public Class UninstallProduct
         Dim i As Integer
 
         regKey = Registry.LocalMachine.OpenSubKey(uninstallKey)
-        If regKey Is Nothing Then Return code
+        If regKey Is Nothing Then Return uninstallString
 
         productName = productName.Replace("-", "")
 
@@ -74,7 +74,7 @@ Public Class UninstallProduct
                     ' Hyphens and case are ignored, and a later matching entry with an uninstall string
                     ' overwrites an earlier one.
                     If displayName.ToString().Replace("-", "").ToUpper = productName.ToUpper Then
-                        code = regSubKey.GetValue("UninstallString", code).ToString()
+                        uninstallString = regSubKey.GetValue("UninstallString", uninstallString).ToString()
                     End If
                 End If
 
@@ -86,7 +86,7 @@ Public Class UninstallProduct
             regKey.Close()
         End If
 
-        Return code
+        Return uninstallString
 
     End Function
 
