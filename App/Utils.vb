@@ -85,18 +85,18 @@ Public Class Utils
         Dim firstSlash As Integer
         Dim rootKey As RegistryKey = Nothing
         Dim regKey As RegistryKey = Nothing
-        Dim keyparts As String
+        Dim rootName As String
 
         firstSlash = strKey.IndexOf("\")
         ' With no backslash, or one at position 0, the result is Nothing.
         If firstSlash > 0 Then
-            keyparts = strKey.Substring(0, firstSlash).ToUpper
+            rootName = strKey.Substring(0, firstSlash).ToUpper
             ' Only these two full root names are matched, case-insensitively; abbreviations such
             ' as HKLM give Nothing.
-            If keyparts = "HKEY_LOCAL_MACHINE" Then
+            If rootName = "HKEY_LOCAL_MACHINE" Then
                 rootKey = Registry.LocalMachine
             End If
-            If keyparts = "HKEY_CURRENT_USER" Then
+            If rootName = "HKEY_CURRENT_USER" Then
                 rootKey = Registry.CurrentUser
             End If
 

@@ -18,23 +18,23 @@ Public Class frmInstallationType
         lblCan.Text = "Welcome to the " + productName + " Setup Program."
     End Sub
 
-    Private Sub btnClose_Click(ByVal f As Object, ByVal o As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
         DialogResult = System.Windows.Forms.DialogResult.Cancel
     End Sub
 
     ''' <summary>
     ''' Server and client only count under multi-user, so they are enabled just while it is checked.
     ''' </summary>
-    Private Sub rbMultiUser_CheckedChanged(ByVal f As Object, ByVal o As EventArgs) Handles rbMultiUser.CheckedChanged
+    Private Sub rbMultiUser_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbMultiUser.CheckedChanged
         rbServer.Enabled = rbMultiUser.Checked
         lblop1.Enabled = rbMultiUser.Checked
         rbClient.Enabled = rbMultiUser.Checked
         lblop2.Enabled = rbMultiUser.Checked
     End Sub
 
-    Private Sub btnNext_Click(ByVal f As Object, ByVal o As EventArgs) Handles btnNext.Click
+    Private Sub btnNext_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNext.Click
         Dim reg As Microsoft.Win32.RegistryKey = Nothing
-        Dim str As String = Nothing
+        Dim valueName As String = Nothing
 
         If rbMultiUser.Checked Then
             If rbServer.Checked Then
@@ -53,12 +53,12 @@ Public Class frmInstallationType
                 reg = Utils.RegistryKeyFromString(Utils.ProductInfomation.SettingsRegLocation)
 
                 If reg IsNot Nothing Then
-                    str = "IsMultiUserInstall"
+                    valueName = "IsMultiUserInstall"
                     ' Both multi-user choices store "true"; single user stores the string "false".
                     If Selection <> 3 Then
-                        reg.SetValue(str, "true")
+                        reg.SetValue(valueName, "true")
                     Else
-                        reg.SetValue(str, "false")
+                        reg.SetValue(valueName, "false")
                     End If
                     reg.Close()
                 End If
