@@ -21,8 +21,7 @@ Public Class FirewallPolicy
         ' Create the FwPolicy2 object.
         Dim fwPolicy2Type As Type = Type.GetTypeFromProgID("HNetCfg.FwPolicy2")
         ' On systems without this ProgID, fwPolicy2Type is Nothing and CreateInstance throws.
-        Dim firewall As NetFwTypeLib.INetFwPolicy2 = CType(Activator.CreateInstance(fwPolicy2Type), NetFwTypeLib.INetFwPolicy2)
-        Return firewall
+        Return CType(Activator.CreateInstance(fwPolicy2Type), NetFwTypeLib.INetFwPolicy2)
     End Function
     ''' <summary>
     ''' Adds an enabled rule that lets the program at path through; an empty path adds none.

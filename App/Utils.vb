@@ -70,7 +70,7 @@ Public Class Utils
         Next
 
         ' An empty or blank x64 location falls back to the x86 one.
-        If thisProduct.ProductSetupLocationx64.ToString.Trim.Length = 0 Then
+        If thisProduct.ProductSetupLocationx64.Trim.Length = 0 Then
             thisProduct.ProductSetupLocationx64 = thisProduct.ProductSetupLocationx86 ' In case running on x64, but x86 MSI is sufficient
         End If
 
