@@ -47,7 +47,7 @@ Partial Public Class frmActivate
     Dim ActivationCode As String = ""
     Dim IsCompleted As Boolean = True
     Dim IsBusy As Boolean = False
-    Dim SelectedMethod As Integer = 0
+    Dim TickCount As Integer = 0
 
     Sub New()
 
@@ -91,7 +91,7 @@ Partial Public Class frmActivate
         CloseWithResult(ApplicationExitCode.Cancel, DialogResult.Cancel)
     End Sub
 
-    Private Sub HandleTimerTick(sender As Object, e As EventArgs) Handles btnBack.Click
+    Private Sub HandleBackClick(sender As Object, e As EventArgs) Handles btnBack.Click
         ResetStatus()
     End Sub
 
@@ -393,7 +393,7 @@ Partial Public Class frmActivate
 
         ' The timer stops on the tick where the counter equals 1, and that tick still raises the
         ' window.
-        If Me.SelectedMethod = 1 Then
+        If Me.TickCount = 1 Then
             Me.Timer1.Enabled = False
             Me.Show()
         End If
@@ -401,7 +401,7 @@ Partial Public Class frmActivate
         Utils.ShowWindow(Me.Handle, Utils.ShowWindowCommands.Show)
         Utils.SetForegroundWindow(Me.Handle)
         Utils.BringWindowToTop(Me.Handle)
-        Me.SelectedMethod += 1
+        Me.TickCount += 1
 
     End Sub
 
