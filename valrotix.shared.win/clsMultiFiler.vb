@@ -39,7 +39,7 @@ Public Class clsMultiFiler
         'file path .. returns the same path otherwise
         If strFile.Trim.ToLower().StartsWith("ftp://") Then
             ' Only an ftp:// address, in any case, is downloaded from the FTP server.
-            Dim str = myFTP.DownLoad(CType(myFTP, clsFTP).FilenameWithPath(strFile), "")
+            Dim str = myFTP.DownLoad(myFTP.FilenameWithPath(strFile), "")
             Return str
         Else
             'it is a local file path ... no need to download
@@ -57,7 +57,7 @@ Public Class clsMultiFiler
         Dim strTemp As String
         If myApp.objAppExtender.FTPServerRequired() = True Then
             'take file path in ftp server
-            strTemp = myFTP.DownLoad(CType(myFTP, clsFTP).FilenameWithPath(strFile), "")
+            strTemp = myFTP.DownLoad(myFTP.FilenameWithPath(strFile), "")
             Return strTemp
         Else
             'locate export location that you set in conifg file of application
@@ -141,7 +141,7 @@ Public Class clsMultiFiler
         Dim strtemp1 As String
         ' The temporary file is deleted after upload in both modes, so strTemp must not be used
         ' afterwards.
-        strtemp1 = CType(myFTP, clsFTP).DeleteLocalFile(strTemp)
+        strtemp1 = myFTP.DeleteLocalFile(strTemp)
 
         ' In local mode this path is relative to the file server root, the form DownloadTemp
         ' expects.
@@ -152,7 +152,7 @@ Public Class clsMultiFiler
     Public Function DownloadToMemoryStream(ByVal str1 As String) As System.IO.MemoryStream
 
         If (myApp.objAppExtender.FTPServerRequired() = True) Then
-            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(CType(myFTP, clsFTP).FilenameWithPath(str1)))
+            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(myFTP.FilenameWithPath(str1)))
         Else
             'locate export location that you set in conifg file of application
 
@@ -161,7 +161,7 @@ Public Class clsMultiFiler
 
             Dim strfile = CombinePath(myApp.objAppExtender.FileServerPath(), str1)
 
-            Return CType(myFTP, clsFTP).StreamFromFile(strfile, False)
+            Return myFTP.StreamFromFile(strfile, False)
 
         End If
 
@@ -170,11 +170,11 @@ Public Class clsMultiFiler
     Public Function DownloadToMemoryStreamCheckFileName(ByVal str1 As String) As System.IO.MemoryStream
 
         If str1.Trim.ToLower.StartsWith("ftp://") Then
-            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(CType(myFTP, clsFTP).FilenameWithPath(str1)))
+            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(myFTP.FilenameWithPath(str1)))
         Else
             ' Unlike DownloadTempCheckFileName, a non-FTP name is resolved under the file server
             ' root, not used as it stands.
-            Return CType(myFTP, clsFTP).StreamFromFile(CombinePath(myApp.objAppExtender.FileServerPath, str1), False)
+            Return myFTP.StreamFromFile(CombinePath(myApp.objAppExtender.FileServerPath, str1), False)
         End If
 
     End Function

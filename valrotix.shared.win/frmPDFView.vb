@@ -49,7 +49,7 @@ Public Class frmPDFView
     Public Function getImage(ByVal strPDFFile As String, ByVal deletefile As Boolean, ByVal pagenumber As Integer) As Drawing.Bitmap
 
         Try
-            Dim ms As IO.MemoryStream = CType(myFTP, clsFTP).StreamFromFile(strPDFFile, deletefile)
+            Dim ms As IO.MemoryStream = myFTP.StreamFromFile(strPDFFile, deletefile)
             LoadStream(ms, "")
             Return Me.PdfViewerControl1.ExportAsImage(pagenumber)
         Catch ex As Exception
