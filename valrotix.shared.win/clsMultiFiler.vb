@@ -24,8 +24,7 @@ Public Class clsMultiFiler
             str2 = Right(str2, str2.Length - 1)
         End If
 
-        Dim strFile = Path.Combine(str1, str2)
-        Return strFile
+        Return Path.Combine(str1, str2)
 
     End Function
 
@@ -39,8 +38,7 @@ Public Class clsMultiFiler
         'file path .. returns the same path otherwise
         If strFile.Trim.ToLower().StartsWith("ftp://") Then
             ' Only an ftp:// address, in any case, is downloaded from the FTP server.
-            Dim str = myFTP.DownLoad(myFTP.FilenameWithPath(strFile), "")
-            Return str
+            Return myFTP.DownLoad(myFTP.FilenameWithPath(strFile), "")
         Else
             'it is a local file path ... no need to download
             Return strFile
@@ -57,8 +55,7 @@ Public Class clsMultiFiler
         Dim strTemp As String
         If myApp.objAppExtender.FTPServerRequired() = True Then
             'take file path in ftp server
-            strTemp = myFTP.DownLoad(myFTP.FilenameWithPath(strFile), "")
-            Return strTemp
+            Return myFTP.DownLoad(myFTP.FilenameWithPath(strFile), "")
         Else
             'locate export location that you set in conifg file of application
 
@@ -138,10 +135,9 @@ Public Class clsMultiFiler
             My.Computer.FileSystem.CopyFile(strTemp, strLocalFileName)
         End If
 
-        Dim strtemp1 As String
         ' The temporary file is deleted after upload in both modes, so strTemp must not be used
         ' afterwards.
-        strtemp1 = myFTP.DeleteLocalFile(strTemp)
+        myFTP.DeleteLocalFile(strTemp)
 
         ' In local mode this path is relative to the file server root, the form DownloadTemp
         ' expects.
