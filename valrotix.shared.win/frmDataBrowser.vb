@@ -97,8 +97,7 @@ Public Class frmDataBrowser
 
         UltraTree1.Nodes.Clear()
         For Each strTV As String In mTV
-            Dim n As Infragistics.Win.UltraWinTree.UltraTreeNode
-            n = UltraTree1.Nodes.Add(strTV)
+            UltraTree1.Nodes.Add(strTV)
         Next
 
         UltraTree1.Nodes(0).Selected = True

@@ -49,7 +49,6 @@ Friend Class frmFilterEnum
 
     Private Function DoDone() As Boolean
 
-        Dim ok As Boolean = False
         ' With nothing picked this returns False, so Done and Done and Select Another leave the
         ' dialog open.
         If Me.SimpleCombo1.SelectedValue Is Nothing Then Exit Function
@@ -66,8 +65,7 @@ Friend Class frmFilterEnum
         If frmMode = EnumfrmMode.acAddM Then
             Me.myView.ListFilts.myFiltData.AddVal(vr)
         End If
-        ok = True
-        DoDone = ok
+        DoDone = True
 
     End Function
 

@@ -27,7 +27,6 @@ Friend Class frmFilterEnumCode
         Dim ds As DataSet
         Dim dtEnum As DataTable
         Dim istart, ifieldstart As Integer
-        Dim ireturn As Boolean
         Dim dRow As DataRow
         Dim sql As String
 
@@ -92,8 +91,7 @@ Friend Class frmFilterEnumCode
         End If
 
 
-        ireturn = True
-        Return ireturn
+        Return True
 
 
     End Function
