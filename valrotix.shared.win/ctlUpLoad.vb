@@ -35,7 +35,6 @@ Public Class ctlUpLoad
     End Sub
     Public Sub Init(ByVal fMode As EnumfrmMode, ByVal mDocName As String, ByVal mDocSource As String, ByVal mDocPass As String, _
                               ByVal mDirec As String, ByVal ext As String, ByVal FTP As Boolean)
-        Dim [oR] As New Random
         ' Only edit mode loads an attachment. Any other mode shows the first tab, whose label asks
         ' the user to save before uploading.
         If fMode = EnumfrmMode.acEditM Then
@@ -153,7 +152,7 @@ Public Class ctlUpLoad
         End If
 
     End Sub
-    Private Sub benRemoveFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveFTP.Click
+    Private Sub btnRemoveFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveFTP.Click
         ' Only server entries are deleted. A picked local file that was never uploaded is left
         ' alone, and the text stays if the delete fails.
         If Not System.IO.File.Exists(TextDocFTP.Text) Then
