@@ -134,11 +134,11 @@ Friend Class frmFilterEnumCode
         Return ireturn
     End Function
 
-    Private Sub frmFilterEnum_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmFilterEnumCode_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         DoubleCombo1.Focus()
     End Sub
 
-    Private Sub frmFilterEnum_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmFilterEnumCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
     End Sub
 End Class
