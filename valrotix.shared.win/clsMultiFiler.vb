@@ -9,22 +9,22 @@ Public Class clsMultiFiler
     ''' <summary>
     ''' this method combine the given paths.
     ''' </summary>
-    ''' <param name="str1">path1</param>
-    ''' <param name="str2">path2</param>
+    ''' <param name="path1">path1</param>
+    ''' <param name="path2">path2</param>
     ''' <returns>combined path</returns>
     ''' <remarks></remarks>
-    Public Function CombinePath(ByVal str1 As String, ByVal str2 As String) As String
+    Public Function CombinePath(ByVal path1 As String, ByVal path2 As String) As String
 
-        ' Path.Combine returns str2 alone when str2 starts with a separator, so one leading
-        ' separator is stripped to keep str1. Only one is removed, so a path starting with two
-        ' separators still replaces str1. A path already under str1 is kept as it is.
-        Dim ch = Left(str2, 1)
+        ' Path.Combine returns path2 alone when path2 starts with a separator, so one leading
+        ' separator is stripped to keep path1. Only one is removed, so a path starting with two
+        ' separators still replaces path1. A path already under path1 is kept as it is.
+        Dim ch = Left(path2, 1)
 
-        If myUtils.IsInList(ch, Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar) AndAlso Not str2.StartsWith(str1) Then
-            str2 = Right(str2, str2.Length - 1)
+        If myUtils.IsInList(ch, Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar) AndAlso Not path2.StartsWith(path1) Then
+            path2 = Right(path2, path2.Length - 1)
         End If
 
-        Return Path.Combine(str1, str2)
+        Return Path.Combine(path1, path2)
 
     End Function
 
@@ -73,10 +73,10 @@ Public Class clsMultiFiler
     ''' <summary>
     ''' ensures the existance of the given directories
     ''' </summary>
-    ''' <param name="str1">path</param>
+    ''' <param name="strDir">path</param>
     ''' <returns>true or false</returns>
     ''' <remarks></remarks>
-    Public Function EnsureDirectory(ByVal str1 As String) As Boolean
+    Public Function EnsureDirectory(ByVal strDir As String) As Boolean
 
         ' Any failure in either mode returns False instead of raising, so callers must check the
         ' result. An existing directory is not a failure.
@@ -84,13 +84,13 @@ Public Class clsMultiFiler
 
             If myApp.objAppExtender.FTPServerRequired() = True Then
                 'checks FTP flag in config file.. if true ...open ftp connection
-                myFTP.EnsureDirectory(str1)
+                myFTP.EnsureDirectory(strDir)
             Else
 
                 'locate export location that you set in conifg file of application
 
                 'take file path in local server
-                Dim strFile = CombinePath(myApp.objAppExtender.FileServerPath(), str1)
+                Dim strFile = CombinePath(myApp.objAppExtender.FileServerPath(), strDir)
 
                 'create directory
                 My.Computer.FileSystem.CreateDirectory(strFile)
@@ -145,32 +145,32 @@ Public Class clsMultiFiler
 
     End Function
 
-    Public Function DownloadToMemoryStream(ByVal str1 As String) As System.IO.MemoryStream
+    Public Function DownloadToMemoryStream(ByVal strFile As String) As System.IO.MemoryStream
 
         If (myApp.objAppExtender.FTPServerRequired() = True) Then
-            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(myFTP.FilenameWithPath(str1)))
+            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(myFTP.FilenameWithPath(strFile)))
         Else
             'locate export location that you set in conifg file of application
 
 
             'take file path in local server
 
-            Dim strfile = CombinePath(myApp.objAppExtender.FileServerPath(), str1)
+            Dim strLocalFile = CombinePath(myApp.objAppExtender.FileServerPath(), strFile)
 
-            Return myFTP.StreamFromFile(strfile, False)
+            Return myFTP.StreamFromFile(strLocalFile, False)
 
         End If
 
     End Function
 
-    Public Function DownloadToMemoryStreamCheckFileName(ByVal str1 As String) As System.IO.MemoryStream
+    Public Function DownloadToMemoryStreamCheckFileName(ByVal strFile As String) As System.IO.MemoryStream
 
-        If str1.Trim.ToLower.StartsWith("ftp://") Then
-            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(myFTP.FilenameWithPath(str1)))
+        If strFile.Trim.ToLower.StartsWith("ftp://") Then
+            Return myFTP.StreamToMemoryStream(myFTP.DownLoadToStream(myFTP.FilenameWithPath(strFile)))
         Else
             ' Unlike DownloadTempCheckFileName, a non-FTP name is resolved under the file server
             ' root, not used as it stands.
-            Return myFTP.StreamFromFile(CombinePath(myApp.objAppExtender.FileServerPath, str1), False)
+            Return myFTP.StreamFromFile(CombinePath(myApp.objAppExtender.FileServerPath, strFile), False)
         End If
 
     End Function

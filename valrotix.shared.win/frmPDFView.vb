@@ -109,7 +109,7 @@ Public Class frmPDFView
         Return bOK
 
     End Function
-    Public Function LoadStream(ByVal ms As IO.MemoryStream, ByVal str1 As String) As Boolean
+    Public Function LoadStream(ByVal ms As IO.MemoryStream, ByVal password As String) As Boolean
 
         If Not ms Is Nothing Then
 
@@ -118,8 +118,8 @@ Public Class frmPDFView
                 Me.PdfViewerControl1.Unload()
                 Me.oDoc.Close()
             End If
-            If str1.Trim.Length > 0 Then
-                Me.oDoc = New PdfLoadedDocument(ms, str1)
+            If password.Trim.Length > 0 Then
+                Me.oDoc = New PdfLoadedDocument(ms, password)
             Else
                 Me.oDoc = New PdfLoadedDocument(ms)
             End If
