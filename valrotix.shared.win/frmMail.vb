@@ -80,7 +80,7 @@ Friend Class frmMail
         strParams = strParams & "body=" & Uri.EscapeDataString(txtbody.Text)
         CLR.RenderToFile(IO.Path.Combine(System.Environment.GetFolderPath _
             (System.Environment.SpecialFolder.Desktop) _
-            , strFile.ToString), ffFormat)
+            , strFile), ffFormat)
         myDesktop.Open("mailto:" & txtto.Text _
             & "?" & strParams)
 
